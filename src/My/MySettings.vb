@@ -1,0 +1,9 @@
+Imports MetroFramework
+
+Namespace My
+
+    Partial Friend NotInheritable Class MySettings
+
+    End Class
+
+End Namespace

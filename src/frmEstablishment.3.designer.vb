@@ -1,0 +1,4 @@
+Partial Class frmEstablishment
+    Inherits System.Windows.Forms.Form
+
+End Class
