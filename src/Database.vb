@@ -125,8 +125,8 @@ Module Database
     ''' never time out, and zero dates come back as DateTime.MinValue instead of failing.
     ''' </summary>
     Public Sub LoadOnlineDataBase()
-        dataCnn.ConnectionString = "server=db.server.example;user=admin;password=YOUR_PASSWORD;database=barangaydatabase;Convert Zero Datetime=true;port=3306;SslMode=Required;default command timeout=0;"
-        dataCnn2.ConnectionString = "server=db.server.example;user=admin;password=YOUR_PASSWORD;database=barangaydatabase;Convert Zero Datetime=true;port=3306;SslMode=Required;default command timeout=0;"
+        dataCnn.ConnectionString = My.Settings.ConnectionString
+        dataCnn2.ConnectionString = My.Settings.ConnectionString
         frmBody.TabControl1.TabPages.Remove(frmBody.TabPage1)
         frmBody.TabControl1.TabPages.Remove(frmBody.TabPage2)
         frmBody.TabControl1.TabPages.Remove(frmBody.TabPage3)

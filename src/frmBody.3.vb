@@ -3,12 +3,6 @@ Imports MySql.Data.MySqlClient
 Partial Public Class frmBody
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' baragaysetp keeps its value between clicks. It is reassigned only when the existence lookup
-    ''' reads a row.
-    ''' </summary>
-    Dim baragaysetp As String
-
     Private Sub TreeView1_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterSelect
         ' Only mouse selections open a screen. Keyboard and programmatic selection changes fall
         ' through and do nothing.
