@@ -373,8 +373,8 @@ Partial Class frmBody
         End If
         ' NULL is tested explicitly because voter = 'NO' is not true for NULL, so those residents
         ' still count as non-voters.
-        QUERY2 = "select sum(if(voter = 'YES',1,0)) as Voter, " & _
-                 "  sum(if(voter = 'NO' or voter = '0' or voter is null or voter = '',1,0)) as NonVoter " & _
+        QUERY2 = "select ifnull(sum(if(voter = 'YES',1,0)),0) as Voter, " & _
+                 "  ifnull(sum(if(voter = 'NO' or voter = '0' or voter is null or voter = '',1,0)),0) as NonVoter " & _
                  " from `barangaydatabase`.`resident` where BarangayID = @BarangayID;"
         dataCMD2 = New MySqlCommand(QUERY2, dataCnn2)
         dataCMD2.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))

@@ -1,0 +1,160 @@
+Imports System.Threading
+Imports MySql.Data.MySqlClient
+Imports App = BarangaySystem.My.MyProject
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Test helper: runs the program's forms on one STA thread with a message loop, answers its
+''' message boxes as a user would, and resets the database between tests.
+''' </summary>
+Friend Module Ui
+    Private ReadOnly ready As New ManualResetEvent(False)
+    Private host As Control
+    Private ReadOnly answers As New Queue(Of String)
+    Private ReadOnly errors As New List(Of Exception)
+    ''' <summary>Caption and text of every message box shown, in order.</summary>
+    Public ReadOnly Messages As New List(Of String)
+    Public Const Connection As String = "server=127.0.0.1;port=3306;user=barangay;password=barangay;database=barangaydatabase;SslMode=None;Convert Zero Datetime=true"
+
+
+    Private Sub MessageLoop()
+        ' The program starts loading.exe and reads Images\ from Application.StartupPath, which in
+        ' a test run is the test host's folder: the files are put there as a setup would.
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "loading.exe"), IO.Path.Combine(Application.StartupPath, "loading.exe"), True)
+        IO.Directory.CreateDirectory(IO.Path.Combine(Application.StartupPath, "Images"))
+        For Each image As String In IO.Directory.GetFiles(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Images"))
+            IO.File.Copy(image, IO.Path.Combine(Application.StartupPath, "Images", IO.Path.GetFileName(image)), True)
+        Next
+        AddHandler Application.ThreadException, Sub(sender, e) errors.Add(e.Exception)
+        Dim created As New Control()
+        Dim handle As IntPtr = created.Handle
+        Dim timer As New Windows.Forms.Timer With {.Interval = 50}
+        AddHandler timer.Tick, AddressOf AnswerDialogs
+        timer.Start()
+        host = created
+        ready.Set()
+        Application.Run()
+    End Sub
+
+    ''' <summary>Queues the buttons (Yes, No, OK) or typed text to give the next dialogs.</summary>
+    Public Sub Answer(ParamArray replies As String())
+        SyncLock answers
+            For Each reply As String In replies
+                answers.Enqueue(reply)
+            Next
+        End SyncLock
+    End Sub
+
+    Private Sub AnswerDialogs(sender As Object, e As EventArgs)
+        For Each dialog As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+            Dim kind As String = dialog.GetType().Name
+            If Not dialog.Visible OrElse Not (kind = "MessageBoxForm" OrElse kind.Contains("InputBox")) Then Continue For
+            Dim reply As String = "OK"
+            SyncLock answers
+                If answers.Count > 0 Then reply = answers.Dequeue()
+            End SyncLock
+            Dim field = dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Messages.Add(dialog.Text & ": " & If(field Is Nothing, "", CStr(field.GetValue(dialog))))
+            Dim buttons As List(Of Control) = AllControls(dialog)
+            Dim input = buttons.OfType(Of TextBox)().FirstOrDefault()
+            If input IsNot Nothing AndAlso buttons.OfType(Of Button)().All(Function(b) b.Text <> reply) Then
+                input.Text = reply
+                reply = "OK"
+            End If
+            Dim target = buttons.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = reply)
+            If target Is Nothing Then target = buttons.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "No" OrElse b.Text.Replace("&", "") = "Cancel")
+            target.PerformClick()
+        Next
+    End Sub
+
+    Private Function AllControls(parent As Control) As List(Of Control)
+        Dim found As New List(Of Control)
+        For Each child As Control In parent.Controls
+            found.Add(child)
+            found.AddRange(AllControls(child))
+        Next
+        Return found
+    End Function
+
+    ''' <summary>Runs the action on the forms' thread and waits for it, dialogs included.</summary>
+    Public Sub Run(action As Action)
+        If host Is Nothing Then
+            Dim thread As New Thread(AddressOf MessageLoop)
+            thread.SetApartmentState(ApartmentState.STA)
+            thread.IsBackground = True
+            thread.Start()
+            ready.WaitOne()
+        End If
+        errors.Clear()
+        host.Invoke(action)
+        If errors.Count > 0 Then Throw New InvalidOperationException("The program failed: " & errors(0).ToString(), errors(0))
+    End Sub
+
+    Friend ReadOnly Property Forms As App.MyForms
+        Get
+            Return App.Forms
+        End Get
+    End Property
+
+    ''' <summary>Starts the program as its own start does: the main window is shown.</summary>
+    Public Sub Start()
+        Messages.Clear()
+        SyncLock answers
+            answers.Clear()
+        End SyncLock
+        Run(Sub() Forms.frmBody.Show())
+    End Sub
+
+    ''' <summary>Closes every window the test opened, so the next test starts fresh.</summary>
+    Public Sub [Stop]()
+        Run(Sub()
+                For Each open As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                    open.Close()
+                Next
+                BarangaySystem.Database.dataCnn.Close()
+                BarangaySystem.Database.dataCnn2.Close()
+            End Sub)
+    End Sub
+
+    ''' <summary>Logs in through the File menu and frmLogin, as a user does.</summary>
+    Public Sub LogIn(userName As String, password As String)
+        Run(Sub()
+                Forms.frmBody.LogInToolStripMenuItem.PerformClick()
+                Forms.frmLogin.txtUserName.Text = userName
+                Forms.frmLogin.txtPassword.Text = password
+                Forms.frmLogin.btnLogin.PerformClick()
+            End Sub)
+    End Sub
+
+    ''' <summary>Runs SQL with @p0, @p1 ... bound to the values and returns the first column of the first row.</summary>
+    Public Function Sql(text As String, ParamArray values As Object()) As Object
+        Using connection As New MySqlConnection(Ui.Connection), command As New MySqlCommand(text, connection)
+            For i As Integer = 0 To values.Length - 1
+                command.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            connection.Open()
+            Return command.ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>Empties every table; with a barangay, adds its settings row (Entry 1) and an administrator ADMIN / secret.</summary>
+    Public Sub ResetDatabase(Optional withBarangay As Boolean = True)
+        Dim tables As New List(Of String)
+        Using connection As New MySqlConnection(Ui.Connection), command As New MySqlCommand("SELECT CONVERT(TABLE_NAME USING utf8mb4) FROM information_schema.TABLES WHERE TABLE_SCHEMA = DATABASE()", connection)
+            connection.Open()
+            Using reader = command.ExecuteReader()
+                While reader.Read()
+                    tables.Add(reader.GetString(0))
+                End While
+            End Using
+        End Using
+        For Each table As String In tables
+            Sql("TRUNCATE TABLE `" & table & "`")
+        Next
+        If withBarangay Then
+            Sql("INSERT INTO barangaysettup (Entry, BarangayName, Province, MUNICIPALITY, Globe, Smart, Landline, BarangayContact) VALUES (1, 'SAN ROQUE', 'LAGUNA', 'CALAMBA', '09170000000', '09180000000', '5550000', '09170000000')")
+            Sql("INSERT INTO Users (Name, Username, password, Active, Role) VALUES ('ADA ADMIN', 'ADMIN', 'secret', 'YES', 'Administrator')")
+        End If
+    End Sub
+End Module
