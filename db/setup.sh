@@ -1,5 +1,5 @@
 #!/usr/bin/env bash
-# Makes sure a local MariaDB serves database barangaydatabase on 127.0.0.1:3306 for user
+# Makes sure a local MariaDB serves database barangaydatabase on 127.0.0.1:$PORT for user
 # barangay/barangay, then loads db/schema.sql. Safe to run every time.
 set -e
 
@@ -7,15 +7,16 @@ HERE="$(cd "$(dirname "${BASH_SOURCE[0]}")" && pwd)"
 SCHEMA="$HERE/schema.sql"
 D="${BARANGAY_DB_DIR:-/var/tmp/barangaydb}"
 SOCK="$D/sock"
+PORT="${BARANGAY_DB_PORT:-3306}"
 
 # mysqladmin ping exits 0 whenever a server answers, even if it refuses the login.
 tcp_alive() {
-    mysqladmin --no-defaults --protocol=tcp -h127.0.0.1 -P3306 -ubarangay -pbarangay \
+    mysqladmin --no-defaults --protocol=tcp -h127.0.0.1 -P"$PORT" -ubarangay -pbarangay \
         --connect-timeout=5 ping >/dev/null 2>&1
 }
 
 barangay_login() {
-    mysql --no-defaults --protocol=tcp -h127.0.0.1 -P3306 -ubarangay -pbarangay \
+    mysql --no-defaults --protocol=tcp -h127.0.0.1 -P"$PORT" -ubarangay -pbarangay \
         --connect-timeout=5 -e 'SELECT 1' >/dev/null 2>&1
 }
 
@@ -43,7 +44,7 @@ SQL
 # lists for its uca1400 collations; old_mode NO_NULL_COLLATION_IDS hides them.
 warn_null_collation_ids() {
     local n
-    n=$(mysql --no-defaults --protocol=tcp -h127.0.0.1 -P3306 -ubarangay -pbarangay -N \
+    n=$(mysql --no-defaults --protocol=tcp -h127.0.0.1 -P"$PORT" -ubarangay -pbarangay -N \
         -e "SELECT COUNT(*) FROM information_schema.COLLATIONS WHERE ID IS NULL" 2>/dev/null || echo 0)
     if [ "$n" != "0" ]; then
         echo "setup.sh: warning: this server lists $n collations with a NULL id, and MySql.Data 6.9" >&2
@@ -53,9 +54,9 @@ warn_null_collation_ids() {
 
 if tcp_alive; then
     if barangay_login; then
-        mysql --no-defaults --protocol=tcp -h127.0.0.1 -P3306 -ubarangay -pbarangay < "$SCHEMA"
+        mysql --no-defaults --protocol=tcp -h127.0.0.1 -P"$PORT" -ubarangay -pbarangay < "$SCHEMA"
         warn_null_collation_ids
-        echo "setup.sh: schema loaded on the MariaDB already running at 127.0.0.1:3306"
+        echo "setup.sh: schema loaded on the MariaDB already running at 127.0.0.1:$PORT"
         exit 0
     fi
     if own_server_alive; then
@@ -63,7 +64,7 @@ if tcp_alive; then
         echo "setup.sh: user barangay and schema set up on the MariaDB in $D"
         exit 0
     fi
-    echo "setup.sh: a database server already listens on 127.0.0.1:3306, but user 'barangay'" >&2
+    echo "setup.sh: a database server already listens on 127.0.0.1:$PORT, but user 'barangay'" >&2
     echo "  (password 'barangay') cannot log in to it, and it is not the server kept in $D." >&2
     echo "  Stop that server, or create the user there and grant it barangaydatabase.*, then rerun." >&2
     exit 1
@@ -80,7 +81,7 @@ if [ ! -d "$D/mysql" ]; then
     }
 fi
 
-nohup mysqld --no-defaults --user=root --datadir="$D" --socket="$SOCK" --port=3306 \
+nohup mysqld --no-defaults --user=root --datadir="$D" --socket="$SOCK" --port="$PORT" \
     --bind-address=127.0.0.1 --pid-file="$D/pid" --lower-case-table-names=1 \
     --max-allowed-packet=64M --character-set-server=utf8mb4 \
     --collation-server=utf8mb4_general_ci --old-mode=UTF8_IS_UTF8MB3,NO_NULL_COLLATION_IDS \

@@ -52,7 +52,7 @@ Partial Public Class frmBody
                     frmEstablishment.TabControl1.SelectedTab = frmEstablishment.TabPage2
                     frmEstablishment.TabControl1.TabPages.Remove(frmEstablishment.TabPage3)
                     frmEstablishment.TabControl1.TabPages.Remove(frmEstablishment.TabPage1)
-                    frmResident.HouseHoldAdditionalInfoList()
+                    frmEstablishment.EstablishmentList()
                     Me.WindowState = FormWindowState.Minimized
 
                 ElseIf TreeView1.SelectedNode.Text = "Barangay Management" Then

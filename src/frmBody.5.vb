@@ -279,6 +279,7 @@ Partial Public Class frmBody
             Dim proc As Process
             proc = System.Diagnostics.Process.Start(Application.StartupPath & "\loading.exe")
 
+            frmResident.Close()
             frmResident.WindowState = FormWindowState.Maximized
             frmResident.BringToFront()
             frmResident.Show()
@@ -292,6 +293,8 @@ Partial Public Class frmBody
             frmResident.TabControl1.TabPages.Remove(frmResident.TabPage4)
             frmResident.Button2.Visible = False
             frmResident.Button3.Visible = True
+            frmResident.houseHoldList()
+            frmResident.ResidentList()
 
             proc.Kill()
         End If
@@ -302,6 +305,7 @@ Partial Public Class frmBody
         If lblRole.Text = "Guest" Then
             MessageBox.Show("Please Log In to your account!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         Else
+            frmResident.Close()
             frmResident.WindowState = FormWindowState.Maximized
             frmResident.BringToFront()
             frmResident.Show()
@@ -312,6 +316,8 @@ Partial Public Class frmBody
             frmResident.TabControl1.TabPages.Remove(frmResident.TabPage2)
             frmResident.Button3.Visible = False
             frmResident.Button2.Visible = True
+            frmResident.houseHoldList()
+            frmResident.ResidentList()
 
         End If
     End Sub
@@ -335,7 +341,7 @@ Partial Public Class frmBody
             frmEstablishment.TabControl1.TabPages.Remove(frmEstablishment.TabPage3)
             frmEstablishment.TabControl1.TabPages.Remove(frmEstablishment.TabPage1)
 
-            frmResident.HouseHoldAdditionalInfoList()
+            frmEstablishment.EstablishmentList()
             proc.Kill()
         End If
     End Sub

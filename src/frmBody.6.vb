@@ -7,6 +7,7 @@ Partial Public Class frmBody
         ' both 6. Any other answer leaves the resident form closed.
         ANS = MessageBox.Show("View / Show this function?", "System Advisory", MessageBoxButtons.YesNo)
         If ANS = vbYes Then
+            frmResident.Close()
             With frmResident
                 .WindowState = FormWindowState.Maximized
                 .BringToFront()
@@ -21,6 +22,8 @@ Partial Public Class frmBody
                 .TabControl1.TabPages.Remove(.TabPage2)
                 .Button3.Visible = False
                 .Button2.Visible = True
+                .houseHoldList()
+                .ResidentList()
             End With
         End If
     End Sub
@@ -194,6 +197,7 @@ Partial Public Class frmBody
             ' loading.exe is started from the application folder. If it can't be started, the
             ' resident form is not opened.
             Dim loadingFace As Process = Process.Start(Application.StartupPath & "\" & "loading.exe")
+            frmResident.Close()
             With frmResident
                 .WindowState = FormWindowState.Maximized
                 .BringToFront()
@@ -206,6 +210,8 @@ Partial Public Class frmBody
                 .TabControl1.TabPages.Remove(.TabPage4)
                 .Button2.Visible = False
                 .Button3.Visible = True
+                .houseHoldList()
+                .ResidentList()
                 ' The loading process is killed only after the form is shown and its tabs are set.
                 loadingFace.Kill()
             End With

@@ -15,16 +15,26 @@ Friend Module Ui
     Private ReadOnly errors As New List(Of Exception)
     ''' <summary>Caption and text of every message box shown, in order.</summary>
     Public ReadOnly Messages As New List(Of String)
-    Public Const Connection As String = "server=127.0.0.1;port=3306;user=barangay;password=barangay;database=barangaydatabase;SslMode=None;Convert Zero Datetime=true"
+    ''' <summary>The program's own connection string, on the port in BARANGAY_DB_PORT when that is set.</summary>
+    Public ReadOnly Property Connection As String
+        Get
+            Dim port As String = Environment.GetEnvironmentVariable("BARANGAY_DB_PORT")
+            Return BarangaySystem.My.MySettings.Default.ConnectionString.Replace("port=3306", "port=" & If(String.IsNullOrEmpty(port), "3306", port))
+        End Get
+    End Property
 
 
     Private Sub MessageLoop()
         ' The program starts loading.exe and reads Images\ from Application.StartupPath, which in
         ' a test run is the test host's folder: the files are put there as a setup would.
-        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "loading.exe"), IO.Path.Combine(Application.StartupPath, "loading.exe"), True)
+        If Not IO.File.Exists(IO.Path.Combine(Application.StartupPath, "loading.exe")) Then
+            IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "loading.exe"), IO.Path.Combine(Application.StartupPath, "loading.exe"))
+        End If
         IO.Directory.CreateDirectory(IO.Path.Combine(Application.StartupPath, "Images"))
         For Each image As String In IO.Directory.GetFiles(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Images"))
-            IO.File.Copy(image, IO.Path.Combine(Application.StartupPath, "Images", IO.Path.GetFileName(image)), True)
+            If Not IO.File.Exists(IO.Path.Combine(Application.StartupPath, "Images", IO.Path.GetFileName(image))) Then
+                IO.File.Copy(image, IO.Path.Combine(Application.StartupPath, "Images", IO.Path.GetFileName(image)))
+            End If
         Next
         AddHandler Application.ThreadException, Sub(sender, e) errors.Add(e.Exception)
         Dim created As New Control()
@@ -103,6 +113,7 @@ Friend Module Ui
         SyncLock answers
             answers.Clear()
         End SyncLock
+        BarangaySystem.My.MySettings.Default("ConnectionString") = Connection
         Run(Sub() Forms.frmBody.Show())
     End Sub
 
