@@ -138,6 +138,24 @@ Friend Module Ui
             End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Raises an event of a control as a user's act would, through its protected On... method:
+    ''' Raise(grid, "OnCellClick", New DataGridViewCellEventArgs(column, row)),
+    ''' Raise(box, "OnKeyPress", New KeyPressEventArgs(ChrW(13))), Raise(link, "OnLinkClicked", ...).
+    ''' Call it inside Run.
+    ''' </summary>
+    Public Sub Raise(target As Control, method As String, args As EventArgs)
+        If TypeOf args Is DataGridViewCellEventArgs Then
+            Dim cell = DirectCast(args, DataGridViewCellEventArgs)
+            Dim grid = DirectCast(target, DataGridView)
+            grid.ClearSelection()
+            grid.Rows(cell.RowIndex).Selected = True
+            grid.CurrentCell = grid.Rows(cell.RowIndex).Cells(cell.ColumnIndex)
+        End If
+        Dim found = target.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {args.GetType()}, Nothing)
+        found.Invoke(target, {args})
+    End Sub
+
     ''' <summary>Runs SQL with @p0, @p1 ... bound to the values and returns the first column of the first row.</summary>
     Public Function Sql(text As String, ParamArray values As Object()) As Object
         Using connection As New MySqlConnection(Ui.Connection), command As New MySqlCommand(text, connection)
