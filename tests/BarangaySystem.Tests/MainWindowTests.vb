@@ -22,6 +22,7 @@ Public Class MainWindowTests
 
         Run(Sub()
                 Dim body = Forms.frmBody
+                Assert.True(body.Panel30.Visible)
                 Assert.Equal({"1", "2", "1", "1", "1", "1", "1", "1", "1", "1", "3", "1", "2", "1", "2"},
                              {body.lblEmployed.Text, body.lblUnemployed.Text, body.lblSoloParent.Text, body.lblSenior.Text,
                               body.lblTeenager.Text, body.lblPWD.Text, body.lblIndigent.Text, body.lblActive.Text,
