@@ -89,9 +89,9 @@ Partial Public Class frmEstablishment
                     Else
                         dataCnn.Open()
                     End If
-                    ' There is no ORDER BY or WHERE, so only the first row the reader returns is
-                    ' used. Its entry value, read as a string, drives the generated number.
-                    QUERY = "SELECT entry as DDD FROM barangaydatabase.establishment"
+                    ' Newest entry first, so the first row the reader returns is the last one added.
+                    ' Its entry value, read as a string, drives the generated number.
+                    QUERY = "SELECT entry as DDD FROM barangaydatabase.establishment ORDER BY entry DESC"
                     dataCMD = New MySqlCommand(QUERY, dataCnn)
                     DR = dataCMD.ExecuteReader
                     If DR.Read Then
@@ -374,7 +374,7 @@ Partial Public Class frmEstablishment
 
 
     ''' <summary>
-    ''' Button1 also uses its caption as the mode flag: "UPDATE OWNER" edits the selected contact,
+    ''' Button1 also uses its caption as the mode flag: "UPDATE CONTACT PERSON" edits the selected contact,
     ''' and any other caption inserts one.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
@@ -382,7 +382,7 @@ Partial Public Class frmEstablishment
         If frmBody.lblRole.Text = "Guest" Then
             MessageBox.Show("Please Log In to your account!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
-        ElseIf Button1.Text = "UPDATE OWNER" Then
+        ElseIf Button1.Text = "UPDATE CONTACT PERSON" Then
             ANS = MessageBox.Show("Update this Contact Person Information?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If ANS = vbYes Then
                 If dataCnn.State = ConnectionState.Open Then

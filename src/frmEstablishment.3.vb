@@ -41,7 +41,7 @@ Partial Public Class frmEstablishment
                     dataCnn.Close()
                     MessageBox.Show("Successfully Save / Updated!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     personel()
-                    Button3.Text = "SAVE CONTACT PERSON"
+                    Button3.Text = "SAVE OWNER"
                 End If
             Else
                 ANS = MessageBox.Show("Save this Owner Information?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)

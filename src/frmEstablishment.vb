@@ -43,6 +43,7 @@ Partial Public Class frmEstablishment
         End If
         ' Runs after the tab is shown, so each new entry starts with blank fields.
         cleartest()
+        btnHouseHold.Text = "SAVE ESTABLISHMENT"
     End Sub
 
     ''' <summary>
@@ -61,9 +62,9 @@ Partial Public Class frmEstablishment
         ' The value is bound as a parameter, not joined into the SQL text.
         DA.SelectCommand.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
         DT = New DataTable
-        ' The grid is bound before Fill, so the rows it loads show in the grid.
-        dgvinfo.DataSource = DT
+        ' The grid is bound after Fill, so its columns come from the filled table.
         DA.Fill(DT)
+        dgvinfo.DataSource = DT
 
 
         ' Every row shows the column's own text as its button caption. Frozen keeps the action
@@ -91,14 +92,14 @@ Partial Public Class frmEstablishment
             dataCnn.Open()
         End If
 
-        QUERY = "SELECT  Name, Position, Gender, Contact Entry  from  `barangaydatabase`.`personel` where  Category = 'CONTACTPERSON' AND ESTABLISHMENTNUMBER = @lblEstablishmentNumber and BarangayID =@BarangayID ;"
+        QUERY = "SELECT  Name, Position, Gender, Contact AS ContactNumber, Entry  from  `barangaydatabase`.`personel` where  Category = 'CONTACTPERSON' AND ESTABLISHMENTNUMBER = @lblEstablishmentNumber and BarangayID =@BarangayID ;"
 
         DA = New MySqlDataAdapter(QUERY, dataCnn)
         DA.SelectCommand.Parameters.Add(New MySqlParameter("@lblEstablishmentNumber", lblEstablishmentNumber.Text))
         DA.SelectCommand.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
         DT = New DataTable
-        dgvContactPerson.DataSource = DT
         DA.Fill(DT)
+        dgvContactPerson.DataSource = DT
 
 
         RemoveContactPerson.UseColumnTextForButtonValue = True
@@ -117,7 +118,7 @@ Partial Public Class frmEstablishment
             dataCnn.Open()
         End If
 
-        QUERY = "SELECT  Name, Position, Gender, Contact Entry  from  `barangaydatabase`.`personel` where  Category = 'OWNER' AND ESTABLISHMENTNUMBER = @lblEstablishmentNumber and BarangayID =@BarangayID ;"
+        QUERY = "SELECT  Name, Position, Gender, Contact AS ContactNumber, Entry  from  `barangaydatabase`.`personel` where  Category = 'OWNER' AND ESTABLISHMENTNUMBER = @lblEstablishmentNumber and BarangayID =@BarangayID ;"
 
         DA = New MySqlDataAdapter(QUERY, dataCnn)
         DA.SelectCommand.Parameters.Add(New MySqlParameter("@lblEstablishmentNumber", lblEstablishmentNumber.Text))
@@ -125,8 +126,8 @@ Partial Public Class frmEstablishment
         ' DT is replaced, not cleared. dgvContactPerson keeps the table it was given, so the
         ' contact rows stay on screen.
         DT = New DataTable
-        dgvOwner.DataSource = DT
         DA.Fill(DT)
+        dgvOwner.DataSource = DT
 
 
         RemoveOwner.UseColumnTextForButtonValue = True
