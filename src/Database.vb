@@ -127,6 +127,7 @@ Module Database
     Public Sub LoadOnlineDataBase()
         dataCnn.ConnectionString = My.Settings.ConnectionString
         dataCnn2.ConnectionString = My.Settings.ConnectionString
+        frmBody.TabControl1.SelectedTab = frmBody.TabPage4
         frmBody.TabControl1.TabPages.Remove(frmBody.TabPage1)
         frmBody.TabControl1.TabPages.Remove(frmBody.TabPage2)
         frmBody.TabControl1.TabPages.Remove(frmBody.TabPage3)

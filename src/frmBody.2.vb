@@ -200,11 +200,12 @@ Partial Class frmBody
         DA.SelectCommand.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
         DT = New DataTable
 
-        ' The grid is bound before Fill, so its columns appear as Fill adds them; the widths below
-        ' need the query aliases Purok and Countt unchanged.
-        dgvPurok.DataSource = DT
-
+        ' The grid is bound after Fill, so it makes its columns from the filled table (Mono makes
+        ' none for columns added later); the widths below need the query aliases Purok and Countt
+        ' unchanged.
         DA.Fill(DT)
+
+        dgvPurok.DataSource = DT
 
         dgvPurok.Columns("Purok").Width = 250
         dgvPurok.Columns("Countt").Width = 150
@@ -234,13 +235,12 @@ Partial Class frmBody
         DA.SelectCommand.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
         DT = New DataTable
 
-        dgvBlotter.DataSource = DT
-
         DA.Fill(DT)
 
+        dgvBlotter.DataSource = DT
+
         dgvBlotter.Columns("Remarks").Width = 500
-        ' Column lookup by name ignores case, so this finds DateFiled.
-        dgvBlotter.Columns("Datefiled").Width = 150
+        dgvBlotter.Columns("DateFiled").Width = 150
         dgvBlotter.Columns("Status").Width = 150
         dgvBlotter.Columns("Complainant").Width = 200
         dgvBlotter.Columns("DaysRunning").Width = 100
@@ -509,6 +509,7 @@ Partial Class frmBody
         ' Each click flips the account panel between shown and hidden.
         If pnlAccount.Visible = False Then
             pnlAccount.Visible = True
+            pnlAccount.BringToFront()
         ElseIf pnlAccount.Visible = True Then
             pnlAccount.Visible = False
         End If

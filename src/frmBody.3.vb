@@ -408,6 +408,7 @@ Partial Public Class frmBody
                 DR2 = dataCMD2.ExecuteReader
                 DR2.Close()
                 dataCnn2.Close()
+                BarangayID = dataCMD2.LastInsertedId
 
                 'Refresh Data
                 If dataCnn2.State <> ConnectionState.Open Then dataCnn2.Open()

@@ -71,14 +71,8 @@ Partial Public Class frmBody
                     dataCnn.Close()
                     Button5.Text = "SAVE PUROK INFORMATION"
                     PurokList()
-                    txtOfficialContact.Enabled = False
-                    txtOfficialLname.Enabled = False
-                    txtOfficialGname.Enabled = False
-                    txtOfficialMname.Enabled = False
-                    txtStartTerm.Enabled = False
-                    txtEndterm.Enabled = False
-                    txtstatus.Enabled = False
-                    txtPosition.Enabled = False
+                    txtPurokLeader.Enabled = False
+                    txtPurokName.Enabled = False
 
                     Me.WindowState = FormWindowState.Maximized
                     Me.BringToFront()
@@ -112,14 +106,8 @@ Partial Public Class frmBody
                 Button5.Text = "SAVE PUROK INFORMATION"
 
 
-                txtOfficialContact.Enabled = False
-                txtOfficialLname.Enabled = False
-                txtOfficialGname.Enabled = False
-                txtOfficialMname.Enabled = False
-                txtStartTerm.Enabled = False
-                txtEndterm.Enabled = False
-                txtstatus.Enabled = False
-                txtPosition.Enabled = False
+                txtPurokLeader.Enabled = False
+                txtPurokName.Enabled = False
                 PurokList()
                 Me.WindowState = FormWindowState.Maximized
                 Me.BringToFront()
@@ -222,15 +210,15 @@ Partial Public Class frmBody
             proc = System.Diagnostics.Process.Start(Application.StartupPath & "\loading.exe")
 
             PanelBarangaySetting.Visible = True
-            ' Whether TabPage4 is present tells which view is showing. Tabs 1–3 are added before
-            ' TabPage4 is removed, and the caption then names the view the next click will switch
-            ' to.
+            ' Whether TabPage4 is present tells which view is showing. TabPage4 is removed before
+            ' tabs 1–3 are added, so the first one added is the page shown, and the caption then
+            ' names the view the next click will switch to.
             If TabControl1.TabPages.Contains(TabPage4) Then
                 Button1.Text = "            Dashboard"
+                TabControl1.TabPages.Remove(TabPage4)
                 TabControl1.TabPages.Add(TabPage1)
                 TabControl1.TabPages.Add(TabPage2)
                 TabControl1.TabPages.Add(TabPage3)
-                TabControl1.TabPages.Remove(TabPage4)
                 BrgyOfficialList()
 
             Else

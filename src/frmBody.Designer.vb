@@ -456,11 +456,11 @@ Partial Class frmBody
         'Panel8
         '
         Me.Panel8.BackColor = System.Drawing.Color.DarkCyan
+        Me.Panel8.Controls.Add(Me.TreeView1)
         Me.Panel8.Controls.Add(Me.PanelManagementPanel)
         Me.Panel8.Controls.Add(Me.Panel9)
         Me.Panel8.Controls.Add(Me.PanelMasterdataPanel)
         Me.Panel8.Controls.Add(Me.Panel11)
-        Me.Panel8.Controls.Add(Me.TreeView1)
         Me.Panel8.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Panel8.Location = New System.Drawing.Point(5, 5)
         Me.Panel8.Name = "Panel8"
@@ -864,7 +864,7 @@ Partial Class frmBody
         'TreeView1
         '
         Me.TreeView1.Font = New System.Drawing.Font("Segoe UI", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TreeView1.Location = New System.Drawing.Point(222, 451)
+        Me.TreeView1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TreeView1.Name = "TreeView1"
         Me.TreeView1.Size = New System.Drawing.Size(188, 87)
         Me.TreeView1.TabIndex = 2

@@ -100,8 +100,8 @@ Public Class frmRegisterUser
         QUERY = "SELECT ID,Name,Username,Active,Role from `barangaydatabase`.`Users`;"
         DA = New MySqlDataAdapter(QUERY, dataCnn)
         DT = New DataTable
-        dgvinfo.DataSource = DT
         DA.Fill(DT)
+        dgvinfo.DataSource = DT
         dgvinfo.Columns("Name").Width = 150
         dgvinfo.Columns("Username").Width = 75
         dgvinfo.Columns("Active").Width = 75
@@ -204,10 +204,10 @@ Public Class frmRegisterUser
                 MessageBox.Show("Successfully Saved/Updated!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Me.WindowState = FormWindowState.Maximized
                 Me.BringToFront()
-            Else
-                MessageBox.Show("No Permission to perform this function!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                Me.Close()
             End If
+        Else
+            MessageBox.Show("No Permission to perform this function!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Me.Close()
         End If
 
 
