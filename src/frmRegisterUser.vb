@@ -6,7 +6,7 @@ Public Class frmRegisterUser
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
 
 
-        If Me.Width = 1000 Then
+        If Panel2.Visible Then
             pnlPssword.Visible = False
         Else
             pnlPssword.Visible = True
@@ -33,7 +33,7 @@ Public Class frmRegisterUser
             Return
         End If
 
-        If Me.Width = 1000 Then
+        If Panel2.Visible Then
 
         Else
             If txtPassword.Text = txtPassword2.Text Then
@@ -57,7 +57,7 @@ Public Class frmRegisterUser
 
                 QUERY = "INSERT INTO `barangaydatabase`.`Users` (Username,password, name,Active) Values  (@UserName,@password,@name,@Active)"
                 dataCMD = New MySqlCommand(QUERY, dataCnn)
-                If Me.Width = 1000 Then
+                If Panel2.Visible Then
                     With dataCMD
 
                         .Parameters.Add(New MySqlParameter("@UserName", txtUserName.Text))

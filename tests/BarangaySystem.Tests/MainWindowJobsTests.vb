@@ -75,11 +75,13 @@ Public Class MainWindowJobsTests
                 Forms.frmBody.UserManagementToolStripMenuItem.PerformClick()
                 Assert.Equal({"ADMIN"}, Column(Forms.frmRegisterUser.dgvinfo, "Username"))
             End Sub)
-        ' Two accounts added one after the other: the screen stays the administrator's after a save.
+        ' Two accounts added one after the other, the window widened in between (as maximizing it
+        ' after a save does on a desktop): the screen stays the administrator's.
         For Each account In {"BEN", "CARL"}
             Answer("Yes", "OK")
             Run(Sub()
                     Dim users = Forms.frmRegisterUser
+                    If account = "CARL" Then users.Width = 1200
                     users.txtUserName.Text = account
                     users.txtName.Text = account & " REYES"
                     users.txtActive.Text = "YES"
