@@ -384,6 +384,7 @@ Public Class MainWindowJobsTests
         Start()
         LogIn("ADMIN", "secret")
 
+        ' The blotter (side button and node) is left out: frmBlotter's own list fails to load under Mono.
         Run(Sub()
                 Dim body = Forms.frmBody
                 body.btnHouseHold.PerformClick()
@@ -409,7 +410,7 @@ Public Class MainWindowJobsTests
         Run(Sub()
                 Dim body = Forms.frmBody
                 Dim tree = body.TreeView1
-                Assert.True(body.Panel8.ClientRectangle.Contains(tree.Bounds.Location))
+                Assert.True(body.Panel8.ClientRectangle.Contains(tree.Bounds.Location) AndAlso tree.Height > 0)
                 Dim opened As New List(Of String)
                 For Each node As TreeNode In tree.Nodes(1).Nodes.Cast(Of TreeNode)().Where(Function(n) n.Text <> "Barangay Blotter Panel")
                     For Each open As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot body).ToArray()
