@@ -6,7 +6,7 @@ Public Class frmRegisterUser
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
 
 
-        If Me.Width = 1000 Then
+        If Panel2.Visible Then
             pnlPssword.Visible = False
         Else
             pnlPssword.Visible = True
@@ -33,7 +33,7 @@ Public Class frmRegisterUser
             Return
         End If
 
-        If Me.Width = 1000 Then
+        If Panel2.Visible Then
 
         Else
             If txtPassword.Text = txtPassword2.Text Then
@@ -57,7 +57,7 @@ Public Class frmRegisterUser
 
                 QUERY = "INSERT INTO `barangaydatabase`.`Users` (Username,password, name,Active) Values  (@UserName,@password,@name,@Active)"
                 dataCMD = New MySqlCommand(QUERY, dataCnn)
-                If Me.Width = 1000 Then
+                If Panel2.Visible Then
                     With dataCMD
 
                         .Parameters.Add(New MySqlParameter("@UserName", txtUserName.Text))
@@ -100,8 +100,8 @@ Public Class frmRegisterUser
         QUERY = "SELECT ID,Name,Username,Active,Role from `barangaydatabase`.`Users`;"
         DA = New MySqlDataAdapter(QUERY, dataCnn)
         DT = New DataTable
-        dgvinfo.DataSource = DT
         DA.Fill(DT)
+        dgvinfo.DataSource = DT
         dgvinfo.Columns("Name").Width = 150
         dgvinfo.Columns("Username").Width = 75
         dgvinfo.Columns("Active").Width = 75
@@ -204,10 +204,10 @@ Public Class frmRegisterUser
                 MessageBox.Show("Successfully Saved/Updated!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Me.WindowState = FormWindowState.Maximized
                 Me.BringToFront()
-            Else
-                MessageBox.Show("No Permission to perform this function!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                Me.Close()
             End If
+        Else
+            MessageBox.Show("No Permission to perform this function!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Me.Close()
         End If
 
 
