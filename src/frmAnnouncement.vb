@@ -17,6 +17,7 @@ Public Class frmAnnouncement
         ' Month and day are not zero padded. For example, year 2024, month 3 and day 5 give
         ' "2024-3-5", which the picker parses and then shows as 2024-03-05.
         txtDate.Text = ValidDateTime.Year & "-" & ValidDateTime.Month & "-" & ValidDateTime.Day
+        AnnouncementList()
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
@@ -32,12 +33,14 @@ Public Class frmAnnouncement
             TabControl1.TabIndex = 1
             TabControl1.SelectedIndex = 1
             TabControl1.SelectedTab = TabPage3
+            btnHouseHold.Visible = True
+            btnHouseHold.Text = "SAVE ANNOUNCEMENT"
         End If
       
     End Sub
     Sub AnnouncementList()
         Dim p1 As Process = Process.Start(Application.StartupPath + "\loading.exe")
-        If dataCnn.State = ConnectionState.Open Then Else : dataCnn.Open()
+        If dataCnn.State = ConnectionState.Open Then Else dataCnn.Open()
         ' The table is shared by several kinds of records and by every office, so the office
         ' filter and the ANNOUNCEMENT filter both matter. The aliases Title, Date, Details and
         ' Entry are looked up by name in the column widths and in dgvinfo_CellClick, so renaming
@@ -85,7 +88,7 @@ Public Class frmAnnouncement
                 ANS = MessageBox.Show("Save this Announcement Information?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 If ANS = vbYes Then
                     Dim p1 As Process = Process.Start(Application.StartupPath + "\loading.exe")
-                    If dataCnn2.State = ConnectionState.Open Then Else : dataCnn2.Open()
+                    If dataCnn2.State = ConnectionState.Open Then Else dataCnn2.Open()
                     ' Entry is not supplied here. A new row starts as FILED with Remarks "0", and
                     ' it is tagged ANNOUNCEMENT so that AnnouncementList shows it.
                     QUERY2 = "insert into `barangaydatabase`.`brgyprogram` (ProgramTitle, ProgramDate, ProgramDetails, Status, Remarks, BarangayID, APPLICATION) values  (@txtProjectName,  @txtDate, @txtProgramDetails,'FILED','0',@BarangayID,'ANNOUNCEMENT');"
@@ -111,7 +114,7 @@ Public Class frmAnnouncement
                 ANS = MessageBox.Show("Update this Program Information?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 If ANS = vbYes Then
                     Dim p1 As Process = Process.Start(Application.StartupPath + "\loading.exe")
-                    If dataCnn2.State = ConnectionState.Open Then Else : dataCnn2.Open()
+                    If dataCnn2.State = ConnectionState.Open Then Else dataCnn2.Open()
                     ' The row is matched on both Entry and BarangayID, so an Entry from another
                     ' office changes nothing. Every edit sets Status back to FILED and leaves
                     ' Remarks as it was.
@@ -153,14 +156,14 @@ Public Class frmAnnouncement
                 txtAnnouncementName.Text = dgvinfo.SelectedRows(0).Cells("Title").Value
                 txtAnnouncementDetails.Text = dgvinfo.SelectedRows(0).Cells("Details").Value
                 txtDate.Text = dgvinfo.SelectedRows(0).Cells("Date").Value
-                ' Viewing fills the form but offers no save. The button comes back only through
+                ' Viewing fills the form but offers no save. The button comes back through Add or
                 ' Edit.
                 btnHouseHold.Visible = False
             ElseIf e.ColumnIndex = 2 Then
                 ANS = MessageBox.Show("Remove / Delete this Program information filed?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 If ANS = vbYes Then
                     Dim p1 As Process = Process.Start(Application.StartupPath + "\loading.exe")
-                    If dataCnn2.State = ConnectionState.Open Then Else : dataCnn2.Open()
+                    If dataCnn2.State = ConnectionState.Open Then Else dataCnn2.Open()
                     ' BarangayID scopes the delete to this office's rows.
                     QUERY2 = "delete from `barangaydatabase`.`brgyprogram` where entry = @ID and BarangayID = @BarangayID; "
                     dataCMD2 = New MySqlCommand(QUERY2, dataCnn2)
@@ -193,7 +196,7 @@ Public Class frmAnnouncement
                 ANS = MessageBox.Show("Also Save this as Appointment Information for Monitoring?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 If ANS = vbYes Then
                     Dim p1 As Process = Process.Start(Application.StartupPath + "\loading.exe")
-                    If dataCnn2.State = ConnectionState.Open Then Else : dataCnn2.Open()
+                    If dataCnn2.State = ConnectionState.Open Then Else dataCnn2.Open()
                     ' ProjectNumber links the appointment back to the announcement's Entry. The
                     ' announcement row itself is left unchanged.
                     QUERY2 = "insert into `barangaydatabase`.`appointment` (Purpose, AppointmentDate, Details, ProjectNumber, BarangayID) values  (@txtAppointmentPurpose, @AppointmentDate, @txtAppointmentDetails,@ProjectNumber,@BarangayID);"

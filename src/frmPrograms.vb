@@ -228,5 +228,7 @@ Public Class frmPrograms
         TabControl1.TabIndex = 1
         TabControl1.SelectedIndex = 1
         TabControl1.SelectedTab = TabPage3
+        btnHouseHold.Visible = True
+        btnHouseHold.Text = "SAVE PROGRAMS"
     End Sub
 End Class

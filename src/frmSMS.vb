@@ -44,9 +44,8 @@ Public Class frmSMS
         DA = New MySqlDataAdapter(QUERY, dataCnn)
         DA.SelectCommand.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
         DT = New DataTable
-        ' The grid is bound before Fill, so it shows the rows as the table fills.
-        dgvSMSList.DataSource = DT
         DA.Fill(DT)
+        dgvSMSList.DataSource = DT
 
         SendSMS.UseColumnTextForButtonValue = True
         SendSMS.Text = "SEND"
@@ -68,8 +67,8 @@ Public Class frmSMS
         DA = New MySqlDataAdapter(QUERY, dataCnn)
         DA.SelectCommand.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
         DT = New DataTable
-        dgvResidentList.DataSource = DT
         DA.Fill(DT)
+        dgvResidentList.DataSource = DT
 
         Column1.UseColumnTextForButtonValue = True
         Column1.Text = "ADD"
@@ -185,8 +184,8 @@ Public Class frmSMS
                 If dataCnn2.State = ConnectionState.Open = False Then dataCnn2.Open()
                 ' DateSent of 0 marks a queued, unsent entry. Datefiled comes from the server
                 ' clock, not the client.
-                QUERY2 = "insert into `barangaydatabase`.`sms` (ResidentNumber, Contact, Message, Datefiled, DateSent, BarangayID, Name) " &
-                         "values  (@residentnumber,@contact,@Message,concat(curdate(),' ',curtime()),0,@BarangayID, @namename); "
+                QUERY2 = "insert into `barangaydatabase`.`sms` (ResidentNumber, Contact, Message, Datefiled, DateSent, BarangayID, Name, Barangay, Municipality, Province) " &
+                         "values  (@residentnumber,@contact,@Message,concat(curdate(),' ',curtime()),0,@BarangayID, @namename,@txtbarangayName,@municipality,@Province); "
                 dataCMD2 = New MySqlCommand(QUERY2, dataCnn2)
                 dataCMD2.Parameters.Add(New MySqlParameter("@residentnumber", residentnumber))
                 dataCMD2.Parameters.Add(New MySqlParameter("@contact", contact))

@@ -97,7 +97,7 @@ Public Class frmSchedule
     Private Sub AddNewAppointment(ByVal sender As Object, ByVal e As EventArgs)
         Dim DayNumberSender As Integer = DirectCast(sender, FlowLayoutPanel).Tag
         If DayNumberSender <> 0 Then
-            frmAddAppointment.txtDate.Text = New DateTime(currentDate.Year, currentDate.Month, CInt(DirectCast(sender, FlowLayoutPanel).Tag))
+            frmAddAppointment.txtDate.Value = New DateTime(currentDate.Year, currentDate.Month, CInt(DirectCast(sender, FlowLayoutPanel).Tag))
             frmAddAppointment.txtAppointmentPurpose.Text = ""
             frmAddAppointment.txtAppointmentDetails.Text = ""
             frmAddAppointment.ShowDialog()
