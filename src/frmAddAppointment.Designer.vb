@@ -196,7 +196,7 @@ Partial Class frmAddAppointment
         '
         'txtDate
         '
-        Me.txtDate.CustomFormat = ""
+        Me.txtDate.CustomFormat = "yyyy-MM-dd"
         Me.txtDate.Font = New System.Drawing.Font("Segoe UI", 12.0!)
         Me.txtDate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.txtDate.Location = New System.Drawing.Point(278, 41)

@@ -17,7 +17,7 @@ Public Class frmAddAppointment
             Try
                 ' Copying into txtRealDate re-renders the chosen date in its yyyy-MM-dd custom
                 ' format, and that text is what goes into @AppointmentDate.
-                txtRealDate.Value = txtDate.Value
+                txtRealDate.Text = txtDate.Text
                 If dataCnn2.State <> ConnectionState.Open Then dataCnn2.Open()
                 ' ProjectNumber is always stored as '0' from this screen.
                 QUERY2 = "insert into `barangaydatabase`.`appointment` (Purpose, AppointmentDate, Details, ProjectNumber, BarangayID) values  (@txtAppointmentPurpose, @AppointmentDate, @txtAppointmentDetails,'0',@BarangayID);"

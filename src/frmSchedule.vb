@@ -59,7 +59,7 @@ Public Class frmSchedule
         For i = 1 To totalDays
             Dim flDay As New FlowLayoutPanel
             flDay.Name = "flDay" & i
-            flDay.Size = New Size(131, 73)
+            flDay.Size = New Size(flDays.Width \ 7 - 6, 73)
             flDay.BackColor = Color.White
             flDay.BorderStyle = BorderStyle.FixedSingle
             flDay.Cursor = Cursors.Hand

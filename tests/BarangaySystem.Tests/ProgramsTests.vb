@@ -9,15 +9,28 @@ Public Class ProgramsTests
         Ui.Stop()
     End Sub
 
-    ''' <summary>Runs the action once the form is on screen (for a modal dialog the click opens).</summary>
-    Private Sub WhenShown(form As Form, action As Action)
+    ''' <summary>
+    ''' Clicks a calendar day, which opens frmAddAppointment as a modal dialog; acts in the dialog
+    ''' once it is on screen, closes it, and reports a failure seen inside it.
+    ''' </summary>
+    Private Sub InAppointmentDialog(day As Integer, action As Action)
+        Dim dialog = Forms.frmAddAppointment
+        Dim failure As Exception = Nothing
         Dim timer As New Windows.Forms.Timer With {.Interval = 100}
         AddHandler timer.Tick, Sub()
-                                   If Not form.Visible Then Return
+                                   If Not dialog.Visible Then Return
                                    timer.Stop()
-                                   action()
+                                   Try
+                                       action()
+                                   Catch ex As Exception
+                                       failure = ex
+                                   Finally
+                                       dialog.Close()
+                                   End Try
                                End Sub
         timer.Start()
+        Raise(Forms.frmSchedule.flDays.Controls.Cast(Of Control)().First(Function(c) CInt(c.Tag) = day), "OnClick", EventArgs.Empty)
+        If failure IsNot Nothing Then Throw New Exception("In the appointment dialog: " & failure.Message, failure)
     End Sub
 
     Private Function Links(day As Integer) As String()
@@ -173,6 +186,8 @@ Public Class ProgramsTests
                 Dim calendar = Forms.frmSchedule
                 Assert.Equal(Date.Today.ToString("MMMM, yyyy"), calendar.lblMonthandYear.Text)
                 Assert.Equal({"MEETING"}, Links(today))
+                ' Seven days to a week: the eighth cell starts the second row.
+                Assert.Equal(calendar.flDays.Controls(0).Left, calendar.flDays.Controls(7).Left)
                 Raise(calendar.LinkLabel2, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(calendar.LinkLabel2.Links(0)))
                 Assert.Equal(earlier.ToString("MMMM, yyyy"), calendar.lblMonthandYear.Text)
                 Assert.Equal({"ASSEMBLY"}, Links(earlier.Day))
@@ -194,15 +209,13 @@ Public Class ProgramsTests
         Run(Sub() Forms.frmBody.btnCalendar.PerformClick())
         Run(Sub()
                 Dim dialog = Forms.frmAddAppointment
-                WhenShown(dialog, Sub()
-                                      dialog.txtAppointmentPurpose.Text = "BASKETBALL LEAGUE"
-                                      dialog.txtAppointmentDetails.Text = "Opening"
-                                      Answer("Yes", "OK")
-                                      dialog.Button3.PerformClick()
-                                      dialog.Close()
-                                  End Sub)
-                Dim cell = Forms.frmSchedule.flDays.Controls.Cast(Of Control)().First(Function(c) CInt(c.Tag) = 12)
-                Raise(cell, "OnClick", EventArgs.Empty)
+                InAppointmentDialog(12, Sub()
+                                            Assert.Equal(New Date(Date.Today.Year, Date.Today.Month, 12).ToString("yyyy-MM-dd"), dialog.txtDate.Text)
+                                            dialog.txtAppointmentPurpose.Text = "BASKETBALL LEAGUE"
+                                            dialog.txtAppointmentDetails.Text = "Opening"
+                                            Answer("Yes", "OK")
+                                            dialog.Button3.PerformClick()
+                                        End Sub)
                 Assert.Equal({"BASKETBALL LEAGUE"}, Links(12))
             End Sub)
         Assert.Equal("Opening", Sql("SELECT Details FROM appointment WHERE Purpose = 'BASKETBALL LEAGUE' AND AppointmentDate = @p0", New Date(Date.Today.Year, Date.Today.Month, 12)))
@@ -219,16 +232,14 @@ Public Class ProgramsTests
         Run(Sub() Forms.frmBody.btnCalendar.PerformClick())
         Run(Sub()
                 Dim dialog = Forms.frmAddAppointment
-                WhenShown(dialog, Sub()
-                                      dialog.TabControl1.SelectedIndex = 1
-                                      Assert.Equal(2, dialog.dgvinfo.Rows.Count)
-                                      Answer("Yes", "OK")
-                                      Raise(dialog.dgvinfo, "OnCellClick", New DataGridViewCellEventArgs(2, 0))
-                                      Assert.Equal(1, dialog.dgvinfo.Rows.Count)
-                                      Assert.Equal("ASSEMBLY", dialog.dgvinfo.Rows(0).Cells("Purpose").Value)
-                                      dialog.Close()
-                                  End Sub)
-                Raise(Forms.frmSchedule.flDays.Controls.Cast(Of Control)().First(Function(c) CInt(c.Tag) = today), "OnClick", EventArgs.Empty)
+                InAppointmentDialog(today, Sub()
+                                               dialog.TabControl1.SelectedIndex = 1
+                                               Assert.Equal(2, dialog.dgvinfo.Rows.Count)
+                                               Answer("Yes", "OK")
+                                               Raise(dialog.dgvinfo, "OnCellClick", New DataGridViewCellEventArgs(2, 0))
+                                               Assert.Equal(1, dialog.dgvinfo.Rows.Count)
+                                               Assert.Equal("ASSEMBLY", dialog.dgvinfo.Rows(0).Cells("Purpose").Value)
+                                           End Sub)
                 Assert.Equal({"ASSEMBLY"}, Links(today))
             End Sub)
         Assert.Equal(1L, Sql("SELECT COUNT(*) FROM appointment"))
