@@ -65,10 +65,9 @@ Public Class frmCustomSearch
             ' the query ignores it.
             DA.SelectCommand.Parameters.Add(New MySqlParameter("@TextBox1", "%" & txtSearchName.Text & "%"))
             DT = New DataTable
-            ' The grid is bound to the new table before Fill, so it shows the rows as Fill adds
-            ' them.
-            dgvInfo2.DataSource = DT
+            ' The grid is bound to the new table after Fill, so it takes the table's columns.
             DA.Fill(DT)
+            dgvInfo2.DataSource = DT
             dataCnn.Close()
             ' loading.exe is killed on both the success and error paths, so its window never
             ' outlives the query.
@@ -200,8 +199,8 @@ Public Class frmCustomSearch
             DA.SelectCommand.Parameters.Add(New MySqlParameter("@FromAge", fromAge))
             DA.SelectCommand.Parameters.Add(New MySqlParameter("@ToAge", toage))
             DT = New DataTable
-            dgvInfo2.DataSource = DT
             DA.Fill(DT)
+            dgvInfo2.DataSource = DT
 
             dataCnn.Close()
             pro.Kill()
@@ -270,8 +269,8 @@ Public Class frmCustomSearch
             DA = New MySqlDataAdapter(QUERY, dataCnn)
             DA.SelectCommand.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
             DT = New DataTable
-            dgvInfo2.DataSource = DT
             DA.Fill(DT)
+            dgvInfo2.DataSource = DT
 
             dataCnn.Close()
             pro.Kill()
@@ -326,8 +325,8 @@ Public Class frmCustomSearch
             DA = New MySqlDataAdapter(QUERY, dataCnn)
             DA.SelectCommand.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
             DT = New DataTable
-            dgvInfo2.DataSource = DT
             DA.Fill(DT)
+            dgvInfo2.DataSource = DT
 
             dataCnn.Close()
             pro.Kill()

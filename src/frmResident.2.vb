@@ -54,9 +54,9 @@ Partial Public Class frmResident
         ' With the custom format the picker shows and edits dates as yyyy-MM-dd.
         txtBdate.Format = DateTimePickerFormat.Custom
         txtBdate.CustomFormat = "yyyy-MM-dd"
-        ' Month and day are joined here without zero padding, and the picker shows the parsed date
-        ' in its custom format.
-        txtBdate.Text = ValidDateTime.Year & "-" & ValidDateTime.Month & "-" & ValidDateTime.Day
+        ' The picker starts on the server's date (its Text would be parsed in the custom format
+        ' under Mono, which an unpadded month or day fails).
+        txtBdate.Value = ValidDateTime.Date
 
 
         Panel39.Visible = False
@@ -126,6 +126,8 @@ Partial Public Class frmResident
     ''' </summary>
     Public Sub cleartextBoxes()
         txt4ps.Text = ""
+        txt4PNumber.Text = ""
+        txtreidencyStatus.Text = ""
         txtAccessCommunity.Text = ""
         txtAge.Text = ""
         TXTBIRTHPLACE.Text = ""
@@ -201,8 +203,8 @@ Partial Public Class frmResident
 
         TXTpwdStatus.Text = ""
         ' The photo goes back to the default picture in the Images folder under the application
-        ' directory.
-        PictureBox3.ImageLocation = Application.StartupPath + "\Images\Images.png"
+        ' directory; a forward slash, because the image decoder under Mono opens the path as given.
+        PictureBox3.ImageLocation = Application.StartupPath + "/Images/Images.png"
     End Sub
     Public Sub ResidentListSearch()
 
@@ -239,9 +241,9 @@ Partial Public Class frmResident
             ' whole values only, such as a complete last name or resident number.
             DA.SelectCommand.Parameters.Add(New MySqlParameter("@TextBox1", TextBox1.Text))
             DT = New DataTable
-            ' The grid is bound before Fill, so it shows the rows as the adapter adds them to DT.
-            dgvSelectedResident.DataSource = DT
+            ' The grid is bound after Fill: Mono's grid takes its columns only from a filled table.
             DA.Fill(DT)
+            dgvSelectedResident.DataSource = DT
             ' Every row's button shows the column's Text instead of a cell value.
             Column4.UseColumnTextForButtonValue = True
             Column4.Text = "ADD"
@@ -280,8 +282,8 @@ Partial Public Class frmResident
             ' household number before this runs.
             DA.SelectCommand.Parameters.Add(New MySqlParameter("@HouseHold", lblHouseHoldNumber.Text))
             DT = New DataTable
-            dgvFamilyMember.DataSource = DT
             DA.Fill(DT)
+            dgvFamilyMember.DataSource = DT
 
 
             FamilyMemberRemove.UseColumnTextForButtonValue = True
@@ -328,8 +330,8 @@ Partial Public Class frmResident
             DT = New DataTable
             ' DT and DA are shared fields, so each list method replaces the table that the
             ' previous call bound.
-            dgvInfo2.DataSource = DT
             DA.Fill(DT)
+            dgvInfo2.DataSource = DT
             Column7.UseColumnTextForButtonValue = True
             Column7.Text = "Add Info"
             Column7.Frozen = True
@@ -384,8 +386,8 @@ Partial Public Class frmResident
             DA.SelectCommand.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
             DA.SelectCommand.Parameters.Add(New MySqlParameter("@HouseholdSearch", txtHouseholdSearch.Text))
             DT = New DataTable
-            dgvinfo.DataSource = DT
             DA.Fill(DT)
+            dgvinfo.DataSource = DT
             Column3.UseColumnTextForButtonValue = True
             Column3.Text = "ADD"
             Column3.Frozen = True
@@ -443,13 +445,14 @@ Partial Public Class frmResident
 
             txtNationality.Enabled = True
 
-            ' The save button caption is set to the new-resident wording.
+            ' The save button caption is set to the new-resident wording; a View may have hidden it.
             btnSaveResident.Text = "SAVE RESIDENT"
+            btnSaveResident.Visible = True
             txtLName.Focus()
 
 
             cleartextBoxes()
-            PictureBox3.ImageLocation = Application.StartupPath + "\Images\Images.png"
+            PictureBox3.ImageLocation = Application.StartupPath + "/Images/Images.png"
             LinkLabel4.Visible = False
         End If
     End Sub

@@ -17,7 +17,7 @@ Partial Public Class frmResident
         If frmBody.lblRole.Text = "Guest" Then
             MessageBox.Show("Please Log In to your account!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Warning)
 
-        ElseIf txtAge.Text = "" Or txtAge.Text = "0" Then
+        ElseIf txtAge.Text = "" Then
             ' Age is treated as derived from the birthdate, so focus moves to txtBdate rather than
             ' the age box.
             MessageBox.Show("Age Status is needed, enter Birthdate!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -291,7 +291,7 @@ Partial Public Class frmResident
                             dataCMD.Parameters.Add(New MySqlParameter("@PhilHealthType", CStr(txtPhilHealthType.Text)))
                             dataCMD.Parameters.Add(New MySqlParameter("@PhilHealthCateg", CStr(txtPhilHealthCateg.Text)))
                             dataCMD.Parameters.Add(New MySqlParameter("@PhilhealthDependent", CStr(txtPhilHealthDependent.Text)))
-                            dataCMD.Parameters.Add(New MySqlParameter("@PwdStatus", CStr(txtPhilHealthStatus.Text)))
+                            dataCMD.Parameters.Add(New MySqlParameter("@PwdStatus", CStr(TXTpwdStatus.Text)))
                             dataCMD.Parameters.Add(New MySqlParameter("@Smoker", CStr(txtSmoker.Text)))
                             dataCMD.Parameters.Add(New MySqlParameter("@Drinker", CStr(txtDrinker.Text)))
                             dataCMD.Parameters.Add(New MySqlParameter("@Drinker5Months", CStr(txt5Drink.Text)))
@@ -434,7 +434,7 @@ Partial Public Class frmResident
                         dataCMD.Parameters.Add(New MySqlParameter("@PhilHealthType", CStr(txtPhilHealthType.Text)))
                         dataCMD.Parameters.Add(New MySqlParameter("@PhilHealthCateg", CStr(txtPhilHealthCateg.Text)))
                         dataCMD.Parameters.Add(New MySqlParameter("@PhilhealthDependent", CStr(txtPhilHealthDependent.Text)))
-                        dataCMD.Parameters.Add(New MySqlParameter("@PwdStatus", CStr(txtPhilHealthStatus.Text)))
+                        dataCMD.Parameters.Add(New MySqlParameter("@PwdStatus", CStr(TXTpwdStatus.Text)))
                         dataCMD.Parameters.Add(New MySqlParameter("@Smoker", CStr(txtSmoker.Text)))
                         dataCMD.Parameters.Add(New MySqlParameter("@Drinker", CStr(txtDrinker.Text)))
                         dataCMD.Parameters.Add(New MySqlParameter("@Drinker5Months", CStr(txt5Drink.Text)))

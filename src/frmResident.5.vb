@@ -23,8 +23,9 @@ Partial Public Class frmResident
                 ' kill it too.
                 LOADING1 = Process.Start(Application.StartupPath & "\loading.exe")
                 ' Reads from the first selected row, not from e.RowIndex, so a row must be
-                ' selected when a cell is clicked.
-                lblHouseHoldNumber.Text = (dgvinfo.SelectedRows(0).Cells("Householdnumber").Value)
+                ' selected when a cell is clicked. Cell names are spelled as the query's columns,
+                ' because Mono's grid matches them case-sensitively.
+                lblHouseHoldNumber.Text = (dgvinfo.SelectedRows(0).Cells("HOUSEHOLDNUMBER").Value)
 
                 ' SelectedTab can only switch to a page in TabPages, so a page that was closed is
                 ' added back first. TabIndex is the keyboard focus order, not the page position;
@@ -112,7 +113,7 @@ Partial Public Class frmResident
                 If ANS = vbYes Then
                     Dim LOADING1 As Process
                     LOADING1 = Process.Start(Application.StartupPath & "\loading.exe")
-                    lblHouseHoldNumber.Text = (dgvinfo.SelectedRows(0).Cells("Householdnumber").Value)
+                    lblHouseHoldNumber.Text = (dgvinfo.SelectedRows(0).Cells("HOUSEHOLDNUMBER").Value)
 
                     Try
 
@@ -195,7 +196,7 @@ Partial Public Class frmResident
                     QUERY2 = "delete from `barangaydatabase`.`household` where entry = @ID; "
 
                     dataCMD2 = New MySqlCommand(QUERY2, dataCnn2)
-                    dataCMD2.Parameters.Add(New MySqlParameter("@ID", dgvinfo.SelectedRows(0).Cells("Entry").Value))
+                    dataCMD2.Parameters.Add(New MySqlParameter("@ID", dgvinfo.SelectedRows(0).Cells("ENTRY").Value))
                     DR2 = dataCMD2.ExecuteReader
 
                     DR2.Close()
@@ -212,17 +213,17 @@ Partial Public Class frmResident
                 Dim LOADING4 As Process
                 LOADING4 = Process.Start(Application.StartupPath & "\loading.exe")
 
-                lblSelectedHouseHoldNumber.Text = (dgvinfo.SelectedRows(0).Cells("householdnumber").Value)
+                lblSelectedHouseHoldNumber.Text = (dgvinfo.SelectedRows(0).Cells("HOUSEHOLDNUMBER").Value)
                 ' The household's purok is stored before ResidentListSearch runs.
-                puroktoHousehold = (dgvinfo.SelectedRows(0).Cells("purok").Value)
+                puroktoHousehold = (dgvinfo.SelectedRows(0).Cells("PUROK").Value)
                 pnlSearchResident.Visible = True
                 ResidentListSearch()
                 LOADING4.Kill()
             ElseIf e.ColumnIndex = 3 Then
                 Dim LOADING7 As Process
                 LOADING7 = Process.Start(Application.StartupPath & "\loading.exe")
-                lblAdditionalInfoHouseholdID.Text = (dgvinfo.SelectedRows(0).Cells("householdnumber").Value)
-                MetroTextBox5.Text = (dgvinfo.SelectedRows(0).Cells("FamilyName").Value)
+                lblAdditionalInfoHouseholdID.Text = (dgvinfo.SelectedRows(0).Cells("HOUSEHOLDNUMBER").Value)
+                MetroTextBox5.Text = (dgvinfo.SelectedRows(0).Cells("FAMILYNAME").Value)
 
                 If TabControl1.TabPages.Contains(TabPage6) Then
                     TabControl1.TabIndex = 6
@@ -290,7 +291,7 @@ Partial Public Class frmResident
                     Dim LOADING8 As Process
                     LOADING8 = Process.Start(Application.StartupPath & "\loading.exe")
 
-                    lblSelectedresidentNumber.Text = (dgvSelectedResident.SelectedRows(0).Cells("ResidentNumber").Value)
+                    lblSelectedresidentNumber.Text = (dgvSelectedResident.SelectedRows(0).Cells("RESIDENTNUMBER").Value)
                     lblResidentNumber.Text = lblSelectedresidentNumber.Text
 
                     Try
@@ -345,7 +346,7 @@ Partial Public Class frmResident
                             frmFamilyMember.txtreidencyStatus.Text = DR.GetString("ResidentStatus")
                             frmFamilyMember.txtResidentStatus.Text = DR.GetString("Status")
                             frmFamilyMember.txtGender.Text = DR.GetString("GENDER")
-                            frmFamilyMember.txtBdate.Text = DR.GetString("BIRTHDATE")
+                            frmFamilyMember.txtBdate.Value = DR.GetDateTime("BIRTHDATE")
                             frmFamilyMember.txthouseholdRole.Text = DR.GetString("HouseHoldRole")
                             frmFamilyMember.txtHouseholdHead.Text = DR.GetString("Householdhead")
                             frmFamilyMember.txtFamilyRole.Text = DR.GetString("FamilyRole")
@@ -394,8 +395,8 @@ Partial Public Class frmResident
 
         ' The grid's columns come from the DataTable schema, so the width and visibility settings
         ' below only work after Fill has run.
-        DataGridView2.DataSource = DT
         DA.Fill(DT)
+        DataGridView2.DataSource = DT
 
         DataGridView2.Columns("Remarks").Width = 500
         DataGridView2.Columns("Datefiled").Width = 150
@@ -437,7 +438,7 @@ Partial Public Class frmResident
             Dim MyAnswer As Byte() = idasks(0)(0)
 
             If MyAnswer.Length = 0 Then
-                PictureBox3.ImageLocation = Application.StartupPath & "\Images\Images.Png"
+                PictureBox3.ImageLocation = Application.StartupPath & "/Images/Images.png"
             Else
 
                 ' GDI+ needs the stream kept open for as long as the Image built from it is in

@@ -15,8 +15,8 @@ Partial Public Class frmResident
             Exit Sub
         End If
         If e.ColumnIndex = 3 Then
-            'Give Information of the Resident
-            lblResidentNumber.Text = dgvInfo2.SelectedRows(0).Cells("ResidentNumber").Value
+            'Give Information of the Resident (cell names as the query spells them: Mono matches them case-sensitively)
+            lblResidentNumber.Text = dgvInfo2.SelectedRows(0).Cells("RESIDENTNUMBER").Value
             ANS = MessageBox.Show("View this Resident information?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If ANS = vbYes Then
                 ' loading.exe runs as a separate process while the data loads. Every exit path
@@ -82,7 +82,7 @@ Partial Public Class frmResident
                         txtSuffix.Text = DR.GetString("SUFFIX")
                         txtGender.Text = DR.GetString("GENDER")
                         TXTBIRTHPLACE.Text = DR.GetString("BIRTHPLACE")
-                        txtBdate.Text = DR.GetString("BIRTHDATE")
+                        txtBdate.Value = DR.GetDateTime("BIRTHDATE")
                         TXTCONTACT.Text = DR.GetString("CONTACTNUMBER")
                         txtEduAttain.Text = DR.GetString("EDUCATTAINMENT")
                         txtCivilStatus.Text = DR.GetString("CIVILSTATUS")
@@ -122,7 +122,7 @@ Partial Public Class frmResident
                         txtMigrantCountry.Text = DR.GetString("MiGrantCountry")
                         txtPhilHealthStatus.Text = DR.GetString("Philhealth")
                         txtPhilHealthNumber.Text = DR.GetString("PhilhelathNumber")
-                        txtPhilHealthCateg.Text = DR.GetString("PhilHealthType")
+                        txtPhilHealthType.Text = DR.GetString("PhilHealthType")
                         txtPhilHealthCateg.Text = DR.GetString("PhilHealthCateg")
                         txtPhilHealthDependent.Text = DR.GetString("PhilhealthDependent")
                         TXTpwdStatus.Text = DR.GetString("PwdStatus")
@@ -237,7 +237,7 @@ Partial Public Class frmResident
 
             ' The edit branch fills the same fields as the view branch, but it ends by showing the
             ' save button as UPDATE RESIDENT.
-            lblResidentNumber.Text = dgvInfo2.SelectedRows(0).Cells("Residentnumber").Value
+            lblResidentNumber.Text = dgvInfo2.SelectedRows(0).Cells("RESIDENTNUMBER").Value
 
             ANS = MessageBox.Show("Edit This Resident information?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
@@ -247,7 +247,7 @@ Partial Public Class frmResident
 
                 ' lblHouseHoldNumber is taken from the grid row, while the household query below
                 ' uses the number read from the resident row.
-                lblHouseHoldNumber.Text = dgvInfo2.SelectedRows(0).Cells("Householdnumber").Value
+                lblHouseHoldNumber.Text = dgvInfo2.SelectedRows(0).Cells("HOUSEHOLDNUMBER").Value
 
                 If TabControl1.TabPages.Contains(TabPage1) Then
                     TabControl1.TabIndex = 1
@@ -298,7 +298,7 @@ Partial Public Class frmResident
                         txtSuffix.Text = DR.GetString("SUFFIX")
                         txtGender.Text = DR.GetString("GENDER")
                         TXTBIRTHPLACE.Text = DR.GetString("BIRTHPLACE")
-                        txtBdate.Text = DR.GetString("BIRTHDATE")
+                        txtBdate.Value = DR.GetDateTime("BIRTHDATE")
                         TXTCONTACT.Text = DR.GetString("CONTACTNUMBER")
                         txtEduAttain.Text = DR.GetString("EDUCATTAINMENT")
                         txtCivilStatus.Text = DR.GetString("CIVILSTATUS")
@@ -342,7 +342,7 @@ Partial Public Class frmResident
                         txtMigrantCountry.Text = DR.GetString("MiGrantCountry")
                         txtPhilHealthStatus.Text = DR.GetString("Philhealth")
                         txtPhilHealthNumber.Text = DR.GetString("PhilhelathNumber")
-                        txtPhilHealthCateg.Text = DR.GetString("PhilHealthType")
+                        txtPhilHealthType.Text = DR.GetString("PhilHealthType")
                         txtPhilHealthCateg.Text = DR.GetString("PhilHealthCateg")
                         txtPhilHealthDependent.Text = DR.GetString("PhilhealthDependent")
                         TXTpwdStatus.Text = DR.GetString("PwdStatus")
@@ -439,7 +439,7 @@ Partial Public Class frmResident
                 End If
                 ' The row is deleted by its Entry key together with BarangayID, not by resident
                 ' number.
-                QUERY2 = "delete from `barangaydatabase`.`Resident` where entry = @ID and BarangayID = @BarangayID; "
+                QUERY2 = "delete from `barangaydatabase`.`resident` where entry = @ID and BarangayID = @BarangayID; "
                 dataCMD2 = New MySqlCommand(QUERY2, dataCnn2)
                 ' Entry comes from the selected grid row, so the grid must carry a column named
                 ' Entry.
@@ -473,8 +473,8 @@ Partial Public Class frmResident
 
                     ' Both labels get the resident number. The name query below reads it from
                     ' lblAdditionalInforesidentID.
-                    lblResidentNumber.Text = dgvInfo2.SelectedRows(0).Cells("Residentnumber").Value
-                    lblAdditionalInforesidentID.Text = dgvInfo2.SelectedRows(0).Cells("Residentnumber").Value
+                    lblResidentNumber.Text = dgvInfo2.SelectedRows(0).Cells("RESIDENTNUMBER").Value
+                    lblAdditionalInforesidentID.Text = dgvInfo2.SelectedRows(0).Cells("RESIDENTNUMBER").Value
 
                     viewphoto()
 

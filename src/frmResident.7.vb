@@ -42,6 +42,9 @@ Partial Public Class frmResident
                             DR.Close()
                             dataCnn.Close()
                             MessageBox.Show("Successfully Save / Updated!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                            ' Back to adding, as the household notes do.
+                            Button4.Text = "SAVE RESIDENT ADDITIONAL INFO"
+                            txtAdditioanInfo.Text = ""
                             ' The note list is reloaded so the grid shows the saved text, then
                             ' ResidentList is refreshed.
                             Call ResidentAdditionalInfoList()
@@ -114,11 +117,11 @@ Partial Public Class frmResident
         DA = New MySqlDataAdapter(QUERY, dataCnn)
         DA.SelectCommand.Parameters.Add(New MySqlParameter("@ResidentNumber", CType(lblAdditionalInforesidentID.Text, String)))
         DA.SelectCommand.Parameters.Add(New MySqlParameter("@BarangayID", CType(BarangayID, String)))
-        ' The table is bound before it is filled, so the grid creates its columns during Fill. The
+        ' The table is bound after it is filled, so the grid creates its columns from it. The
         ' Columns("...") lookups below depend on those names being in the SELECT.
         DT = New DataTable
-        dgvAdditionalInfoResident.DataSource = DT
         DA.Fill(DT)
+        dgvAdditionalInfoResident.DataSource = DT
         dgvAdditionalInfoResident.Columns("Remarks").Width = 500
         dgvAdditionalInfoResident.Columns("Datefiled").Width = 150
         dgvAdditionalInfoResident.Columns("ResidentID").Width = 100
@@ -202,12 +205,11 @@ Partial Public Class frmResident
                     Dim myproc As Process = Process.Start(Application.StartupPath & "\loading.exe")
                     Try
                         If Not dataCnn.State = ConnectionState.Open Then dataCnn.Open()
-                        ' Only entry and BarangayID narrow the delete. The entry comes from
-                        ' lblAdditonalInfoEntry, which a column 0 or 1 click fills and this column
-                        ' does not.
+                        ' Only entry and BarangayID narrow the delete. The entry is the clicked
+                        ' row's.
                         QUERY = "Delete from barangaydatabase.additionalinfo_resident where entry  = @Entry and BarangayID = @BarangayID;"
                         dataCMD = New MySqlCommand(QUERY, dataCnn)
-                        dataCMD.Parameters.Add(New MySqlParameter("@Entry", CType(lblAdditonalInfoEntry.Text, String)))
+                        dataCMD.Parameters.Add(New MySqlParameter("@Entry", dgvAdditionalInfoResident.SelectedRows(0).Cells("Entry").Value))
                         dataCMD.Parameters.Add(New MySqlParameter("@BarangayID", CType(BarangayID, String)))
                         DR = dataCMD.ExecuteReader
                         DR.Close()
@@ -300,7 +302,7 @@ Partial Public Class frmResident
                         txtSuffix.Text = DR.GetString("SUFFIX")
                         txtGender.Text = DR.GetString("GENDER")
                         TXTBIRTHPLACE.Text = DR.GetString("BIRTHPLACE")
-                        txtBdate.Text = DR.GetString("BIRTHDATE")
+                        txtBdate.Value = DR.GetDateTime("BIRTHDATE")
                         TXTCONTACT.Text = DR.GetString("CONTACTNUMBER")
                         txtEduAttain.Text = DR.GetString("EDUCATTAINMENT")
                         txtCivilStatus.Text = DR.GetString("CIVILSTATUS")
@@ -342,7 +344,7 @@ Partial Public Class frmResident
                         txtMigrantCountry.Text = DR.GetString("MiGrantCountry")
                         txtPhilHealthStatus.Text = DR.GetString("Philhealth")
                         txtPhilHealthNumber.Text = DR.GetString("PhilhelathNumber")
-                        txtPhilHealthCateg.Text = DR.GetString("PhilHealthType")
+                        txtPhilHealthType.Text = DR.GetString("PhilHealthType")
                         txtPhilHealthCateg.Text = DR.GetString("PhilHealthCateg")
                         txtPhilHealthDependent.Text = DR.GetString("PhilhealthDependent")
                         TXTpwdStatus.Text = DR.GetString("PwdStatus")

@@ -47,9 +47,8 @@ Partial Public Class frmResident
                             dataCMD = New MySqlCommand(QUERY, dataCnn)
                             dataCMD.Parameters.Add(New MySqlParameter("@lblAdditionalInfoHouseholdID", lblAdditionalInfoHouseholdID.Text))
                             dataCMD.Parameters.Add(New MySqlParameter("@Info", TextBox2.Text))
-                            ' The entry comes from the last grid row clicked (set at 210).
-                            ' Clicking another row before saving changes which note gets updated.
-                            dataCMD.Parameters.Add(New MySqlParameter("@Enrty", lblAdditonalInfoEntry.Text))
+                            ' The entry is the one loaded by the Edit click.
+                            dataCMD.Parameters.Add(New MySqlParameter("@Enrty", lblHouseholdEntry.Text))
                             ' Every history query filters on BarangayID, so rows belonging to
                             ' another barangay are never read, changed or removed.
                             dataCMD.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
@@ -149,10 +148,10 @@ Partial Public Class frmResident
             DA.SelectCommand.Parameters.Add(New MySqlParameter("@lblAdditionalInfoHouseholdID", lblAdditionalInfoHouseholdID.Text))
             DA.SelectCommand.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
             DT = New DataTable
-            ' The grid is bound before Fill, and the column lookups below work only after Fill has
-            ' created the columns.
-            DataGridView1.DataSource = DT
+            ' The grid is bound after Fill, and the column lookups below work only once it has the
+            ' columns.
             DA.Fill(DT)
+            DataGridView1.DataSource = DT
 
             DataGridView1.Columns("Remarks").Width = 500
             DataGridView1.Columns("Datefiled").Width = 150
@@ -201,8 +200,8 @@ Partial Public Class frmResident
             DA.SelectCommand.Parameters.Add(New MySqlParameter("@lblAdditionalInfoHouseholdID", lblHouseHoldNumber.Text))
             DA.SelectCommand.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
             DT = New DataTable
-            DataGridView3.DataSource = DT
             DA.Fill(DT)
+            DataGridView3.DataSource = DT
 
             DataGridView3.Columns("Remarks").Width = 500
             DataGridView3.Columns("Datefiled").Width = 150
@@ -257,7 +256,7 @@ Partial Public Class frmResident
                     QUERY = "Delete from barangaydatabase.householdhistory where entry  = @Entry and BarangayID= @BarangayID;"
 
                     dataCMD = New MySqlCommand(QUERY, dataCnn)
-                    dataCMD.Parameters.Add(New MySqlParameter("@Entry", lblHouseholdEntry.Text))
+                    dataCMD.Parameters.Add(New MySqlParameter("@Entry", DataGridView1.SelectedRows(0).Cells("Entry").Value))
                     dataCMD.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
                     DR = dataCMD.ExecuteReader
                     DR.Close()
@@ -398,13 +397,13 @@ Partial Public Class frmResident
 
 
     ''' <summary>
-    ''' DateDiff by year counts calendar year boundaries crossed, not completed years. Before this
-    ''' year's birthday the count is one higher than completed years, and the months and days worked
-    ''' out next come out negative.
+    ''' DateDiff by year counts calendar year boundaries crossed, so one year is taken off while this
+    ''' year's birthday is still to come: the age is in completed years.
     ''' </summary>
     Private Sub txtBdate_ValueChanged(sender As Object, e As EventArgs) Handles txtBdate.ValueChanged
         Dim bday As Date = txtBdate.Value
         Dim years As Integer = DateDiff(DateInterval.Year, bday, Now)
+        If bday.AddYears(years) > Now Then years -= 1
         bday = bday.AddYears(years)
         Dim months As Integer = DateDiff(DateInterval.Month, bday, Now)
         bday = bday.AddMonths(months)
@@ -428,8 +427,8 @@ Partial Public Class frmResident
 
     Private Sub txtCivilStatus_SelectedIndexChanged(sender As Object, e As EventArgs) Handles txtCivilStatus.SelectedIndexChanged
 
-        ' The comparison is exact and case-sensitive against the item text "Single".
-        If txtCivilStatus.Text = "Single" Then
+        ' The comparison is exact and case-sensitive against the item text "SINGLE".
+        If txtCivilStatus.Text = "SINGLE" Then
             txtTypeofmarriage.Text = "None"
             txtTypeofmarriage.Text = "None"
 
@@ -502,10 +501,10 @@ Partial Public Class frmResident
     End Sub
 
     Private Sub txt4ps_SelectedIndexChanged(sender As Object, e As EventArgs) Handles txt4ps.SelectedIndexChanged
-        ' Clearing the text raises this handler again. It stops because "" is not "YES".
+        ' A member's 4P's number is asked for next.
         If txt4ps.Text = "YES" Then
-            txt4ps.Text = ""
-            txt4ps.Focus()
+            txt4PNumber.Text = ""
+            txt4PNumber.Focus()
         Else
         End If
     End Sub
@@ -521,9 +520,8 @@ Partial Public Class frmResident
                 frm89 = Process.Start(Application.StartupPath & "\loading.exe")
                 Try
 
-                    ' The resident is taken from the selected row of dgvInfo2, so a row must be
-                    ' selected first.
-                    lblAdditionalInforesidentID.Text = dgvInfo2.SelectedRows(0).Cells("Residentnumber").Value
+                    ' The resident is the one shown on TabPage1.
+                    lblAdditionalInforesidentID.Text = lblResidentNumber.Text
 
                     txtMedicalCondition.Visible = True
 
@@ -705,5 +703,124 @@ Partial Public Class frmResident
 
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
         pnlSearchResident.Visible = False
+    End Sub
+    Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
+        If frmBody.lblRole.Text = "Guest" Then
+            MessageBox.Show("Please Log In to your account!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        Else
+            ' houseHoldList reads txtHouseholdSearch itself.
+            houseHoldList()
+        End If
+    End Sub
+
+    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
+        If frmBody.lblRole.Text = "Guest" Then
+            MessageBox.Show("Please Log In to your account!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        Else
+            frmCustomSearch.Close()
+            frmCustomSearch.WindowState = FormWindowState.Maximized
+            frmCustomSearch.Show()
+            frmCustomSearch.BringToFront()
+        End If
+    End Sub
+
+    Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
+        If frmBody.lblRole.Text = "Guest" Then
+            MessageBox.Show("Please Log In to your account!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        ElseIf txtSearchName.Text = "" Then
+            ResidentList()
+        Else
+            Dim PF As Process = Process.Start(Application.StartupPath & "\loading.exe")
+            Try
+                If dataCnn.State <> ConnectionState.Open Then dataCnn.Open()
+                ' The columns the list's buttons read (ResidentNumber, HouseholdNumber, Entry) are kept.
+                QUERY = "SELECT R.RESIDENTNUMBER, count(I.RESIDENTID) as FEEDBACK_COUNT, R.LASTNAME, R.GIVENNAME, R.MIDDLENAME, R.SUFFIX, R.GENDER, R.BIRTHDATE, R.AGE, R.CONTACTNUMBER, R.HOUSEHOLDNUMBER, R.Entry, R.ResidentStatus, R.Status " &
+                        " from `barangaydatabase`.`resident` R left join `barangaydatabase`.`additionalinfo_resident` I ON (R.Residentnumber = I.ResidentID) " &
+                        " where R.BarangayID = @BarangayID and (R.LASTNAME like @Search or R.GIVENNAME like @Search or R.MIDDLENAME like @Search or R.RESIDENTNUMBER like @Search) group by R.residentnumber order by Entry Desc;"
+                DA = New MySqlDataAdapter(QUERY, dataCnn)
+                DA.SelectCommand.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
+                DA.SelectCommand.Parameters.Add(New MySqlParameter("@Search", "%" & txtSearchName.Text & "%"))
+                DT = New DataTable
+                DA.Fill(DT)
+                dgvInfo2.DataSource = DT
+            Catch ex As MySqlException
+                MessageBox.Show(ex.Message & vbNewLine & " Error Resident search!")
+            End Try
+            dataCnn.Close()
+            PF.Kill()
+        End If
+    End Sub
+
+    Private Sub txtSearchName_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtSearchName.KeyPress
+        ' Enter runs the same search as Button9.
+        If Asc(e.KeyChar) = 13 Then Button9_Click(sender, e)
+    End Sub
+
+    Private Sub txtSearchName_TextChanged(sender As Object, e As EventArgs) Handles txtSearchName.TextChanged
+
+    End Sub
+
+    Private Sub GroupBox26_Enter(sender As Object, e As EventArgs) Handles GroupBox26.Enter
+
+    End Sub
+
+    Private Sub LinkLabel5_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel5.LinkClicked
+        ResidentDetails("NEW BORN")
+    End Sub
+
+    Private Sub LinkLabel6_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel6.LinkClicked
+        ResidentDetails("PREGNANT")
+    End Sub
+
+    ''' <summary>
+    ''' Opens the notes page for the resident shown on TabPage1 with the given category; Button4
+    ''' saves the note.
+    ''' </summary>
+    Private Sub ResidentDetails(category As String)
+        If frmBody.lblRole.Text = "Guest" Then
+            MessageBox.Show("Please Log In to your account!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End If
+        lblAdditionalInforesidentID.Text = lblResidentNumber.Text
+        If Not TabControl1.TabPages.Contains(TabPage5) Then TabControl1.TabPages.Add(TabPage5)
+        TabControl1.SelectedTab = TabPage5
+        txtAdditonalInfo_LName.Text = txtLName.Text
+        txtAdditonalInfo_GName.Text = txtGivenName.Text
+        txtAdditonalInfo_MName.Text = txtMName.Text
+        txtCategory.Text = category
+        txtMedicalCondition.Visible = False
+        txtAdditioanInfo.Text = ""
+        Button4.Text = "SAVE RESIDENT ADDITIONAL INFO"
+        ResidentAdditionalInfoList()
+    End Sub
+
+    Private Sub dgvFamilyMember_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvFamilyMember.CellClick
+        If frmBody.lblRole.Text = "Guest" Then
+            MessageBox.Show("Please Log In to your account!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        ElseIf e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 Then
+            ANS = MessageBox.Show("Remove this Resident from the household?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+            If ANS = vbYes Then
+                Try
+                    If dataCnn.State <> ConnectionState.Open Then dataCnn.Open()
+                    ' The inverse of frmFamilyMember's save: the resident keeps no household.
+                    QUERY = "UPDATE barangaydatabase.resident set householdnumber = '', FamilyRole = '', HouseholdHead = '', householdrole = '' where Residentnumber = @ResidentNumber and BarangayID = @BarangayID"
+                    dataCMD = New MySqlCommand(QUERY, dataCnn)
+                    dataCMD.Parameters.Add(New MySqlParameter("@ResidentNumber", dgvFamilyMember.Rows(e.RowIndex).Cells("RESIDENTNUMBER").Value))
+                    dataCMD.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
+                    dataCMD.ExecuteNonQuery()
+                    dataCnn.Close()
+                    FamilyMemberList()
+                    houseHoldList()
+                    MessageBox.Show("Successfully Removed / Updated!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Catch ex As MySqlException
+                    MessageBox.Show(ex.Message & vbNewLine & " Error Remove household member!")
+                    dataCnn.Close()
+                End Try
+            End If
+        End If
+    End Sub
+
+    Private Sub dgvFamilyMember_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvFamilyMember.CellContentClick
+
     End Sub
 End Class
