@@ -22,6 +22,8 @@ Partial Public Class frmResident
         txtSuffix.CharacterCasing = CharacterCasing.Upper
 
         ' These pages stay hidden until an action adds them back, as Button2 does for TabPage1.
+        ' A list page is selected first: Mono shows a page only when it becomes the selected one.
+        TabControl1.SelectedTab = TabPage2
         TabControl1.TabPages.Remove(TabPage1)
         TabControl1.TabPages.Remove(TabPage3)
         TabControl1.TabPages.Remove(TabPage5)

@@ -37,6 +37,7 @@ Public Class ResidentTests
 
         Run(Sub()
                 Dim r = Forms.frmResident
+                Assert.True(r.dgvInfo2.Visible)
                 Assert.Equal({"100000000002", "100000000001"}, Column(r.dgvInfo2, "RESIDENTNUMBER"))
                 r.txtSearchName.Text = "cruz"
                 r.Button9.PerformClick()
@@ -107,5 +108,223 @@ Public Class ResidentTests
         Run(Sub() Raise(Forms.frmResident.dgvInfo2, "OnCellClick", New DataGridViewCellEventArgs(2, 0)))
         Assert.Equal(0L, Sql("SELECT COUNT(*) FROM resident"))
         Run(Sub() Assert.Equal(0, Forms.frmResident.dgvInfo2.Rows.Count))
+    End Sub
+
+    <Fact>
+    Public Sub R7_R9_ResidentNotesAddEditRemoveThenBackToTheResident()
+        ResetDatabase()
+        Resident("100000000001", "DELA CRUZ", "JUAN")
+        OpenResidents()
+
+        Answer("Yes", "Yes", "OK", "Yes", "OK")
+        Run(Sub()
+                Dim r = Forms.frmResident
+                Raise(r.dgvInfo2, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+                Assert.Equal("DELA CRUZ", r.txtAdditonalInfo_LName.Text)
+                r.txtAdditioanInfo.Text = "FIRST NOTE"
+                r.Button4.PerformClick()
+                r.txtAdditioanInfo.Text = "SECOND NOTE"
+                r.Button4.PerformClick()
+            End Sub)
+
+        ' Newest first: row 0 is the second note. Edit the first, then add a third.
+        Answer("Yes", "Yes", "OK", "Yes", "OK")
+        Run(Sub()
+                Dim r = Forms.frmResident
+                Raise(r.dgvAdditionalInfoResident, "OnCellClick", New DataGridViewCellEventArgs(1, 1))
+                Assert.Equal("FIRST NOTE", r.txtAdditioanInfo.Text)
+                r.txtAdditioanInfo.Text = "FIRST NOTE EDITED"
+                r.Button4.PerformClick()
+                r.txtAdditioanInfo.Text = "THIRD NOTE"
+                r.Button4.PerformClick()
+            End Sub)
+        Assert.Equal("FIRST NOTE EDITED,SECOND NOTE,THIRD NOTE", Sql("SELECT GROUP_CONCAT(Remarks ORDER BY Entry) FROM additionalinfo_resident WHERE ResidentID = '100000000001'"))
+
+        ' View the third note, then remove the second: the removed one is the one clicked.
+        Answer("Yes", "OK")
+        Run(Sub()
+                Dim r = Forms.frmResident
+                Raise(r.dgvAdditionalInfoResident, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+                Raise(r.dgvAdditionalInfoResident, "OnCellClick", New DataGridViewCellEventArgs(2, 1))
+                Assert.Equal(2, r.dgvAdditionalInfoResident.Rows.Count)
+            End Sub)
+        Assert.Equal("FIRST NOTE EDITED,THIRD NOTE", Sql("SELECT GROUP_CONCAT(Remarks ORDER BY Entry) FROM additionalinfo_resident"))
+
+        Answer("Yes")
+        Run(Sub()
+                Dim r = Forms.frmResident
+                Raise(r.LinkLabel1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(r.LinkLabel1.Links(0)))
+                Assert.Same(r.TabPage1, r.TabControl1.SelectedTab)
+                Assert.Equal("JUAN", r.txtGivenName.Text)
+                Assert.Equal(2, r.DataGridView2.Rows.Count)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub R8_R10_MedicalConditionNewBornAndPregnancyNotesGoToTheResidentShown()
+        ResetDatabase()
+        Resident("100000000001", "DELA CRUZ", "JUAN")
+        Resident("100000000002", "SANTOS", "ANA", ", NewBorn, Pregnant", ", 'YES', 'YES'")
+        Resident("100000000003", "REYES", "LITO")
+        OpenResidents()
+
+        ' Row 1 is ANA (newest first). Saving a note reloads the list, whose selection then moves.
+        Answer("Yes", "Yes", "OK", "Yes", "Yes", "Yes", "OK", "Yes", "Yes", "OK")
+        Run(Sub()
+                Dim r = Forms.frmResident
+                Raise(r.dgvInfo2, "OnCellClick", New DataGridViewCellEventArgs(3, 1))
+                Assert.True(r.LinkLabel5.Visible)
+                Assert.True(r.LinkLabel6.Visible)
+                Raise(r.LinkLabel5, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(r.LinkLabel5.Links(0)))
+                Assert.Same(r.TabPage5, r.TabControl1.SelectedTab)
+                Assert.Equal("SANTOS", r.txtAdditonalInfo_LName.Text)
+                r.txtAdditioanInfo.Text = "BCG GIVEN"
+                r.Button4.PerformClick()
+                Raise(r.LinkLabel1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(r.LinkLabel1.Links(0)))
+                Raise(r.LinkLabel4, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(r.LinkLabel4.Links(0)))
+                r.txtMedicalCondition.SelectedItem = "HPN"
+                r.Button4.PerformClick()
+                Raise(r.LinkLabel1, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(r.LinkLabel1.Links(0)))
+                Raise(r.LinkLabel6, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(r.LinkLabel6.Links(0)))
+                r.txtAdditioanInfo.Text = "FIRST CHECK-UP"
+                r.Button4.PerformClick()
+                Assert.Equal(3, r.dgvAdditionalInfoResident.Rows.Count)
+            End Sub)
+        Assert.Equal("100000000002 NEW BORN BCG GIVEN,100000000002 MEDICAL CONDITION HPN,100000000002 PREGNANT FIRST CHECK-UP",
+                     Sql("SELECT GROUP_CONCAT(CONCAT_WS(' ', ResidentID, category, Remarks) ORDER BY Entry) FROM additionalinfo_resident"))
+    End Sub
+
+    <Fact>
+    Public Sub H1_H2_H3_H4_H5_H6_AddSearchEditViewDeleteHousehold()
+        ResetDatabase()
+        Sql("INSERT INTO puroklist (BarangayID, Purok, Leader) VALUES ('1', 'PUROK 1', 'ANA')")
+        OpenHouseholds()
+
+        Answer("Yes", "OK")
+        Run(Sub()
+                Dim r = Forms.frmResident
+                r.Button3.PerformClick()
+                Assert.Contains("PUROK 1", r.txtPurok_Household.Items.Cast(Of Object)().Select(Function(o) CStr(o)))
+                r.txtFamilyName.Text = "RIZAL"
+                r.txtPurok_Household.Text = "PUROK 1"
+                r.txtWaterSource.Text = "DEEP WELL"
+                r.btnHouseHold.PerformClick()
+                Assert.Equal({"200000000000"}, Column(r.dgvinfo, "HOUSEHOLDNUMBER"))
+                Assert.Equal("1", Forms.frmBody.lblHouseholdCount.Text)
+                r.txtHouseholdSearch.Text = "299999999999"
+                r.Button10.PerformClick()
+                Assert.Equal(0, r.dgvinfo.Rows.Count)
+                r.txtHouseholdSearch.Text = "200000000000"
+                r.Button10.PerformClick()
+                Assert.Equal({"RIZAL"}, Column(r.dgvinfo, "FAMILYNAME"))
+            End Sub)
+        Assert.Equal("PUROK 1 DEEP WELL", Sql("SELECT CONCAT_WS(' ', PUROK, WATERSOURCE) FROM household WHERE HOUSEHOLDNUMBER = '200000000000'"))
+
+        Answer("Yes", "Yes", "OK")
+        Run(Sub()
+                Dim r = Forms.frmResident
+                Raise(r.dgvinfo, "OnCellClick", New DataGridViewCellEventArgs(1, 0))
+                Assert.Equal("RIZAL", r.txtFamilyName.Text)
+                r.txtFamilyName.Text = "RIZAL MERCADO"
+                r.btnHouseHold.PerformClick()
+            End Sub)
+        Assert.Equal("RIZAL MERCADO", Sql("SELECT FAMILYNAME FROM household"))
+
+        Run(Sub()
+                Dim r = Forms.frmResident
+                Raise(r.dgvinfo, "OnCellClick", New DataGridViewCellEventArgs(4, 0))
+                Assert.Same(r.TabPage3, r.TabControl1.SelectedTab)
+                Assert.Equal("RIZAL MERCADO", r.txtFamilyName.Text)
+                Assert.Equal("DEEP WELL", r.txtWaterSource.Text)
+                Assert.False(r.btnHouseHold.Visible)
+            End Sub)
+
+        Answer("Yes", "OK")
+        Run(Sub() Raise(Forms.frmResident.dgvinfo, "OnCellClick", New DataGridViewCellEventArgs(2, 0)))
+        Assert.Equal(0L, Sql("SELECT COUNT(*) FROM household"))
+        Run(Sub() Assert.Equal(0, Forms.frmResident.dgvinfo.Rows.Count))
+    End Sub
+
+    <Fact>
+    Public Sub H7_H8_TagAResidentAsMemberThenRemoveIt()
+        ResetDatabase()
+        Sql("INSERT INTO household (BarangayID, HOUSEHOLDNUMBER, FAMILYNAME, PUROK) VALUES ('1', '200000000001', 'RIZAL', 'PUROK 2')")
+        Resident("100000000001", "DELA CRUZ", "JUAN")
+        Resident("100000000002", "SANTOS", "ANA")
+        OpenHouseholds()
+
+        Answer("Yes", "Yes", "OK")
+        Run(Sub()
+                Dim r = Forms.frmResident
+                Raise(r.dgvinfo, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+                Assert.True(r.pnlSearchResident.Visible)
+                r.TextBox1.Text = "SANTOS"
+                Raise(r.TextBox1, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+                Assert.Equal({"100000000002"}, Column(r.dgvSelectedResident, "RESIDENTNUMBER"))
+                Raise(r.dgvSelectedResident, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+                Dim member = Forms.frmFamilyMember
+                Assert.True(member.Visible)
+                Assert.Contains("SANTOS, ANA", member.lblName.Text)
+                member.txtFamilyRole.Text = "MOTHER"
+                member.txtHouseholdHead.Text = "YES"
+                member.Button3.PerformClick()
+            End Sub)
+        Assert.Equal("200000000001 MOTHER YES PUROK 2", Sql("SELECT CONCAT_WS(' ', HOUSEHOLDNUMBER, FamilyRole, HouseholdHead, PUROK) FROM resident WHERE RESIDENTNUMBER = '100000000002'"))
+
+        Answer("Yes", "OK")
+        Run(Sub()
+                Dim r = Forms.frmResident
+                Assert.Equal({"1"}, Column(r.dgvinfo, "RESIDENT_COUNT"))
+                Raise(r.dgvinfo, "OnCellClick", New DataGridViewCellEventArgs(4, 0))
+                Assert.Equal({"SANTOS"}, Column(r.dgvFamilyMember, "LASTNAME"))
+                Raise(r.dgvFamilyMember, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+                Assert.Equal(0, r.dgvFamilyMember.Rows.Count)
+                Assert.Equal({"0"}, Column(r.dgvinfo, "RESIDENT_COUNT"))
+            End Sub)
+        Assert.Equal("", Sql("SELECT HOUSEHOLDNUMBER FROM resident WHERE RESIDENTNUMBER = '100000000002'"))
+    End Sub
+
+    <Fact>
+    Public Sub H9_HouseholdHistoryAddEditRemoveView()
+        ResetDatabase()
+        Sql("INSERT INTO household (BarangayID, HOUSEHOLDNUMBER, FAMILYNAME) VALUES ('1', '200000000001', 'RIZAL')")
+        OpenHouseholds()
+
+        Answer("Yes", "OK", "Yes", "OK")
+        Run(Sub()
+                Dim r = Forms.frmResident
+                Raise(r.dgvinfo, "OnCellClick", New DataGridViewCellEventArgs(3, 0))
+                Assert.Same(r.TabPage6, r.TabControl1.SelectedTab)
+                Assert.Equal("RIZAL", r.MetroTextBox5.Text)
+                r.TextBox2.Text = "FLOODED"
+                r.Button6.PerformClick()
+                r.TextBox2.Text = "REPAIRED"
+                r.Button6.PerformClick()
+            End Sub)
+
+        ' Newest first: edit the first entry (row 1) after a click on the other row.
+        Answer("Yes", "OK")
+        Run(Sub()
+                Dim r = Forms.frmResident
+                Raise(r.DataGridView1, "OnCellClick", New DataGridViewCellEventArgs(0, 1))
+                Assert.Equal("FLOODED", r.TextBox2.Text)
+                Raise(r.DataGridView1, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+                r.TextBox2.Text = "FLOODED IN JULY"
+                r.Button6.PerformClick()
+            End Sub)
+        Assert.Equal("FLOODED IN JULY,REPAIRED", Sql("SELECT GROUP_CONCAT(Remarks ORDER BY Entry) FROM householdhistory WHERE HouseholdNumber = '200000000001'"))
+
+        Answer("Yes", "OK")
+        Run(Sub() Raise(Forms.frmResident.DataGridView1, "OnCellClick", New DataGridViewCellEventArgs(1, 0)))
+        Assert.Equal("FLOODED IN JULY", Sql("SELECT GROUP_CONCAT(Remarks) FROM householdhistory"))
+
+        Run(Sub()
+                Dim r = Forms.frmResident
+                Raise(r.dgvinfo, "OnCellClick", New DataGridViewCellEventArgs(4, 0))
+                Assert.True(r.GroupBox21.Visible)
+                Raise(r.DataGridView3, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+                Assert.True(r.Panel39.Visible)
+                Assert.Equal("FLOODED IN JULY", r.lblHouseholdRemarks.Text)
+            End Sub)
     End Sub
 End Class
