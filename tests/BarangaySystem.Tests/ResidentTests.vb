@@ -111,6 +111,28 @@ Public Class ResidentTests
     End Sub
 
     <Fact>
+    Public Sub R3_ANewBornOfAgeZeroIsSavedAsNewBorn()
+        ResetDatabase()
+        OpenResidents()
+
+        Answer("Yes", "OK")
+        Run(Sub()
+                Dim r = Forms.frmResident
+                r.Button2.PerformClick()
+                r.txtLName.Text = "GARCIA"
+                r.txtGivenName.Text = "JOY"
+                r.txtMName.Text = "LOPEZ"
+                r.txtBdate.Value = Date.Today.AddDays(-20)
+                r.TXTCONTACT.Text = "09171234567"
+                r.txtGender.Text = "FEMALE"
+                r.txtreidencyStatus.Text = "PERMANENT"
+                r.txtResidentStatus.Text = "Active"
+                r.btnSaveResident.PerformClick()
+            End Sub)
+        Assert.Equal("0 YES", Sql("SELECT CONCAT_WS(' ', AGE, NewBorn) FROM resident WHERE GIVENNAME = 'JOY'"))
+    End Sub
+
+    <Fact>
     Public Sub R7_R9_ResidentNotesAddEditRemoveThenBackToTheResident()
         ResetDatabase()
         Resident("100000000001", "DELA CRUZ", "JUAN")
