@@ -5,7 +5,6 @@ Module Splash
             .FormBorderStyle = FormBorderStyle.None,
             .StartPosition = FormStartPosition.CenterScreen,
             .Size = New Size(260, 70),
-            .TopMost = True,
             .ShowInTaskbar = False,
             .BackColor = Color.DarkCyan}
         Dim label As New Label With {
