@@ -439,7 +439,7 @@ Partial Public Class frmResident
                 End If
                 ' The row is deleted by its Entry key together with BarangayID, not by resident
                 ' number.
-                QUERY2 = "delete from `barangaydatabase`.`resident` where entry = @ID and BarangayID = @BarangayID; "
+                QUERY2 = "delete from `barangaydatabase`.`Resident` where entry = @ID and BarangayID = @BarangayID; "
                 dataCMD2 = New MySqlCommand(QUERY2, dataCnn2)
                 ' Entry comes from the selected grid row, so the grid must carry a column named
                 ' Entry.
