@@ -62,13 +62,12 @@ Public Class frmBlotter
         DA.SelectCommand.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
 
         DT = New DataTable
-        ' The grid is bound before Fill, and Fill generates its columns. The width settings below
-        ' need those columns to exist, so they must stay after Fill.
-        dgvinfo.DataSource = DT
+        ' The grid is bound after Fill, so its columns exist for the width settings below.
         DA.Fill(DT)
+        dgvinfo.DataSource = DT
 
         dgvinfo.Columns("Remarks").Width = 500
-        dgvinfo.Columns("Datefiled").Width = 150
+        dgvinfo.Columns("DateFiled").Width = 150
         dgvinfo.Columns("Status").Width = 150
         dgvinfo.Columns("Complainant").Width = 200
         ' DaysRunning is the number of days since filing, so a case filed three days ago shows 3.
@@ -115,11 +114,11 @@ Public Class frmBlotter
         DA.SelectCommand.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
 
         DT = New DataTable
-        dgvPersoninvolveList.DataSource = DT
         DA.Fill(DT)
+        dgvPersoninvolveList.DataSource = DT
 
         dgvPersoninvolveList.Columns("Remarks").Width = 500
-        dgvPersoninvolveList.Columns("Datefiled").Width = 150
+        dgvPersoninvolveList.Columns("DateFiled").Width = 150
         dgvPersoninvolveList.Columns("Complainant").Width = 200
         dgvPersoninvolveList.Columns("DaysRunning").Width = 100
         dgvPersoninvolveList.Columns("ResidentNameInvolve").Width = 150
@@ -164,7 +163,7 @@ Public Class frmBlotter
             Try
                 Dim FrmLoadingMSG = System.Diagnostics.Process.Start(Application.StartupPath & "\loading.exe")
                 If dataCnn.State <> ConnectionState.Open Then : dataCnn.Open() : End If
-                QUERY = "Select residentNumber,LASTNAME, GIVENNAME, MIDDLENAME, Concat(LASTNAME,', ', GIVENNAME,' ', MIDDLENAME) as Wholenamea from  `barangaydatabase`.`resident` where BarangayID = @BarangayID GROUP BY RESIDENTNUMBER HAVING Wholenamea = @txtComplainantName and BarangayID = @BarangayID; "
+                QUERY = "Select residentNumber,BarangayID,LASTNAME, GIVENNAME, MIDDLENAME, Concat(LASTNAME,', ', GIVENNAME,' ', MIDDLENAME) as Wholenamea from  `barangaydatabase`.`resident` where BarangayID = @BarangayID GROUP BY RESIDENTNUMBER HAVING Wholenamea = @txtComplainantName and BarangayID = @BarangayID; "
                 dataCMD = New MySqlCommand(QUERY, dataCnn)
                 dataCMD.Parameters.Add(New MySqlParameter("@txtComplainantName", txtComplainantName.Text))
                 dataCMD.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
@@ -246,7 +245,7 @@ Public Class frmBlotter
                 End Try
                 FrmLoadingMSG.Kill()
                 BlotterList()
-                personinvolveList()
+                If TabControl1.TabPages.Contains(TabPage4) Then personinvolveList()
                 MessageBox.Show("Successfully Updated / Save Blotter!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                 Me.WindowState = FormWindowState.Maximized
@@ -263,6 +262,10 @@ Public Class frmBlotter
                 Dim FrmLoadingMSG = System.Diagnostics.Process.Start(Application.StartupPath & "\loading.exe")
                 Try
                     If dataCnn.State <> ConnectionState.Open Then : dataCnn.Open() : End If
+                    ' A new case takes its own number, as the other records do: the digit 4 and the
+                    ' entry, twelve digits in all (400000000000 for the first case).
+                    dataCMD = New MySqlCommand("SELECT 400000000000 + ifnull(max(Entry), 0) FROM barangaydatabase.blotter", dataCnn)
+                    lblBlotterID.Text = dataCMD.ExecuteScalar()
 
                     ' A new case starts as a single complainant row. ResidentNameInvolve = '0' is
                     ' the marker that personinvolveList and the add-person insert look for, and
@@ -311,6 +314,8 @@ Public Class frmBlotter
 
         End If
 
+        btnSaveBlotter.Text = "SAVE BLOTTER"
+        txtDate.Enabled = True
         If TabControl1.TabPages.Contains(TabPage2) Then
             ' TabIndex only sets keyboard tab order. SelectedTab is what changes the page shown.
             TabControl1.TabIndex = 2
@@ -536,7 +541,7 @@ Public Class frmBlotter
 
                 ' Runs after the resident lookup because it needs the household number that lookup
                 ' found.
-                QUERY = "Select concat(Housenumber,' ',Purok, ' ', barangay, ' ', municipality, ' ', province, ' (', phase,' ',if(phase = '','',phase),' ',if(block = '','',block), ' ', if(lot = '','',Lot), '',if(subdivisionname = '','',subdivisionname),')') as CompleteAddress FROM  barangaydatabase.household where householdnumber = @HouseholdNumber and BarangayID= @BarangayID GROUP BY householdnumber;"
+                QUERY = "Select concat(Housenumber,' ',Purok, ' ', barangay, ' ', municipality, ' ', province, ' (', if(phase = '','',phase),' ',if(block = '','',block), ' ', if(lot = '','',Lot), ' ',if(subdivisionname = '','',subdivisionname),')') as CompleteAddress FROM  barangaydatabase.household where householdnumber = @HouseholdNumber and BarangayID= @BarangayID GROUP BY householdnumber;"
 
                 dataCMD = New MySqlCommand(QUERY, dataCnn)
                 dataCMD.Parameters.Add(New MySqlParameter("@HouseholdNumber", HouseholdNumber))
