@@ -175,6 +175,7 @@ Public Class BlotterTests
             End Sub)
         FileCase("THEFT", "A BICYCLE WAS TAKEN")
 
+        Run(Sub() Assert.True(Forms.frmBlotter.txtDate.Enabled))
         Assert.Equal("REYES, ANA", Sql("SELECT Complainant FROM blotter WHERE BlotterID = '400000000000'"))
         Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM blotter WHERE Complainant = @p0 AND BlotterID <> '400000000000'", Juan)))
         Assert.Equal(2, CaseCount())
