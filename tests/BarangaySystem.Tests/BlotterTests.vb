@@ -9,14 +9,23 @@ Public Class BlotterTests
 
     Private Const Juan As String = "DELA CRUZ, JUAN SANTOS"
 
-    ''' <summary>Empties the database, adds a resident in a household and opens the blotter logged in.</summary>
+    ''' <summary>Seeds the cases and opens the blotter logged in.</summary>
     Private Sub OpenBlotter(ParamArray cases As String())
+        Seed(cases)
+        Open()
+    End Sub
+
+    ''' <summary>Empties the database, adds a resident in a household and a complainant row for each case.</summary>
+    Private Sub Seed(ParamArray cases As String())
         ResetDatabase()
         Sql("INSERT INTO household (BarangayID, HOUSEHOLDNUMBER, HOUSENUMBER, PUROK, BARANGAY, MUNICIPALITY, PROVINCE, PHASE, BLOCK, LOT, SUBDIVISIONNAME) VALUES ('1', '200000000000', '12', 'PUROK 1', 'SAN ROQUE', 'CALAMBA', 'LAGUNA', 'P1', 'B3', 'L4', 'VILLA ROSA')")
         Sql("INSERT INTO resident (BarangayID, RESIDENTNUMBER, LASTNAME, GIVENNAME, MIDDLENAME, HOUSEHOLDNUMBER, CONTACTNUMBER, BIRTHDATE) VALUES ('1', '100000000000', 'DELA CRUZ', 'JUAN', 'SANTOS', '200000000000', '09171234567', DATE_SUB(CURDATE(), INTERVAL 30 YEAR))")
         For Each id As String In cases
             Sql("INSERT INTO blotter (BlotterID, DateFiled, DateHappen, Complainant, ResidentNameInvolve, `identity`, ResidentNumber, ResidentAge, ResidentAddress, ComplaintAbout, Remarks, BarangayID) VALUES (@p0, NOW(), '2026-12-01', 'REYES, ANA', '0', 'COMPLAINANT', '0', '0', '0', 'NOISE', 'LOUD MUSIC', '1')", id)
         Next
+    End Sub
+
+    Private Sub Open()
         Start()
         LogIn("ADMIN", "secret")
         Run(Sub() Forms.frmBody.btnBlotter.PerformClick())
@@ -56,14 +65,16 @@ Public Class BlotterTests
 
     <Fact>
     Public Sub B1_ListsOneLinePerCase()
-        OpenBlotter("400000000000", "400000000001")
+        Seed("400000000000", "400000000001")
         Sql("INSERT INTO blotter (BlotterID, ResidentNameInvolve, BarangayID) VALUES ('400000000000', 'SANTOS, PEDRO', '1')")
+        Open()
 
         Run(Sub()
                 Dim grid = Forms.frmBlotter.dgvinfo
                 Assert.True(Forms.frmBlotter.Visible)
                 Assert.Equal(2, grid.Rows.Count)
                 Assert.Equal("400000000000", grid.Rows(0).Cells("BlotterID").Value.ToString())
+                Assert.Equal("2", grid.Rows(0).Cells("PersonInvolve").Value.ToString())
                 Assert.Equal("REYES, ANA", grid.Rows(1).Cells("Complainant").Value.ToString())
             End Sub)
     End Sub
