@@ -44,19 +44,6 @@ Public Class BlotterTests
         Run(Sub() Forms.frmBlotter.btnSaveBlotter.PerformClick())
     End Sub
 
-    ''' <summary>Under Mono an InputBox is a plain Form (titled with the caption): types the text into it and clicks OK.</summary>
-    Private Sub TypeIntoInputBox(caption As String, text As String)
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.Text = caption)
-                                   If box Is Nothing Then Return
-                                   timer.Dispose()
-                                   box.Controls.OfType(Of TextBox)().First().Text = text
-                                   box.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
-                               End Sub
-        timer.Start()
-    End Sub
-
     Private Function CaseCount() As Integer
         Dim count As Integer = 0
         Run(Sub() count = Forms.frmBlotter.dgvinfo.Rows.Count)
@@ -113,11 +100,8 @@ Public Class BlotterTests
     Public Sub B4_CancelsACaseWithAReason()
         OpenBlotter("400000000000")
 
-        Answer("Yes", "OK")
-        Run(Sub()
-                TypeIntoInputBox("Cancellation", "SETTLED BY BOTH PARTIES")
-                Raise(Forms.frmBlotter.dgvinfo, "OnCellClick", New DataGridViewCellEventArgs(2, 0))
-            End Sub)
+        Answer("Yes", "SETTLED BY BOTH PARTIES", "OK")
+        Run(Sub() Raise(Forms.frmBlotter.dgvinfo, "OnCellClick", New DataGridViewCellEventArgs(2, 0)))
 
         Assert.Equal("CANCELLED", Sql("SELECT Status FROM blotter WHERE BlotterID = '400000000000'"))
         Assert.Contains("SETTLED BY BOTH PARTIES", CStr(Sql("SELECT Remarks FROM blotter WHERE BlotterID = '400000000000'")))

@@ -30,24 +30,6 @@ Public Class CustomSearchTests
         tree.SelectedNode = tree.Nodes.Cast(Of TreeNode)().SelectMany(Function(n) n.Nodes.Cast(Of TreeNode)()).First(Function(n) n.Text = text)
     End Sub
 
-    ''' <summary>Types the replies into the next input boxes (Mono's InputBox is a plain form) and clicks OK.</summary>
-    Private Shared Sub Type(ParamArray replies As String())
-        Dim queue As New Queue(Of String)(replies)
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each box As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                       Dim ok = box.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "OK")
-                                       Dim input = box.Controls.OfType(Of TextBox)().FirstOrDefault()
-                                       If box.Visible AndAlso ok IsNot Nothing AndAlso input IsNot Nothing AndAlso queue.Count > 0 Then
-                                           input.Text = queue.Dequeue()
-                                           ok.PerformClick()
-                                       End If
-                                   Next
-                                   If queue.Count = 0 Then timer.Stop()
-                               End Sub
-        timer.Start()
-    End Sub
-
     <Fact>
     Public Sub C1_CustomSearchOpensFromResidentsAndFindsByNameOrNumber()
         OpenCustomSearch()
@@ -79,10 +61,8 @@ Public Class CustomSearchTests
                 Assert.Equal({"SANTOS"}, Names())
             End Sub)
 
-        Run(Sub()
-                Type("25", "75")
-                Choose("Custom Age")
-            End Sub)
+        Answer("25", "75")
+        Run(Sub() Choose("Custom Age"))
         Run(Sub() Assert.Equal({"DELA CRUZ", "SANTOS"}, Names()))
     End Sub
 End Class

@@ -47,7 +47,7 @@ Friend Module Ui
         Application.Run()
     End Sub
 
-    ''' <summary>Queues the buttons (Yes, No, OK) or typed text to give the next dialogs.</summary>
+    ''' <summary>Queues the buttons (Yes, No, OK) or the text typed into an InputBox, for the next dialogs in turn.</summary>
     Public Sub Answer(ParamArray replies As String())
         SyncLock answers
             For Each reply As String In replies
@@ -59,7 +59,8 @@ Friend Module Ui
     Private Sub AnswerDialogs(sender As Object, e As EventArgs)
         For Each dialog As Form In Application.OpenForms.Cast(Of Form)().ToArray()
             Dim kind As String = dialog.GetType().Name
-            If Not dialog.Visible OrElse Not (kind = "MessageBoxForm" OrElse kind.Contains("InputBox")) Then Continue For
+            ' Under Mono an InputBox is a plain Form.
+            If Not dialog.Visible OrElse Not (kind = "MessageBoxForm" OrElse dialog.GetType() Is GetType(Form)) Then Continue For
             Dim reply As String = "OK"
             SyncLock answers
                 If answers.Count > 0 Then reply = answers.Dequeue()
