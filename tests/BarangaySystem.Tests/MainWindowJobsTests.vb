@@ -381,10 +381,10 @@ Public Class MainWindowJobsTests
         Sql("INSERT INTO brgyprogram (ProgramTitle, ProgramDate, ProgramDetails, APPLICATION, BarangayID) VALUES ('FEEDING', CURDATE(), 'Lunch', 'PROGRAM', '1'), ('CLEAN UP', CURDATE(), 'Brooms', 'ANNOUNCEMENT', '1')")
         Sql("INSERT INTO appointment (Purpose, AppointmentDate, BarangayID) VALUES ('MEETING', CURDATE(), '1')")
         Sql("INSERT INTO sms (Contact, Message, BarangayID) VALUES ('0917', 'HELLO', '1')")
+        Sql("INSERT INTO blotter (BlotterID, DateFiled, Status, BarangayID) VALUES ('400000000001', NOW(), 'ACTIVE', '1')")
         Start()
         LogIn("ADMIN", "secret")
 
-        ' The blotter (side button and node) is left out: frmBlotter's own list fails to load under Mono.
         Run(Sub()
                 Dim body = Forms.frmBody
                 body.btnHouseHold.PerformClick()
@@ -400,7 +400,9 @@ Public Class MainWindowJobsTests
                 body.txtProgram.PerformClick()
                 Assert.Equal({"FEEDING"}, Listed(Forms.frmPrograms.dgvinfo, "ProgramTitle"))
                 body.btnAnnouncement.PerformClick()
-                Assert.True(Forms.frmAnnouncement.Visible)
+                Assert.Equal({"CLEAN UP"}, Listed(Forms.frmAnnouncement.dgvinfo, "Title"))
+                body.btnBlotter.PerformClick()
+                Assert.Equal({"400000000001"}, Listed(Forms.frmBlotter.dgvinfo, "BlotterID"))
                 body.btnSMS.PerformClick()
                 Assert.Equal({"HELLO"}, Listed(Forms.frmSMS.dgvSMSList, "Message"))
                 body.Button8.PerformClick()
@@ -412,7 +414,7 @@ Public Class MainWindowJobsTests
                 Dim tree = body.TreeView1
                 Assert.True(body.Panel8.ClientRectangle.Contains(tree.Bounds.Location) AndAlso tree.Height > 0)
                 Dim opened As New List(Of String)
-                For Each node As TreeNode In tree.Nodes(1).Nodes.Cast(Of TreeNode)().Where(Function(n) n.Text <> "Barangay Blotter Panel")
+                For Each node As TreeNode In tree.Nodes(1).Nodes.Cast(Of TreeNode)()
                     For Each open As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot body).ToArray()
                         open.Close()
                     Next
@@ -421,7 +423,7 @@ Public Class MainWindowJobsTests
                     opened.Add(node.Text & ":" & String.Join(",", Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot body AndAlso f.Visible).Select(Function(f) f.Name)))
                 Next
                 Assert.Equal({"DashBoard:", "Household Management:frmResident", "Resident Management:frmResident", "Establishment Management:frmEstablishment",
-                              "Barangay Calendar of Events:frmSchedule"}, opened.ToArray())
+                              "Barangay Blotter Panel:frmBlotter", "Barangay Calendar of Events:frmSchedule"}, opened.ToArray())
                 Assert.Contains(AllControls(Forms.frmSchedule).OfType(Of LinkLabel)(), Function(l) l.Text = "MEETING")
             End Sub)
     End Sub
