@@ -5,9 +5,14 @@ cd "$(dirname "$0")"
 bash db/setup.sh
 dotnet build src/BarangaySystem.vbproj -nologo -v q
 if [ -z "${DISPLAY:-}" ]; then
-  Xvfb :98 -screen 0 1600x1000x24 >/dev/null 2>&1 &
-  export DISPLAY=:98
-  sleep 1
+  displayfile=$(mktemp)
+  Xvfb -displayfd 3 -screen 0 1600x1000x24 3>"$displayfile" >/dev/null 2>&1 &
+  for _ in $(seq 1 300); do
+    [ -s "$displayfile" ] && break
+    sleep 0.1
+  done
+  export DISPLAY=":$(cat "$displayfile")"
+  echo "start.sh: the program runs on Xvfb display $DISPLAY"
 fi
 cd bin
 MONO_IOMAP=all exec mono --debug BarangaySystem.exe

@@ -24,7 +24,24 @@ Friend Module Ui
     End Property
 
 
+    Private loopFailure As Exception
+    ''' <summary>How long one act of a test may take before the test fails instead of waiting on.</summary>
+    Private ReadOnly Limit As TimeSpan = TimeSpan.FromMinutes(3)
+
     Private Sub MessageLoop()
+        Try
+            PrepareLoop()
+        Catch failure As Exception
+            ' No display, say: every Run reports it instead of waiting forever.
+            loopFailure = failure
+            ready.Set()
+            Return
+        End Try
+        ready.Set()
+        Application.Run()
+    End Sub
+
+    Private Sub PrepareLoop()
         ' The program starts loading.exe and reads Images\ from Application.StartupPath, which in
         ' a test run is the test host's folder: the files are put there as a setup would.
         If Not IO.File.Exists(IO.Path.Combine(Application.StartupPath, "loading.exe")) Then
@@ -43,8 +60,6 @@ Friend Module Ui
         AddHandler timer.Tick, AddressOf AnswerDialogs
         timer.Start()
         host = created
-        ready.Set()
-        Application.Run()
     End Sub
 
     ''' <summary>Queues the buttons (Yes, No, OK) or the text typed into an InputBox, for the next dialogs in turn.</summary>
@@ -90,15 +105,34 @@ Friend Module Ui
 
     ''' <summary>Runs the action on the forms' thread and waits for it, dialogs included.</summary>
     Public Sub Run(action As Action)
-        If host Is Nothing Then
+        If host Is Nothing AndAlso loopFailure Is Nothing Then
             Dim thread As New Thread(AddressOf MessageLoop)
             thread.SetApartmentState(ApartmentState.STA)
             thread.IsBackground = True
             thread.Start()
-            ready.WaitOne()
+            If Not ready.WaitOne(Limit) Then loopFailure = New TimeoutException("The forms' thread did not start.")
         End If
+        If loopFailure IsNot Nothing Then Throw New InvalidOperationException("The forms' thread is not usable: " & loopFailure.Message, loopFailure)
         errors.Clear()
-        host.Invoke(action)
+        Dim pending As IAsyncResult = host.BeginInvoke(action)
+        If Not pending.AsyncWaitHandle.WaitOne(Limit) Then
+            Dim hung As New TimeoutException("The program did not answer within " & Limit.TotalMinutes & " minutes; open windows: " &
+                String.Join(", ", Application.OpenForms.Cast(Of Form)().Select(Function(open) open.GetType().Name & " """ & open.Text & """")))
+            ' A window left waiting (a dialog no test answers) is closed, so the next tests can run;
+            ' if the forms' thread stays busy all the same, they fail at once.
+            host.BeginInvoke(New Action(Sub()
+                                            For Each open As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                                open.Close()
+                                            Next
+                                        End Sub))
+            If Not pending.AsyncWaitHandle.WaitOne(Limit) Then loopFailure = hung
+            Throw hung
+        End If
+        Try
+            host.EndInvoke(pending)
+        Catch wrapped As Reflection.TargetInvocationException When wrapped.InnerException IsNot Nothing
+            Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(wrapped.InnerException).Throw()
+        End Try
         If errors.Count > 0 Then Throw New InvalidOperationException("The program failed: " & errors(0).ToString(), errors(0))
     End Sub
 
