@@ -197,6 +197,8 @@ Friend Module Ui
             For i As Integer = 0 To values.Length - 1
                 command.Parameters.AddWithValue("@p" & i, values(i))
             Next
+            ' The program's connection string waits without end (default command timeout=0); a test does not.
+            command.CommandTimeout = 120
             connection.Open()
             Return command.ExecuteScalar()
         End Using
