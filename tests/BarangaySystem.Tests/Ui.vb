@@ -34,11 +34,9 @@ Friend Module Ui
         Catch failure As Exception
             ' No display, say: every Run reports it instead of waiting forever.
             loopFailure = failure
-            ready.Set()
-            Return
         End Try
         ready.Set()
-        Application.Run()
+        If loopFailure Is Nothing Then Application.Run()
     End Sub
 
     Private Sub PrepareLoop()
@@ -120,11 +118,7 @@ Friend Module Ui
                 String.Join(", ", Application.OpenForms.Cast(Of Form)().Select(Function(open) open.GetType().Name & " """ & open.Text & """")))
             ' A window left waiting (a dialog no test answers) is closed, so the next tests can run;
             ' if the forms' thread stays busy all the same, they fail at once.
-            host.BeginInvoke(New Action(Sub()
-                                            For Each open As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                                open.Close()
-                                            Next
-                                        End Sub))
+            host.BeginInvoke(New Action(AddressOf CloseWindows))
             If Not pending.AsyncWaitHandle.WaitOne(Limit) Then loopFailure = hung
             Throw hung
         End If
@@ -155,12 +149,16 @@ Friend Module Ui
     ''' <summary>Closes every window the test opened, so the next test starts fresh.</summary>
     Public Sub [Stop]()
         Run(Sub()
-                For Each open As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                    open.Close()
-                Next
+                CloseWindows()
                 BarangaySystem.Database.dataCnn.Close()
                 BarangaySystem.Database.dataCnn2.Close()
             End Sub)
+    End Sub
+
+    Private Sub CloseWindows()
+        For Each open As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+            open.Close()
+        Next
     End Sub
 
     ''' <summary>Logs in through the File menu and frmLogin, as a user does.</summary>
