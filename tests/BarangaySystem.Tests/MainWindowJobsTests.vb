@@ -26,18 +26,27 @@ Public Class MainWindowJobsTests
         Return DirectCast(grid.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) r(name).ToString()).ToArray()
     End Function
 
-    ''' <summary>Answers the next file dialog (Mono shows it as a form titled as the program set it) with a file.</summary>
+    ''' <summary>
+    ''' Answers the next file dialog (Mono shows it as a form titled as the program set it) as a user does:
+    ''' the file's folder is typed and opened, then the file's name. Mono's dialog may start in its virtual
+    ''' Desktop folder, where a full path is not taken.
+    ''' </summary>
     Private Shared Sub ChooseFile(path As String)
-        Dim timer As New Windows.Forms.Timer With {.Interval = 100}
+        Dim timer As New Windows.Forms.Timer With {.Interval = 200}
+        Dim steps As Integer = 0
         AddHandler timer.Tick, Sub()
-                                   For Each dialog As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                       If dialog.Visible AndAlso dialog.Text = "Select a file to open" Then
-                                           timer.Stop()
-                                           Dim controls = AllControls(dialog)
-                                           controls.OfType(Of ComboBox)().First(Function(c) c.Name = "fileNameComboBox" OrElse c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
-                                           controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
-                                       End If
-                                   Next
+                                   Dim dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(shown) shown.Visible AndAlso shown.Text = "Select a file to open")
+                                   If dialog Is Nothing Then
+                                       If steps > 0 Then timer.Stop()
+                                       Return
+                                   End If
+                                   Dim controls = AllControls(dialog)
+                                   Dim name = controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.Name = "fileNameComboBox" OrElse c.DropDownStyle = ComboBoxStyle.DropDown)
+                                   Dim open = controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Open")
+                                   If name Is Nothing OrElse open Is Nothing Then Return
+                                   name.Text = If(steps Mod 2 = 0, IO.Path.GetDirectoryName(path), IO.Path.GetFileName(path))
+                                   steps += 1
+                                   open.PerformClick()
                                End Sub
         timer.Start()
     End Sub
