@@ -70,12 +70,6 @@ Public Class frmAddAppointment
             DA.SelectCommand.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
             DT = New DataTable
             DA.Fill(DT)
-            dgvinfo.DataSource = DT
-            ' These names must match the columns in the SELECT above, or the lookup fails.
-            dgvinfo.Columns("Purpose").Width = 250
-            dgvinfo.Columns("AppointmentDate").Width = 75
-            dgvinfo.Columns("Details").Width = 700
-
             ' Every button cell shows the column's Text instead of a cell value.
             View.UseColumnTextForButtonValue = True
             View.Text = "VIEW"
@@ -89,6 +83,12 @@ Public Class frmAddAppointment
             AppointmentRemove.UseColumnTextForButtonValue = True
             AppointmentRemove.Text = "REMOVE"
             AppointmentRemove.Frozen = True
+            dgvinfo.DataSource = DT
+            ' These names must match the columns in the SELECT above, or the lookup fails.
+            dgvinfo.Columns("Purpose").Width = 250
+            dgvinfo.Columns("AppointmentDate").Width = 75
+            dgvinfo.Columns("Details").Width = 700
+
 
             dataCnn.Close()
         Catch ex As Exception
@@ -101,6 +101,7 @@ Public Class frmAddAppointment
     End Sub
 
     Private Sub dgvinfo_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvinfo.CellClick
+        If e.RowIndex >= 0 Then dgvinfo.CurrentCell = dgvinfo(e.ColumnIndex, e.RowIndex) ' Mono raises CellClick before it selects the clicked row.
 
 
         If frmBody.lblRole.Text = "Guest" Then
@@ -108,7 +109,7 @@ Public Class frmAddAppointment
             Exit Sub
         End If
 
-        ' With FullRowSelect and MultiSelect off, SelectedRows(0) is the clicked row.
+        ' With FullRowSelect and MultiSelect off, the clicked row selected above is SelectedRows(0).
         lblEntry.Text = dgvinfo.SelectedRows(0).Cells("Entry").Value
         ' Indexes 0, 1 and 2 are the View, Edit and Remove button columns added in the designer.
         ' Reordering those columns changes which click deletes. Only index 2 acts.

@@ -50,16 +50,6 @@ Public Class frmAnnouncement
         DA.SelectCommand.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
         DT = New DataTable
         DA.Fill(DT)
-        ' The four designer button columns stay at indexes 0 to 3, and the generated data columns
-        ' come after them. dgvinfo_CellClick relies on this order: 0 View, 1 Edit, 2 Remove, 3
-        ' Add.
-        dgvinfo.DataSource = DT
-        dgvinfo.Columns("Title").Width = 250
-        dgvinfo.Columns("Date").Width = 75
-        dgvinfo.Columns("Details").Width = 700
-        dgvinfo.Columns("Status").Width = 100
-        dgvinfo.Columns("Remarks").Width = 250
-
         View.UseColumnTextForButtonValue = True
         View.Text = "VIEW"
         ' Frozen keeps the button columns in view while the wide Details column scrolls
@@ -74,6 +64,16 @@ Public Class frmAnnouncement
         ProgramRemove.UseColumnTextForButtonValue = True
         ProgramRemove.Text = "REMOVE"
         ProgramRemove.Frozen = True
+        ' The four designer button columns stay at indexes 0 to 3, and the generated data columns
+        ' come after them. dgvinfo_CellClick relies on this order: 0 View, 1 Edit, 2 Remove, 3
+        ' Add.
+        dgvinfo.DataSource = DT
+        dgvinfo.Columns("Title").Width = 250
+        dgvinfo.Columns("Date").Width = 75
+        dgvinfo.Columns("Details").Width = 700
+        dgvinfo.Columns("Status").Width = 100
+        dgvinfo.Columns("Remarks").Width = 250
+
         dataCnn.Close()
         p1.Kill()
 
@@ -142,6 +142,7 @@ Public Class frmAnnouncement
     End Sub
 
     Private Sub dgvinfo_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvinfo.CellClick
+        If e.RowIndex >= 0 Then dgvinfo.CurrentCell = dgvinfo(e.ColumnIndex, e.RowIndex) ' Mono raises CellClick before it selects the clicked row.
         If frmBody.lblRole.Text = "Guest" Then
             MessageBox.Show("Please Log In to your account!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         ElseIf e.RowIndex >= 0 AndAlso dgvinfo.SelectedRows.Count > 0 Then

@@ -6,6 +6,8 @@ Public Class frmBlotter
 
         ' The filing and person-involved tabs are hidden at start. They are added back on demand
         ' by FILE NEW BLOTTER and by the grid's Edit and Add Person buttons.
+        ' The list is selected first: Mono leaves the page area blank when the page shown is removed.
+        TabControl1.SelectedTab = TabPage1
         TabControl1.TabPages.Remove(TabPage2)
         TabControl1.TabPages.Remove(TabPage4)
 
@@ -64,19 +66,6 @@ Public Class frmBlotter
         DT = New DataTable
         ' The grid is bound after Fill, so its columns exist for the width settings below.
         DA.Fill(DT)
-        dgvinfo.DataSource = DT
-
-        dgvinfo.Columns("Remarks").Width = 500
-        dgvinfo.Columns("DateFiled").Width = 150
-        dgvinfo.Columns("Status").Width = 150
-        dgvinfo.Columns("Complainant").Width = 200
-        ' DaysRunning is the number of days since filing, so a case filed three days ago shows 3.
-        dgvinfo.Columns("DaysRunning").Width = 100
-        ' Entry stays in the table even though it is hidden, because cancellation reads it from
-        ' the selected row.
-        dgvinfo.Columns("Entry").Visible = False
-
-
         ' UseColumnTextForButtonValue shows the same caption on every row. Frozen keeps the action
         ' buttons in view when the wide Remarks column scrolls horizontally.
         BlotterAddPerson.UseColumnTextForButtonValue = True
@@ -94,6 +83,19 @@ Public Class frmBlotter
         Column1.UseColumnTextForButtonValue = True
         Column1.Text = "Case Closed"
         Column1.Frozen = True
+        dgvinfo.DataSource = DT
+
+        dgvinfo.Columns("Remarks").Width = 500
+        dgvinfo.Columns("DateFiled").Width = 150
+        dgvinfo.Columns("Status").Width = 150
+        dgvinfo.Columns("Complainant").Width = 200
+        ' DaysRunning is the number of days since filing, so a case filed three days ago shows 3.
+        dgvinfo.Columns("DaysRunning").Width = 100
+        ' Entry stays in the table even though it is hidden, because cancellation reads it from
+        ' the selected row.
+        dgvinfo.Columns("Entry").Visible = False
+
+
 
 
         dataCnn.Close()
@@ -252,6 +254,7 @@ Public Class frmBlotter
                 Me.BringToFront()
 
                 ' After an update the filing tab is hidden again until it is next requested.
+                TabControl1.SelectedTab = TabPage1
                 TabControl1.TabPages.Remove(TabPage2)
 
 
@@ -332,14 +335,15 @@ Public Class frmBlotter
     End Sub
 
     Private Sub dgvinfo_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvinfo.CellClick
+        If e.RowIndex >= 0 Then dgvinfo.CurrentCell = dgvinfo(e.ColumnIndex, e.RowIndex) ' Mono raises CellClick before it selects the clicked row.
         If frmBody.lblRole.Text = "Guest" Then
             MessageBox.Show("Please Log In to your account!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If
 
         ' Set before any branch so that a later UPDATE BLOTTER targets the case that was clicked.
-        ' This relies on FullRowSelect with MultiSelect off, which keeps the clicked row as the
-        ' only selected row.
+        ' FullRowSelect with MultiSelect off keeps the clicked row, selected above, as the only
+        ' selected row.
         lblBlotterID.Text = dgvinfo.SelectedRows.Item(0).Cells("BlotterID").Value
 
 

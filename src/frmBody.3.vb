@@ -124,24 +124,6 @@ Partial Public Class frmBody
         DA.SelectCommand.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
         DT = New DataTable
         DA.Fill(DT)
-        ' Both grids are bound to the same DataTable, so they show the same rows. A change made
-        ' through one grid appears in the other.
-        dgvPurokList2.DataSource = DT
-        dgvPurokList.DataSource = DT
-
-        ' Column names must match the aliases in the query, e.g. PurokLeader rather than Leader.
-        ' An unknown name makes the indexer return Nothing and the Width assignment fail.
-        dgvPurokList2.Columns("Purok").Width = 250
-        dgvPurokList2.Columns("Barangay").Width = 100
-        dgvPurokList2.Columns("Municipality").Width = 100
-        dgvPurokList2.Columns("Province").Width = 100
-        dgvPurokList2.Columns("PurokLeader").Width = 100
-        dgvPurokList.Columns("PurokLeader").Width = 100
-        dgvPurokList.Columns("Purok").Width = 250
-        dgvPurokList.Columns("Barangay").Width = 100
-        dgvPurokList.Columns("Municipality").Width = 100
-        dgvPurokList.Columns("Province").Width = 100
-
         ' UseColumnTextForButtonValue makes every cell in the column show the column's Text
         ' instead of a bound value.
         Column6.UseColumnTextForButtonValue = True
@@ -160,6 +142,24 @@ Partial Public Class frmBody
         Column5.UseColumnTextForButtonValue = True
         Column5.Text = "REMOVE"
         Column5.Frozen = True
+        ' Both grids are bound to the same DataTable, so they show the same rows. A change made
+        ' through one grid appears in the other.
+        dgvPurokList2.DataSource = DT
+        dgvPurokList.DataSource = DT
+
+        ' Column names must match the aliases in the query, e.g. PurokLeader rather than Leader.
+        ' An unknown name makes the indexer return Nothing and the Width assignment fail.
+        dgvPurokList2.Columns("Purok").Width = 250
+        dgvPurokList2.Columns("Barangay").Width = 100
+        dgvPurokList2.Columns("Municipality").Width = 100
+        dgvPurokList2.Columns("Province").Width = 100
+        dgvPurokList2.Columns("PurokLeader").Width = 100
+        dgvPurokList.Columns("PurokLeader").Width = 100
+        dgvPurokList.Columns("Purok").Width = 250
+        dgvPurokList.Columns("Barangay").Width = 100
+        dgvPurokList.Columns("Municipality").Width = 100
+        dgvPurokList.Columns("Province").Width = 100
+
         dataCnn.Close()
         myProcess.Kill()
     End Sub
@@ -201,6 +201,19 @@ Partial Public Class frmBody
         DA.SelectCommand.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
         DT = New DataTable
         DA.Fill(DT)
+        Column1.UseColumnTextForButtonValue = True
+        Column1.Text = "EDIT"
+        Column1.Frozen = True
+        ' ViewColumn1 and Column3 both read "VIEW", one for each official grid.
+        ViewColumn1.UseColumnTextForButtonValue = True
+        ViewColumn1.Text = "VIEW"
+        ViewColumn1.Frozen = True
+        Column2.UseColumnTextForButtonValue = True
+        Column2.Text = "REMOVE"
+        Column2.Frozen = True
+        Column3.UseColumnTextForButtonValue = True
+        Column3.Text = "VIEW"
+        Column3.Frozen = True
         dgvofficialList.DataSource = DT
         ' Both official grids share one DataTable and therefore show the same rows.
         dgvofficialList2.DataSource = DT
@@ -225,19 +238,6 @@ Partial Public Class frmBody
         dgvofficialList.Columns("EndTerm").Width = 100
         dgvofficialList.Columns("Remarks").Width = 500
 
-        Column1.UseColumnTextForButtonValue = True
-        Column1.Text = "EDIT"
-        Column1.Frozen = True
-        ' ViewColumn1 and Column3 both read "VIEW", one for each official grid.
-        ViewColumn1.UseColumnTextForButtonValue = True
-        ViewColumn1.Text = "VIEW"
-        ViewColumn1.Frozen = True
-        Column2.UseColumnTextForButtonValue = True
-        Column2.Text = "REMOVE"
-        Column2.Frozen = True
-        Column3.UseColumnTextForButtonValue = True
-        Column3.Text = "VIEW"
-        Column3.Frozen = True
 
         dataCnn.Close()
         myProcess.Kill()

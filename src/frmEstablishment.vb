@@ -64,9 +64,6 @@ Partial Public Class frmEstablishment
         DT = New DataTable
         ' The grid is bound after Fill, so its columns come from the filled table.
         DA.Fill(DT)
-        dgvinfo.DataSource = DT
-
-
         ' Every row shows the column's own text as its button caption. Frozen keeps the action
         ' buttons in view when the grid scrolls sideways.
         EstablishmentAddContact.UseColumnTextForButtonValue = True
@@ -78,6 +75,9 @@ Partial Public Class frmEstablishment
         EstablishmentEdit.UseColumnTextForButtonValue = True
         EstablishmentEdit.Text = "Edit"
         EstablishmentEdit.Frozen = True
+        dgvinfo.DataSource = DT
+
+
 
         dataCnn.Close()
     End Sub
@@ -99,15 +99,15 @@ Partial Public Class frmEstablishment
         DA.SelectCommand.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
         DT = New DataTable
         DA.Fill(DT)
-        dgvContactPerson.DataSource = DT
-
-
         RemoveContactPerson.UseColumnTextForButtonValue = True
         RemoveContactPerson.Text = "Remove"
         RemoveContactPerson.Frozen = True
         EditContactPerson.UseColumnTextForButtonValue = True
         EditContactPerson.Text = "Edit"
         EditContactPerson.Frozen = True
+        dgvContactPerson.DataSource = DT
+
+
 
 
         ' Closed and reopened between the two queries, so each query runs on a connection it
@@ -127,15 +127,15 @@ Partial Public Class frmEstablishment
         ' contact rows stay on screen.
         DT = New DataTable
         DA.Fill(DT)
-        dgvOwner.DataSource = DT
-
-
         RemoveOwner.UseColumnTextForButtonValue = True
         RemoveOwner.Text = "Remove"
         RemoveOwner.Frozen = True
         EditOwner.UseColumnTextForButtonValue = True
         EditOwner.Text = "Edit"
         EditOwner.Frozen = True
+        dgvOwner.DataSource = DT
+
+
         dataCnn.Close()
 
     End Sub

@@ -78,14 +78,6 @@ Public Class frmPrograms
         DA.SelectCommand.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
         DT = New DataTable
         DA.Fill(DT)
-        dgvinfo.DataSource = DT
-        ' These column names must match the aliases in the SELECT. Entry is left at its default
-        ' width.
-        dgvinfo.Columns("ProgramTitle").Width = 250
-        dgvinfo.Columns("ProgramDate").Width = 75
-        dgvinfo.Columns("ProgramDetails").Width = 700
-        dgvinfo.Columns("Status").Width = 100
-        dgvinfo.Columns("Remarks").Width = 250
         ' UseColumnTextForButtonValue gives every row the same fixed caption.
         View.UseColumnTextForButtonValue = True
         View.Text = "VIEW"
@@ -99,10 +91,19 @@ Public Class frmPrograms
         ProgramRemove.UseColumnTextForButtonValue = True
         ProgramRemove.Text = "REMOVE"
         ProgramRemove.Frozen = True
+        dgvinfo.DataSource = DT
+        ' These column names must match the aliases in the SELECT. Entry is left at its default
+        ' width.
+        dgvinfo.Columns("ProgramTitle").Width = 250
+        dgvinfo.Columns("ProgramDate").Width = 75
+        dgvinfo.Columns("ProgramDetails").Width = 700
+        dgvinfo.Columns("Status").Width = 100
+        dgvinfo.Columns("Remarks").Width = 250
         dataCnn.Close()
     End Sub
 
     Private Sub dgvinfo_CellClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvinfo.CellClick
+        If e.RowIndex >= 0 Then dgvinfo.CurrentCell = dgvinfo(e.ColumnIndex, e.RowIndex) ' Mono raises CellClick before it selects the clicked row.
         ' The guest check runs before any column action, including View.
         If frmBody.lblRole.Text = "Guest" Then
             MessageBox.Show("Please Log In to your account!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -111,8 +112,8 @@ Public Class frmPrograms
         End If
         ' A click on the header row has RowIndex -1, and no row is behind it.
         If e.RowIndex < 0 Then Exit Sub
-        ' The clicked row is read through SelectedRows(0). This relies on the grid's FullRowSelect
-        ' and MultiSelect = False, which make the clicked row the only selected row.
+        ' The clicked row is read through SelectedRows(0). The grid's FullRowSelect and
+        ' MultiSelect = False keep the row selected above as the only selected row.
         ProjectNumber = dgvinfo.SelectedRows(0).Cells("Entry").Value
         ' Indexes 0 to 3 are the designer button columns View, Edit, ProgramRemove and
         ' AddToAppointment, in that order. The bound data columns come after them, so reordering

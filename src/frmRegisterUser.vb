@@ -101,18 +101,18 @@ Public Class frmRegisterUser
         DA = New MySqlDataAdapter(QUERY, dataCnn)
         DT = New DataTable
         DA.Fill(DT)
-        dgvinfo.DataSource = DT
-        dgvinfo.Columns("Name").Width = 150
-        dgvinfo.Columns("Username").Width = 75
-        dgvinfo.Columns("Active").Width = 75
-        dgvinfo.Columns("ID").Width = 50
-        dgvinfo.Columns("Role").Width = 200
         Column1.UseColumnTextForButtonValue = True
         Column1.Text = "EDIT"
         Column1.Frozen = True
         Column2.UseColumnTextForButtonValue = True
         Column2.Text = "REMOVE"
         Column2.Frozen = True
+        dgvinfo.DataSource = DT
+        dgvinfo.Columns("Name").Width = 150
+        dgvinfo.Columns("Username").Width = 75
+        dgvinfo.Columns("Active").Width = 75
+        dgvinfo.Columns("ID").Width = 50
+        dgvinfo.Columns("Role").Width = 200
 
         dataCnn.Close()
     End Sub
@@ -140,6 +140,7 @@ Public Class frmRegisterUser
     End Sub
 
     Private Sub dgvinfo_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvinfo.CellClick
+        If e.RowIndex >= 0 Then dgvinfo.CurrentCell = dgvinfo(e.ColumnIndex, e.RowIndex) ' Mono raises CellClick before it selects the clicked row.
         UserID = dgvinfo.SelectedRows(0).Cells("ID").Value
         If e.ColumnIndex = 0 Then
             If frmBody.lblRole.Text = "Administrator" Then

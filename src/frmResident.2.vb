@@ -245,12 +245,12 @@ Partial Public Class frmResident
             DT = New DataTable
             ' The grid is bound after Fill: Mono's grid takes its columns only from a filled table.
             DA.Fill(DT)
-            dgvSelectedResident.DataSource = DT
             ' Every row's button shows the column's Text instead of a cell value.
             Column4.UseColumnTextForButtonValue = True
             Column4.Text = "ADD"
             ' A frozen column stays in view when the grid scrolls sideways.
             Column4.Frozen = True
+            dgvSelectedResident.DataSource = DT
             dataCnn.Close()
             PF.Kill()
         Catch ex As Exception
@@ -285,12 +285,12 @@ Partial Public Class frmResident
             DA.SelectCommand.Parameters.Add(New MySqlParameter("@HouseHold", lblHouseHoldNumber.Text))
             DT = New DataTable
             DA.Fill(DT)
-            dgvFamilyMember.DataSource = DT
-
-
             FamilyMemberRemove.UseColumnTextForButtonValue = True
             FamilyMemberRemove.Text = "Remove"
             FamilyMemberRemove.Frozen = True
+            dgvFamilyMember.DataSource = DT
+
+
 
 
         Catch ex As Exception
@@ -333,7 +333,6 @@ Partial Public Class frmResident
             ' DT and DA are shared fields, so each list method replaces the table that the
             ' previous call bound.
             DA.Fill(DT)
-            dgvInfo2.DataSource = DT
             Column7.UseColumnTextForButtonValue = True
             Column7.Text = "Add Info"
             Column7.Frozen = True
@@ -346,6 +345,7 @@ Partial Public Class frmResident
             Column9.UseColumnTextForButtonValue = True
             Column9.Text = "View"
             Column9.Frozen = True
+            dgvInfo2.DataSource = DT
             dataCnn.Close()
 
         Catch ex As Exception
@@ -389,7 +389,6 @@ Partial Public Class frmResident
             DA.SelectCommand.Parameters.Add(New MySqlParameter("@HouseholdSearch", txtHouseholdSearch.Text))
             DT = New DataTable
             DA.Fill(DT)
-            dgvinfo.DataSource = DT
             Column3.UseColumnTextForButtonValue = True
             Column3.Text = "ADD"
             Column3.Frozen = True
@@ -405,6 +404,7 @@ Partial Public Class frmResident
             Column10.UseColumnTextForButtonValue = True
             Column10.Text = "VIEW"
             Column10.Frozen = True
+            dgvinfo.DataSource = DT
             dataCnn.Close()
         Catch ex As Exception
             PF.Kill()

@@ -497,6 +497,7 @@ Partial Public Class frmResident
                         btnSaveResident.Text = "SAVE RESIDENT"
 
                         ' Unlike the insert path, TabPage1 is removed here and not added back.
+                        TabControl1.SelectedTab = TabPage4
                         TabControl1.TabPages.Remove(TabPage1)
                         WindowState = FormWindowState.Maximized
                         BringToFront()

@@ -8,6 +8,7 @@ Partial Public Class frmResident
     ''' notice.
     ''' </summary>
     Private Sub dgvinfo_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvinfo.CellClick
+        If e.RowIndex >= 0 Then dgvinfo.CurrentCell = dgvinfo(e.ColumnIndex, e.RowIndex) ' Mono raises CellClick before it selects the clicked row.
 
         If frmBody.lblRole.Text = "Guest" Then
             MessageBox.Show("Please Log In to your account!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -281,6 +282,7 @@ Partial Public Class frmResident
     ''' on a new frmFamilyMember, with its three group boxes disabled.
     ''' </summary>
     Private Sub dgvSelectedResident_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvSelectedResident.CellClick
+        If e.RowIndex >= 0 Then dgvSelectedResident.CurrentCell = dgvSelectedResident(e.ColumnIndex, e.RowIndex) ' Mono raises CellClick before it selects the clicked row.
         If frmBody.lblRole.Text = "Guest" Then
             MessageBox.Show("Please Log In to your account!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
         Else
@@ -396,6 +398,9 @@ Partial Public Class frmResident
         ' The grid's columns come from the DataTable schema, so the width and visibility settings
         ' below only work after Fill has run.
         DA.Fill(DT)
+        Me.ViewColumn1.UseColumnTextForButtonValue = True
+        Me.ViewColumn1.Text = "View"
+        ViewColumn1.Frozen = True
         DataGridView2.DataSource = DT
 
         DataGridView2.Columns("Remarks").Width = 500
@@ -403,9 +408,6 @@ Partial Public Class frmResident
         DataGridView2.Columns("ResidentID").Width = 100
         ' Entry stays in the table but is hidden from view.
         DataGridView2.Columns("Entry").Visible = False
-        Me.ViewColumn1.UseColumnTextForButtonValue = True
-        Me.ViewColumn1.Text = "View"
-        ViewColumn1.Frozen = True
         dataCnn.Close()
         LOADING6.Kill()
     End Sub

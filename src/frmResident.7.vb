@@ -121,13 +121,6 @@ Partial Public Class frmResident
         ' Columns("...") lookups below depend on those names being in the SELECT.
         DT = New DataTable
         DA.Fill(DT)
-        dgvAdditionalInfoResident.DataSource = DT
-        dgvAdditionalInfoResident.Columns("Remarks").Width = 500
-        dgvAdditionalInfoResident.Columns("Datefiled").Width = 150
-        dgvAdditionalInfoResident.Columns("ResidentID").Width = 100
-        ' Entry stays in the table, though hidden, because the cell click handler reads it to know
-        ' which note to update or delete.
-        dgvAdditionalInfoResident.Columns("Entry").Visible = False
         ' With UseColumnTextForButtonValue each row's button shows the column Text instead of a
         ' cell value. Frozen keeps the buttons in view when the wide Remarks column scrolls.
         AdditionalEdit.UseColumnTextForButtonValue = True
@@ -139,6 +132,13 @@ Partial Public Class frmResident
         AdditionalRemove.UseColumnTextForButtonValue = True
         AdditionalRemove.Text = "Remove"
         AdditionalRemove.Frozen = True
+        dgvAdditionalInfoResident.DataSource = DT
+        dgvAdditionalInfoResident.Columns("Remarks").Width = 500
+        dgvAdditionalInfoResident.Columns("Datefiled").Width = 150
+        dgvAdditionalInfoResident.Columns("ResidentID").Width = 100
+        ' Entry stays in the table, though hidden, because the cell click handler reads it to know
+        ' which note to update or delete.
+        dgvAdditionalInfoResident.Columns("Entry").Visible = False
         dataCnn.Close()
         myproc.Kill()
     End Sub
@@ -170,6 +170,7 @@ Partial Public Class frmResident
     End Sub
 
     Private Sub dgvAdditionalInfoResident_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvAdditionalInfoResident.CellClick
+        If e.RowIndex >= 0 Then dgvAdditionalInfoResident.CurrentCell = dgvAdditionalInfoResident(e.ColumnIndex, e.RowIndex) ' Mono raises CellClick before it selects the clicked row.
 
         If frmBody.lblRole.Text = "Guest" Then
             MessageBox.Show("Please Log In to your account!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)

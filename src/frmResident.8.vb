@@ -151,6 +151,14 @@ Partial Public Class frmResident
             ' The grid is bound after Fill, and the column lookups below work only once it has the
             ' columns.
             DA.Fill(DT)
+            HouseHoldEdit_History.UseColumnTextForButtonValue = True
+            HouseHoldEdit_History.Text = "Edit"
+            ' Frozen keeps the button columns in view when the grid scrolls sideways.
+            HouseHoldEdit_History.Frozen = True
+
+            HouseHoldRemove_History.UseColumnTextForButtonValue = True
+            HouseHoldRemove_History.Text = "Remove"
+            HouseHoldRemove_History.Frozen = True
             DataGridView1.DataSource = DT
 
             DataGridView1.Columns("Remarks").Width = 500
@@ -160,14 +168,6 @@ Partial Public Class frmResident
             ' must stay in the query.
             DataGridView1.Columns("Entry").Visible = False
 
-            HouseHoldEdit_History.UseColumnTextForButtonValue = True
-            HouseHoldEdit_History.Text = "Edit"
-            ' Frozen keeps the button columns in view when the grid scrolls sideways.
-            HouseHoldEdit_History.Frozen = True
-
-            HouseHoldRemove_History.UseColumnTextForButtonValue = True
-            HouseHoldRemove_History.Text = "Remove"
-            HouseHoldRemove_History.Frozen = True
 
             dataCnn.Close()
 
@@ -201,6 +201,9 @@ Partial Public Class frmResident
             DA.SelectCommand.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
             DT = New DataTable
             DA.Fill(DT)
+            ViewhouseholdInfo.UseColumnTextForButtonValue = True
+            ViewhouseholdInfo.Text = "View"
+            ViewhouseholdInfo.Frozen = True
             DataGridView3.DataSource = DT
 
             DataGridView3.Columns("Remarks").Width = 500
@@ -209,9 +212,6 @@ Partial Public Class frmResident
             DataGridView3.Columns("Entry").Visible = False
 
 
-            ViewhouseholdInfo.UseColumnTextForButtonValue = True
-            ViewhouseholdInfo.Text = "View"
-            ViewhouseholdInfo.Frozen = True
 
             dataCnn.Close()
 
@@ -226,6 +226,7 @@ Partial Public Class frmResident
     End Sub
 
     Private Sub DataGridView1_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
+        If e.RowIndex >= 0 Then DataGridView1.CurrentCell = DataGridView1(e.ColumnIndex, e.RowIndex) ' Mono raises CellClick before it selects the clicked row.
 
         ' This runs on any cell click before the column test and assumes a row is selected.
         lblAdditonalInfoEntry.Text = DataGridView1.SelectedRows(0).Cells("Entry").Value
@@ -283,6 +284,7 @@ Partial Public Class frmResident
     End Sub
 
     Private Sub DataGridView2_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView2.CellClick
+        If e.RowIndex >= 0 Then DataGridView2.CurrentCell = DataGridView2(e.ColumnIndex, e.RowIndex) ' Mono raises CellClick before it selects the clicked row.
         If e.ColumnIndex = 0 Then
             lblRemarks.Visible = True
             Panel37.Visible = True
@@ -308,6 +310,7 @@ Partial Public Class frmResident
 
 
     Private Sub DataGridView3_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView3.CellClick
+        If e.RowIndex >= 0 Then DataGridView3.CurrentCell = DataGridView3(e.ColumnIndex, e.RowIndex) ' Mono raises CellClick before it selects the clicked row.
         If e.ColumnIndex = 0 Then
             lblHouseholdRemarks.Text = DataGridView3.SelectedRows(0).Cells("Remarks").Value
             lblHouseholdRemarks.Visible = True

@@ -45,8 +45,6 @@ Public Class frmSMS
         DA.SelectCommand.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
         DT = New DataTable
         DA.Fill(DT)
-        dgvSMSList.DataSource = DT
-
         SendSMS.UseColumnTextForButtonValue = True
         SendSMS.Text = "SEND"
         SendSMS.Frozen = True
@@ -54,6 +52,8 @@ Public Class frmSMS
         SMSRemove.UseColumnTextForButtonValue = True
         SMSRemove.Text = "REMOVE"
         SMSRemove.Frozen = True
+        dgvSMSList.DataSource = DT
+
 
     End Sub
     Sub ResidentListSearch()
@@ -68,11 +68,11 @@ Public Class frmSMS
         DA.SelectCommand.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
         DT = New DataTable
         DA.Fill(DT)
-        dgvResidentList.DataSource = DT
-
         Column1.UseColumnTextForButtonValue = True
         Column1.Text = "ADD"
         Column1.Frozen = True
+        dgvResidentList.DataSource = DT
+
         dataCnn.Close()
 
     End Sub
@@ -88,6 +88,9 @@ Public Class frmSMS
 
         DT = New DataTable
         DA.Fill(DT)
+        Column1.UseColumnTextForButtonValue = True
+        Column1.Text = "ADD"
+        Column1.Frozen = True
         dgvResidentList.DataSource = DT
 
         ' These columns exist only while officials are bound. Do not move this into the resident
@@ -104,9 +107,6 @@ Public Class frmSMS
 
         dgvResidentList.Columns("Remarks").Width = 500
 
-        Column1.UseColumnTextForButtonValue = True
-        Column1.Text = "ADD"
-        Column1.Frozen = True
         dataCnn.Close()
     End Sub
 
@@ -117,6 +117,9 @@ Public Class frmSMS
         DA.SelectCommand.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
         DT = New DataTable
         DA.Fill(DT)
+        AddToSMS.UseColumnTextForButtonValue = True
+        AddToSMS.Text = "ADD"
+        AddToSMS.Frozen = True
         dgvAnnouncementList.DataSource = DT
 
 
@@ -126,9 +129,6 @@ Public Class frmSMS
         dgvAnnouncementList.Columns("Status").Width = 100
         dgvAnnouncementList.Columns("Remarks").Width = 250
 
-        AddToSMS.UseColumnTextForButtonValue = True
-        AddToSMS.Text = "ADD"
-        AddToSMS.Frozen = True
         dataCnn.Close()
     End Sub
 
@@ -141,6 +141,7 @@ Public Class frmSMS
     End Sub
 
     Private Sub dgvAnnouncementList_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvAnnouncementList.CellClick
+        If e.RowIndex >= 0 Then dgvAnnouncementList.CurrentCell = dgvAnnouncementList(e.ColumnIndex, e.RowIndex) ' Mono raises CellClick before it selects the clicked row.
         If e.ColumnIndex = 0 Then
             Panel7.Visible = True
             ' Column 0 is the AddToSMS button column, the first one added in the designer. The
@@ -172,9 +173,10 @@ Public Class frmSMS
     Dim residentnumber As String = ""
 
     Private Sub dgvResidentList_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvResidentList.CellClick
+        If e.RowIndex >= 0 Then dgvResidentList.CurrentCell = dgvResidentList(e.ColumnIndex, e.RowIndex) ' Mono raises CellClick before it selects the clicked row.
         If e.ColumnIndex = 0 Then
-            ' Reading SelectedRows(0) relies on FullRowSelect with MultiSelect off, so the clicked
-            ' row is the selected one.
+            ' FullRowSelect with MultiSelect off keeps the clicked row, selected above, as the only
+            ' selected one.
             namename = dgvResidentList.SelectedRows(0).Cells("Name").Value
             contact = dgvResidentList.SelectedRows(0).Cells("Contact").Value
             residentnumber = dgvResidentList.SelectedRows(0).Cells("ResidentNumber").Value
@@ -215,6 +217,7 @@ Public Class frmSMS
 
     End Sub
     Private Sub dgvSMSList_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvSMSList.CellClick
+        If e.RowIndex >= 0 Then dgvSMSList.CurrentCell = dgvSMSList(e.ColumnIndex, e.RowIndex) ' Mono raises CellClick before it selects the clicked row.
         ' The entry is read on a click in any column, before the column is checked.
         entrySMS = dgvSMSList.SelectedRows(0).Cells("Entry").Value
 

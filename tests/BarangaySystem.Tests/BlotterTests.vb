@@ -59,6 +59,7 @@ Public Class BlotterTests
         Run(Sub()
                 Dim grid = Forms.frmBlotter.dgvinfo
                 Assert.True(Forms.frmBlotter.Visible)
+                Assert.True(Forms.frmBlotter.TabPage1.Visible)
                 Assert.Equal(2, grid.Rows.Count)
                 Assert.Equal("400000000000", grid.Rows(0).Cells("BlotterID").Value.ToString())
                 Assert.Equal("2", grid.Rows(0).Cells("PersonInvolve").Value.ToString())

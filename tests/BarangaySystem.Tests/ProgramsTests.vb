@@ -92,6 +92,29 @@ Public Class ProgramsTests
     End Sub
 
     <Fact>
+    Public Sub RowButtonsCaptionedAndActingOnTheClickedRowAfterAReload()
+        ResetDatabase()
+        Sql("INSERT INTO brgyprogram (ProgramTitle, ProgramDate, ProgramDetails, Status, Remarks, APPLICATION, BarangayID) VALUES ('FEEDING', '2026-12-05', 'a', 'FILED', '0', 'PROGRAM', 1), ('LIGHTS', '2026-12-06', 'b', 'FILED', '0', 'PROGRAM', 1), ('PARADE', '2026-12-07', 'c', 'FILED', '0', 'PROGRAM', 1)")
+        Start()
+        LogIn("ADMIN", "secret")
+
+        Run(Sub()
+                Forms.frmBody.txtProgram.PerformClick()
+                Dim row = Forms.frmPrograms.dgvinfo.Rows(0)
+                Assert.Equal({"VIEW", "EDIT", "REMOVE", "ADD"}, {row.Cells(0).Value, row.Cells(1).Value, row.Cells(2).Value, row.Cells(3).Value})
+            End Sub)
+        ' ADD reloads the list inside the click; the next click on the first row must act on it.
+        Answer("Yes", "OK", "Yes", "OK")
+        Run(Sub()
+                Raise(Forms.frmPrograms.dgvinfo, "OnCellClick", New DataGridViewCellEventArgs(3, 2))
+                Raise(Forms.frmPrograms.dgvinfo, "OnCellClick", New DataGridViewCellEventArgs(2, 0))
+            End Sub)
+
+        Assert.Equal("LIGHTS,PARADE", Sql("SELECT GROUP_CONCAT(ProgramTitle ORDER BY ProgramTitle) FROM brgyprogram"))
+        Assert.Equal("PARADE", Sql("SELECT GROUP_CONCAT(Purpose) FROM appointment"))
+    End Sub
+
+    <Fact>
     Public Sub A1_AnnouncementsListedOnOpenAddViewEditRemove()
         ResetDatabase()
         Sql("INSERT INTO brgyprogram (ProgramTitle, ProgramDate, ProgramDetails, Status, Remarks, APPLICATION, BarangayID) VALUES ('CLEAN UP', '2026-12-20', 'Bring brooms', 'FILED', '0', 'ANNOUNCEMENT', 1)")

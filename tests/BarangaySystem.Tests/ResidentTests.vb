@@ -93,12 +93,16 @@ Public Class ResidentTests
                 Assert.Equal("", r.txtreidencyStatus.Text)
             End Sub)
 
-        Answer("Yes", "Yes", "OK")
+        ' Edit, then the medical condition page and back to the resident's tab: the update shows the list.
+        Answer("Yes", "Yes", "Yes", "OK")
         Run(Sub()
                 Dim r = Forms.frmResident
                 Raise(r.dgvInfo2, "OnCellClick", New DataGridViewCellEventArgs(1, 0))
+                Raise(r.LinkLabel4, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(r.LinkLabel4.Links(0)))
+                r.TabControl1.SelectedTab = r.TabPage1
                 r.txtOccupation.Text = "Teacher"
                 r.btnSaveResident.PerformClick()
+                Assert.True(r.TabPage4.Visible)
             End Sub)
         Assert.Equal("Teacher", Sql("SELECT OCCUPATION FROM resident WHERE LASTNAME = 'GARCIA'"))
         Assert.Equal("MEMBER", Sql("SELECT PhilHealthType FROM resident WHERE LASTNAME = 'GARCIA'"))

@@ -173,17 +173,19 @@ Friend Module Ui
 
     ''' <summary>
     ''' Raises an event of a control as a user's act would, through its protected On... method:
-    ''' Raise(grid, "OnCellClick", New DataGridViewCellEventArgs(column, row)),
     ''' Raise(box, "OnKeyPress", New KeyPressEventArgs(ChrW(13))), Raise(link, "OnLinkClicked", ...).
-    ''' Call it inside Run.
+    ''' Raise(grid, "OnCellClick", New DataGridViewCellEventArgs(column, row)) presses and releases
+    ''' the mouse on the cell, so the grid selects and raises CellClick as Mono does for a real
+    ''' click. Call it inside Run.
     ''' </summary>
     Public Sub Raise(target As Control, method As String, args As EventArgs)
-        If TypeOf args Is DataGridViewCellEventArgs Then
+        If method = "OnCellClick" Then
             Dim cell = DirectCast(args, DataGridViewCellEventArgs)
-            Dim grid = DirectCast(target, DataGridView)
-            grid.ClearSelection()
-            grid.Rows(cell.RowIndex).Selected = True
-            grid.CurrentCell = grid.Rows(cell.RowIndex).Cells(cell.ColumnIndex)
+            Dim area = DirectCast(target, DataGridView).GetCellDisplayRectangle(cell.ColumnIndex, cell.RowIndex, False)
+            Dim press As New MouseEventArgs(MouseButtons.Left, 1, area.X + area.Width \ 2, area.Y + area.Height \ 2, 0)
+            Raise(target, "OnMouseDown", press)
+            Raise(target, "OnMouseUp", press)
+            Return
         End If
         Dim found = target.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {args.GetType()}, Nothing)
         found.Invoke(target, {args})
