@@ -28,9 +28,8 @@ Public Class Construction
 
             End If
 
-            ' The date comes from the database server's clock, not this PC. The resident table
-            ' only supplies one row, so if it is empty nothing is read and Day, Month and Year
-            ' stay unset. '%e' gives the day with no leading zero, for example 5 rather than 05.
+            ' The date comes from the database server's clock, not this PC, whether or not any table
+            ' holds rows. '%e' gives the day with no leading zero, for example 5 rather than 05.
             QUERY = "Select now()," & _
                     "concat(curdate(),' ',Curtime()) as  DDT, " & _
            "Curdate() as DD," & _
@@ -40,8 +39,7 @@ Public Class Construction
        " DATE_FORMAT(Curdate(), '%Y') as YEAR, " & _
        " DATE_FORMAT(Curdate(), '%W') as SYSDate, " & _
        "  DATE_FORMAT(Curdate(), '%M %e, %Y') as SYSDate1, " & _
-        " TIME_FORMAT(curtime(),'%H:%i:%s') as TTTIMEE " & _
-        " from `barangaydatabase`.`resident` limit 1;"
+        " TIME_FORMAT(curtime(),'%H:%i:%s') as TTTIMEE;"
 
             dataCMD = New MySqlCommand(QUERY, dataCnn)
             DR = dataCMD.ExecuteReader

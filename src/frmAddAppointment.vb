@@ -136,6 +136,8 @@ Public Class frmAddAppointment
                     ' Reloading makes the grid drop the removed row.
                     AppointmentList()
                     MessageBox.Show("Successfully Removed / Updated!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Else
+                    LD.Kill()
                 End If
             Catch ex As Exception
                 LD.Kill()

@@ -524,12 +524,18 @@ Public Class frmBlotter
 
                 If DR.Read Then
                     txtInvolveName.Text = DR.GetString("Wholenamea")
-                    ' HouseholdNumber is a form-level field. When no resident matches, it keeps
-                    ' its previous value, and the address query below uses that value.
+                    ' HouseholdNumber is a form-level field that the address query below uses.
                     HouseholdNumber = DR.GetString("householdnumber")
                     txtContact.Text = DR.GetString("contactnumber")
                     lblResidentNumber.Text = DR.GetString("residentNumber")
                     txtage.Text = DR.GetString("age")
+                Else
+                    ' A person who is not a resident takes no details of the person looked up before.
+                    HouseholdNumber = ""
+                    txtContact.Text = ""
+                    lblResidentNumber.Text = ""
+                    txtage.Text = ""
+                    txtAddress.Text = ""
                 End If
                 DR.Close()
                 dataCnn.Close()

@@ -85,9 +85,9 @@ Partial Class frmBody
                 dataCnn.Open()
             End If
 
-            ' The date comes from the database server's clock, not this machine's. If no settings
-            ' row has Entry 1, DR(0) throws and the message below is shown.
-            QUERY = "Select Now() from `barangaydatabase`.`barangaysettup` where Entry  = '1' limit 1;"
+            ' The date comes from the database server's clock, not this machine's, with or without
+            ' a settings row.
+            QUERY = "Select Now();"
             dataCMD = New MySqlCommand(QUERY, dataCnn)
             DR = dataCMD.ExecuteReader
             DR.Read()

@@ -428,6 +428,8 @@ Partial Public Class frmBody
                     txtSmart.Text = DR2.GetString("Smart")
                     txtLandLiine.Text = DR2.GetString("Landline")
                     lblContact.Text = "Globe : " & txtGlobe.Text & vbNewLine & "Smart : " & txtSmart.Text & vbNewLine & "Landline : " & txtLandLiine.Text
+                    lblbranagayname.Text = barangay_Public & " " & municipality_Public
+                    lblbranagayAddress.Text = municipality_Public & ", " & province_Public
                 End If
                 DR2.Close()
                 dataCnn2.Close()

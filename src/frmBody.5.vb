@@ -69,7 +69,7 @@ Partial Public Class frmBody
                     MessageBox.Show("Successfully Save Purok Information!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     DR2.Close()
                     dataCnn.Close()
-                    Button5.Text = "SAVE PUROK INFORMATION"
+                    Button5.Text = "ADD PUROK INFORMATION"
                     PurokList()
                     txtPurokLeader.Enabled = False
                     txtPurokName.Enabled = False
@@ -101,9 +101,8 @@ Partial Public Class frmBody
                 MessageBox.Show("Successfully Save / Update Purok Information!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 DR2.Close()
                 dataCnn.Close()
-                ' The button is left in save mode rather than add mode, so the next click goes
-                ' straight to the duplicate check and insert using whatever the fields still hold.
-                Button5.Text = "SAVE PUROK INFORMATION"
+                ' The button returns to add mode, so the next click starts a new purok.
+                Button5.Text = "ADD PUROK INFORMATION"
 
 
                 txtPurokLeader.Enabled = False

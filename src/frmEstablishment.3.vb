@@ -112,11 +112,12 @@ Partial Public Class frmEstablishment
         ElseIf e.ColumnIndex = 0 Then
             ANS = MessageBox.Show("Edit this Contact Person information?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If ANS = vbYes Then
-                ' The Name, ContactNumber and Gender cells must hold values. A DBNull cell cannot
-                ' be converted to text and throws here.
+                ' The Name, ContactNumber, Gender and Position cells must hold values. A DBNull cell
+                ' cannot be converted to text and throws here.
                 txtContactName.Text = dgvContactPerson.SelectedRows(0).Cells("Name").Value
                 txtContactContactNumber.Text = dgvContactPerson.SelectedRows(0).Cells("ContactNumber").Value
                 txtContactGender.Text = dgvContactPerson.SelectedRows(0).Cells("Gender").Value
+                txtPosition.Text = dgvContactPerson.SelectedRows(0).Cells("Position").Value
                 ' Changing the caption is the only edit-mode state set here. Nothing is written
                 ' until the button is pressed.
                 Button1.Text = "UPDATE CONTACT PERSON"

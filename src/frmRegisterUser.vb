@@ -55,7 +55,7 @@ Public Class frmRegisterUser
                     dataCnn.Open()
                 End If
 
-                QUERY = "INSERT INTO `barangaydatabase`.`Users` (Username,password, name,Active) Values  (@UserName,@password,@name,@Active)"
+                QUERY = "INSERT INTO `barangaydatabase`.`Users` (Username,password, name,Active,Role) Values  (@UserName,@password,@name,@Active,@Role)"
                 dataCMD = New MySqlCommand(QUERY, dataCnn)
                 If Panel2.Visible Then
                     With dataCMD
@@ -65,6 +65,7 @@ Public Class frmRegisterUser
                         .Parameters.Add(New MySqlParameter("@password", "123"))
                         .Parameters.Add(New MySqlParameter("@name", txtName.Text))
                         .Parameters.Add(New MySqlParameter("@Active", txtActive.Text))
+                        .Parameters.Add(New MySqlParameter("@Role", cbRole.Text))
                     End With
                 Else
                     dataCMD.Parameters.Add(New MySqlParameter("@UserName", txtUserName.Text))
@@ -72,12 +73,14 @@ Public Class frmRegisterUser
                     dataCMD.Parameters.Add(New MySqlParameter("@password", txtPassword2.Text))
                     dataCMD.Parameters.Add(New MySqlParameter("@name", txtName.Text))
                     dataCMD.Parameters.Add(New MySqlParameter("@Active", "NO"))
+                    dataCMD.Parameters.Add(New MySqlParameter("@Role", ""))
                 End If
 
 
                 DR = dataCMD.ExecuteReader
                 DR.Close()
                 dataCnn.Close()
+                If Panel2.Visible Then userNameList()
                 MessageBox.Show("Successfully Save / Update!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Me.WindowState = FormWindowState.Maximized
                 Me.BringToFront()

@@ -126,6 +126,15 @@ Public Class BlotterTests
 
         Assert.Equal("100000000000", Sql("SELECT ResidentNumber FROM blotter WHERE BlotterID = '400000000000' AND ResidentNameInvolve = @p0", Juan))
         Run(Sub() Assert.Equal(2, Forms.frmBlotter.dgvPersoninvolveList.Rows.Count))
+
+        ' A name that is not a resident's takes none of the previous person's details.
+        Run(Sub()
+                Forms.frmBlotter.txtInvolveName.Text = "SANTOS, MARK"
+                Raise(Forms.frmBlotter.txtInvolveName, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+            End Sub)
+        Answer("Yes")
+        Run(Sub() Forms.frmBlotter.Button3.PerformClick())
+        Assert.Equal("||", Sql("SELECT CONCAT(ResidentNumber, '|', ResidentAge, '|', ResidentAddress) FROM blotter WHERE ResidentNameInvolve = 'SANTOS, MARK'"))
     End Sub
 
     <Fact>

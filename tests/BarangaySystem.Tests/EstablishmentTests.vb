@@ -121,24 +121,29 @@ Public Class EstablishmentTests
                 Dim form = Forms.frmEstablishment
                 Assert.Equal("SARI STORE", form.MetroTextBox1.Text)
                 form.txtContactName.Text = "ANA CRUZ"
-                form.txtPosition.Text = "1-A"
+                form.txtPosition.Text = "MANAGER"
                 form.txtContactGender.Text = "Female"
                 form.txtContactContactNumber.Text = "09171234567"
                 form.Button1.PerformClick()
             End Sub)
         Run(Sub() Assert.Equal({"ANA CRUZ"}, Names(Forms.frmEstablishment.dgvContactPerson, "Name")))
 
+        ' Edit loads every field of the contact, the position too, over what the boxes held.
         Answer("Yes")
-        Run(Sub() Raise(Forms.frmEstablishment.dgvContactPerson, "OnCellClick", New DataGridViewCellEventArgs(0, 0)))
+        Run(Sub()
+                Forms.frmEstablishment.txtPosition.Text = "CASHIER"
+                Raise(Forms.frmEstablishment.dgvContactPerson, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+            End Sub)
         Answer("Yes", "OK")
         Run(Sub()
                 Dim form = Forms.frmEstablishment
                 Assert.Equal("09171234567", form.txtContactContactNumber.Text)
+                Assert.Equal("MANAGER", form.txtPosition.Text)
                 form.txtContactName.Text = "ANA REYES"
                 form.Button1.PerformClick()
             End Sub)
         Run(Sub() Assert.Equal({"ANA REYES"}, Names(Forms.frmEstablishment.dgvContactPerson, "Name")))
-        Assert.Equal(1L, Sql("SELECT COUNT(*) FROM personel WHERE Category = 'CONTACTPERSON' AND EstablishmentNumber = '300000000000'"))
+        Assert.Equal("MANAGER", Sql("SELECT GROUP_CONCAT(Position) FROM personel WHERE Category = 'CONTACTPERSON' AND EstablishmentNumber = '300000000000'"))
 
         Answer("Yes", "OK")
         Run(Sub() Raise(Forms.frmEstablishment.dgvContactPerson, "OnCellClick", New DataGridViewCellEventArgs(1, 0)))

@@ -71,7 +71,7 @@ Public Class MainWindowJobsTests
             End Sub)
 
         Assert.Contains("Successfully Save", Messages.Last())
-        Assert.Equal("JUAN DELA CRUZ|pw12|NO", Sql("SELECT CONCAT(Name, '|', password, '|', Active) FROM Users WHERE Username = 'JUAN'"))
+        Assert.Equal("JUAN DELA CRUZ|pw12|NO|", Sql("SELECT CONCAT(Name, '|', password, '|', Active, '|', Role) FROM Users WHERE Username = 'JUAN'"))
     End Sub
 
     <Fact>
@@ -94,14 +94,12 @@ Public Class MainWindowJobsTests
                     users.txtUserName.Text = account
                     users.txtName.Text = account & " REYES"
                     users.txtActive.Text = "YES"
+                    users.cbRole.Text = "User"
                     users.Button5.PerformClick()
                 End Sub)
         Next
-        Run(Sub()
-                Forms.frmBody.UserManagementToolStripMenuItem.PerformClick()
-                Assert.Equal({"ADMIN", "BEN", "CARL"}, Column(Forms.frmRegisterUser.dgvinfo, "Username"))
-            End Sub)
-        Assert.Equal("BEN REYES|YES|123", Sql("SELECT CONCAT(Name, '|', Active, '|', password) FROM Users WHERE Username = 'BEN'"))
+        Run(Sub() Assert.Equal({"ADMIN", "BEN", "CARL"}, Column(Forms.frmRegisterUser.dgvinfo, "Username")))
+        Assert.Equal("BEN REYES|YES|123|User", Sql("SELECT CONCAT(Name, '|', Active, '|', password, '|', Role) FROM Users WHERE Username = 'BEN'"))
 
         Answer("Yes", "OK")
         Run(Sub()
@@ -109,10 +107,10 @@ Public Class MainWindowJobsTests
                 Raise(users.dgvinfo, "OnCellClick", New DataGridViewCellEventArgs(0, 1))
                 Assert.Equal("BEN", users.txtUserName.Text)
                 users.txtName.Text = "BENJAMIN REYES"
-                users.cbRole.Text = "User"
+                users.cbRole.Text = "Administrator"
                 Raise(users.btnUpdate, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(users.btnUpdate.Links(0)))
             End Sub)
-        Assert.Equal("BENJAMIN REYES|User", Sql("SELECT CONCAT(Name, '|', Role) FROM Users WHERE Username = 'BEN'"))
+        Assert.Equal("BENJAMIN REYES|Administrator", Sql("SELECT CONCAT(Name, '|', Role) FROM Users WHERE Username = 'BEN'"))
 
         Answer("Yes", "OK")
         Run(Sub() Raise(Forms.frmRegisterUser.dgvinfo, "OnCellClick", New DataGridViewCellEventArgs(1, 2)))
@@ -267,6 +265,7 @@ Public Class MainWindowJobsTests
             End Sub)
         Assert.Contains("Successfully Add!", Messages.Last())
         Assert.Equal("1|SAN ISIDRO|0917", Sql("SELECT CONCAT(COUNT(*), '|', MAX(BarangayName), '|', MAX(Globe)) FROM barangaysettup"))
+        Run(Sub() Assert.Equal({"SAN ISIDRO BAY", "BAY, LAGUNA"}, {Forms.frmBody.lblbranagayname.Text, Forms.frmBody.lblbranagayAddress.Text}))
 
         Answer("Yes", "OK")
         Run(Sub()
@@ -354,6 +353,8 @@ Public Class MainWindowJobsTests
                 Assert.Equal({"PUROK 1"}, Column(body.dgvPurokList2, "Purok"))
             End Sub)
         Assert.Equal("ANA", Sql("SELECT Leader FROM puroklist WHERE Purok = 'PUROK 1' AND BarangayID = 1"))
+        ' After a save, and after an update, the next click starts a new purok.
+        AddPurok("PUROK 2")
 
         Answer("Yes", "Yes", "OK")
         Run(Sub()
@@ -365,6 +366,8 @@ Public Class MainWindowJobsTests
                 Assert.False(body.txtPurokLeader.Enabled)
             End Sub)
         Assert.Equal("BEN", Sql("SELECT Leader FROM puroklist WHERE Purok = 'PUROK 1'"))
+        AddPurok("PUROK 3")
+        Assert.Equal("PUROK 1,PUROK 2,PUROK 3", Sql("SELECT GROUP_CONCAT(Purok ORDER BY Purok) FROM puroklist"))
 
         Run(Sub()
                 Forms.frmBody.TabControl1.SelectedTab = Forms.frmBody.TabPage1
@@ -378,7 +381,17 @@ Public Class MainWindowJobsTests
                 Forms.frmBody.TabControl1.SelectedTab = Forms.frmBody.TabPage3
                 Raise(Forms.frmBody.dgvPurokList2, "OnCellClick", New DataGridViewCellEventArgs(2, 0))
             End Sub)
-        Assert.Equal(0L, Sql("SELECT COUNT(*) FROM puroklist"))
+        Assert.Equal("PUROK 2,PUROK 3", Sql("SELECT GROUP_CONCAT(Purok ORDER BY Purok) FROM puroklist"))
+    End Sub
+
+    Private Shared Sub AddPurok(name As String)
+        Answer("OK", "Yes", "OK")
+        Run(Sub()
+                Forms.frmBody.Button5.PerformClick()
+                Assert.True(Forms.frmBody.txtPurokName.Enabled)
+                Forms.frmBody.txtPurokName.Text = name
+                Forms.frmBody.Button5.PerformClick()
+            End Sub)
     End Sub
 
     <Fact>

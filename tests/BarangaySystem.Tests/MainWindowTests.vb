@@ -48,6 +48,8 @@ Public Class MainWindowTests
                 Assert.Equal("0", Forms.frmBody.lblVoter.Text)
                 Assert.Equal("0", Forms.frmBody.lblHouseholdCount.Text)
             End Sub)
+        Assert.Empty(Messages)
+        Assert.Equal(Sql("SELECT CURDATE()"), Database.ValidDateTime.Date)
     End Sub
 
     <Fact>
@@ -91,9 +93,8 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub CertificateShowsRequesterPurposeAndServerDate()
+    Public Sub CertificateShowsRequesterPurposeAndServerDateWithNoResidents()
         ResetDatabase()
-        Sql("INSERT INTO resident (BarangayID, Purok) VALUES ('1', 'PUROK 1')")
         Dim year As String = Sql("SELECT DATE_FORMAT(CURDATE(), '%Y')").ToString()
         Dim month As String = Sql("SELECT DATE_FORMAT(CURDATE(), '%M')").ToString()
         Start()

@@ -33,6 +33,15 @@ Public Class ProgramsTests
         If failure IsNot Nothing Then Throw New Exception("In the appointment dialog: " & failure.Message, failure)
     End Sub
 
+    ''' <summary>Whether the process is the busy splash, loading.exe, which Mono runs as mono-sgen.</summary>
+    Private Shared Function IsSplash(candidate As Process) As Boolean
+        Try
+            Return IO.File.ReadAllText("/proc/" & candidate.Id & "/cmdline").Contains("loading.exe")
+        Catch gone As IO.IOException
+            Return False
+        End Try
+    End Function
+
     Private Function Links(day As Integer) As String()
         Dim cell = Forms.frmSchedule.flDays.Controls.Cast(Of Control)().First(Function(c) CInt(c.Tag) = day)
         Return cell.Controls.OfType(Of LinkLabel)().Select(Function(l) l.Text).ToArray()
@@ -258,6 +267,10 @@ Public Class ProgramsTests
                 InAppointmentDialog(today, Sub()
                                                dialog.TabControl1.SelectedIndex = 1
                                                Assert.Equal(2, dialog.dgvinfo.Rows.Count)
+                                               ' No removes nothing and leaves no busy splash behind.
+                                               Answer("No")
+                                               Raise(dialog.dgvinfo, "OnCellClick", New DataGridViewCellEventArgs(2, 0))
+                                               Assert.All(Process.GetProcessesByName("mono-sgen").Where(AddressOf IsSplash), Sub(splash) Assert.True(splash.WaitForExit(5000)))
                                                Answer("Yes", "OK")
                                                Raise(dialog.dgvinfo, "OnCellClick", New DataGridViewCellEventArgs(2, 0))
                                                Assert.Equal(1, dialog.dgvinfo.Rows.Count)
