@@ -99,38 +99,38 @@ Partial Public Class frmEstablishment
                         ' first number, 300000000000.
                         If DR.GetString("DDD") = 0 Then
                             lblEstablishmentNumber.Text = "300000000000"
-                        ElseIf DR.GetString("DDD").Count = 1 Then
+                        ElseIf (DR.GetString("DDD") + 1).ToString.Count = 1 Then
                             ' The + binds tighter than &, so the entry is incremented before it is
-                            ' appended. For example, entry "7" (one digit) gives "30000000000" & 8
+                            ' appended. For example, entry "7" (8, one digit) gives "30000000000" & 8
                             ' = "300000000008", twelve characters.
                             lblEstablishmentNumber.Text = "30000000000" & DR.GetString("DDD") + 1
-                        ElseIf DR.GetString("DDD").Count = 2 Then
+                        ElseIf (DR.GetString("DDD") + 1).ToString.Count = 2 Then
                             ' For example, entry "42" gives "3000000000" & 43 = "300000000043".
-                            ' Each branch shortens the prefix by one zero as the entry gains a
-                            ' digit.
+                            ' Each branch shortens the prefix by one zero as the entry plus one
+                            ' gains a digit.
                             lblEstablishmentNumber.Text = "3000000000" & DR.GetString("DDD") + 1
-                        ElseIf DR.GetString("DDD").Count = 3 Then
+                        ElseIf (DR.GetString("DDD") + 1).ToString.Count = 3 Then
                             lblEstablishmentNumber.Text = "300000000" & DR.GetString("DDD") + 1
-                        ElseIf DR.GetString("DDD").Count = 4 Then
+                        ElseIf (DR.GetString("DDD") + 1).ToString.Count = 4 Then
                             lblEstablishmentNumber.Text = "30000000" & DR.GetString("DDD") + 1
-                        ElseIf DR.GetString("DDD").Count = 5 Then
+                        ElseIf (DR.GetString("DDD") + 1).ToString.Count = 5 Then
                             lblEstablishmentNumber.Text = "3000000" & DR.GetString("DDD") + 1
-                        ElseIf DR.GetString("DDD").Count = 6 Then
+                        ElseIf (DR.GetString("DDD") + 1).ToString.Count = 6 Then
                             lblEstablishmentNumber.Text = "300000" & DR.GetString("DDD") + 1
 
-                        ElseIf DR.GetString("DDD").Count = 7 Then
+                        ElseIf (DR.GetString("DDD") + 1).ToString.Count = 7 Then
                             lblEstablishmentNumber.Text = "30000" & DR.GetString("DDD") + 1
 
-                        ElseIf DR.GetString("DDD").Count = 8 Then
+                        ElseIf (DR.GetString("DDD") + 1).ToString.Count = 8 Then
                             lblEstablishmentNumber.Text = "3000" & DR.GetString("DDD") + 1
 
-                        ElseIf DR.GetString("DDD").Count = 9 Then
+                        ElseIf (DR.GetString("DDD") + 1).ToString.Count = 9 Then
                             lblEstablishmentNumber.Text = "300" & DR.GetString("DDD") + 1
-                        ElseIf DR.GetString("DDD").Count = 9 Then
+                        ElseIf (DR.GetString("DDD") + 1).ToString.Count = 9 Then
                             lblEstablishmentNumber.Text = "300" & DR.GetString("DDD") + 1
-                        ElseIf DR.GetString("DDD").Count = 10 Then
+                        ElseIf (DR.GetString("DDD") + 1).ToString.Count = 10 Then
                             lblEstablishmentNumber.Text = "30" & DR.GetString("DDD") + 1
-                        ElseIf DR.GetString("DDD").Count = 11 Then
+                        ElseIf (DR.GetString("DDD") + 1).ToString.Count = 11 Then
                             lblEstablishmentNumber.Text = "3" & DR.GetString("DDD") + 1
                         Else
                             MessageBox.Show("Maximum Number of Establishment Number have reach!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -56,34 +56,34 @@ Partial Public Class frmResident
                                 ' the base number with no increment.
                                 If DR.GetString("DDD") = 0 Then
                                     lblHouseHoldNumber.Text = "200000000000"
-                                ElseIf DR.GetString("DDD").Count = 1 Then
+                                ElseIf (DR.GetString("DDD") + 1).ToString.Count = 1 Then
                                     lblHouseHoldNumber.Text = "20000000000" & DR.GetString("DDD") + 1
 
-                                ElseIf DR.GetString("DDD").Count = 2 Then
+                                ElseIf (DR.GetString("DDD") + 1).ToString.Count = 2 Then
                                     lblHouseHoldNumber.Text = "2000000000" & DR.GetString("DDD") + 1
 
-                                ElseIf DR.GetString("DDD").Count = 3 Then
+                                ElseIf (DR.GetString("DDD") + 1).ToString.Count = 3 Then
                                     lblHouseHoldNumber.Text = "200000000" & DR.GetString("DDD") + 1
-                                ElseIf DR.GetString("DDD").Count = 4 Then
+                                ElseIf (DR.GetString("DDD") + 1).ToString.Count = 4 Then
                                     lblHouseHoldNumber.Text = "20000000" & DR.GetString("DDD") + 1
-                                ElseIf DR.GetString("DDD").Count = 5 Then
+                                ElseIf (DR.GetString("DDD") + 1).ToString.Count = 5 Then
                                     lblHouseHoldNumber.Text = "2000000" & DR.GetString("DDD") + 1
-                                ElseIf DR.GetString("DDD").Count = 6 Then
+                                ElseIf (DR.GetString("DDD") + 1).ToString.Count = 6 Then
                                     lblHouseHoldNumber.Text = "200000" & DR.GetString("DDD") + 1
-                                ElseIf DR.GetString("DDD").Count = 7 Then
+                                ElseIf (DR.GetString("DDD") + 1).ToString.Count = 7 Then
                                     lblHouseHoldNumber.Text = "20000" & DR.GetString("DDD") + 1
-                                ElseIf DR.GetString("DDD").Count = 8 Then
+                                ElseIf (DR.GetString("DDD") + 1).ToString.Count = 8 Then
                                     lblHouseHoldNumber.Text = "2000" & DR.GetString("DDD") + 1
-                                ElseIf DR.GetString("DDD").Count = 9 Then
+                                ElseIf (DR.GetString("DDD") + 1).ToString.Count = 9 Then
                                     lblHouseHoldNumber.Text = "200" & DR.GetString("DDD") + 1
-                                ElseIf DR.GetString("DDD").Count = 9 Then
+                                ElseIf (DR.GetString("DDD") + 1).ToString.Count = 9 Then
                                     lblHouseHoldNumber.Text = "200" & DR.GetString("DDD") + 1
-                                ElseIf DR.GetString("DDD").Count = 10 Then
+                                ElseIf (DR.GetString("DDD") + 1).ToString.Count = 10 Then
                                     lblHouseHoldNumber.Text = "20" & DR.GetString("DDD") + 1
-                                ElseIf DR.GetString("DDD").Count = 11 Then
+                                ElseIf (DR.GetString("DDD") + 1).ToString.Count = 11 Then
                                     lblHouseHoldNumber.Text = "2" & DR.GetString("DDD") + 1
                                 Else
-                                    ' With more than 11 digits no number is assigned. The label
+                                    ' With more than 11 digits in the entry plus one no number is assigned. The label
                                     ' keeps its previous text, and the checker and insert below
                                     ' still run with it.
                                     MessageBox.Show("Maximum Number of Household Number have reach!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -101,7 +101,7 @@ Partial Public Class frmResident
                             If DR.Read() Then
                                 ' The highest entry is turned into a 12-character resident number.
                                 ' A prefix of "1" plus zeros is padded so that prefix length plus
-                                ' digit count is 12, then the entry plus one is appended. Because
+                                ' digit count of the entry plus one is 12, then that is appended. Because
                                 ' & binds looser than +, the string entry is added to 1 as a
                                 ' number before concatenation. For example, entry "42" gives
                                 ' "1000000000" & 43 = "100000000043", and entry "7" gives
@@ -109,34 +109,34 @@ Partial Public Class frmResident
                                 ' "100000000000".
                                 If DR.GetString("DDD") = 0 Then
                                     lblResidentNumber.Text = "100000000000"
-                                ElseIf DR.GetString("DDD").Count = 1 Then
+                                ElseIf (DR.GetString("DDD") + 1).ToString.Count = 1 Then
                                     lblResidentNumber.Text = "10000000000" & DR.GetString("DDD") + 1
 
-                                ElseIf DR.GetString("DDD").Count = 2 Then
+                                ElseIf (DR.GetString("DDD") + 1).ToString.Count = 2 Then
                                     lblResidentNumber.Text = "1000000000" & DR.GetString("DDD") + 1
 
-                                ElseIf DR.GetString("DDD").Count = 3 Then
+                                ElseIf (DR.GetString("DDD") + 1).ToString.Count = 3 Then
                                     lblResidentNumber.Text = "100000000" & DR.GetString("DDD") + 1
-                                ElseIf DR.GetString("DDD").Count = 4 Then
+                                ElseIf (DR.GetString("DDD") + 1).ToString.Count = 4 Then
                                     lblResidentNumber.Text = "10000000" & DR.GetString("DDD") + 1
-                                ElseIf DR.GetString("DDD").Count = 5 Then
+                                ElseIf (DR.GetString("DDD") + 1).ToString.Count = 5 Then
                                     lblResidentNumber.Text = "1000000" & DR.GetString("DDD") + 1
-                                ElseIf DR.GetString("DDD").Count = 6 Then
+                                ElseIf (DR.GetString("DDD") + 1).ToString.Count = 6 Then
                                     lblResidentNumber.Text = "100000" & DR.GetString("DDD") + 1
-                                ElseIf DR.GetString("DDD").Count = 7 Then
+                                ElseIf (DR.GetString("DDD") + 1).ToString.Count = 7 Then
                                     lblResidentNumber.Text = "10000" & DR.GetString("DDD") + 1
-                                ElseIf DR.GetString("DDD").Count = 8 Then
+                                ElseIf (DR.GetString("DDD") + 1).ToString.Count = 8 Then
                                     lblResidentNumber.Text = "1000" & DR.GetString("DDD") + 1
-                                ElseIf DR.GetString("DDD").Count = 9 Then
+                                ElseIf (DR.GetString("DDD") + 1).ToString.Count = 9 Then
                                     lblResidentNumber.Text = "100" & DR.GetString("DDD") + 1
-                                ElseIf DR.GetString("DDD").Count = 9 Then
+                                ElseIf (DR.GetString("DDD") + 1).ToString.Count = 9 Then
                                     lblResidentNumber.Text = "100" & DR.GetString("DDD") + 1
-                                ElseIf DR.GetString("DDD").Count = 10 Then
+                                ElseIf (DR.GetString("DDD") + 1).ToString.Count = 10 Then
                                     lblResidentNumber.Text = "10" & DR.GetString("DDD") + 1
-                                ElseIf DR.GetString("DDD").Count = 11 Then
+                                ElseIf (DR.GetString("DDD") + 1).ToString.Count = 11 Then
                                     lblResidentNumber.Text = "1" & DR.GetString("DDD") + 1
                                 Else
-                                    ' With 12 or more digits in the entry, only this message is
+                                    ' With 12 or more digits in the entry plus one, only this message is
                                     ' shown. lblResidentNumber keeps whatever text it already had,
                                     ' and the steps below still run with it.
                                     MessageBox.Show("Maximum Number of Resident Number have reach!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -823,6 +823,11 @@ Partial Public Class frmResident
         End If
     End Sub
 
+    ' Mono's panel can keep its old scroll while hidden, with its bar reset to the top; each showing starts at the top.
+    Private Sub pnlAddResisdent_VisibleChanged(sender As Object, e As EventArgs) Handles pnlAddResisdent.VisibleChanged
+        If pnlAddResisdent.Visible Then pnlAddResisdent.AutoScrollPosition = New Point(0, 0)
+    End Sub
+
     Private Sub dgvFamilyMember_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvFamilyMember.CellContentClick
 
     End Sub

@@ -71,6 +71,11 @@ Public Class EstablishmentTests
                 Assert.Same(form.TabPage2, form.TabControl1.SelectedTab)
             End Sub)
         Assert.Equal("RIZAL ST", Sql("SELECT CompleteAddress FROM establishment WHERE EstablishmentNumber = '300000000000' AND BarangayID = 1"))
+
+        ' After entry 9 the next number is the tenth, still 12 digits.
+        Sql("UPDATE establishment SET Entry = 9")
+        AddEstablishment("BAKERY")
+        Assert.Equal("300000000010", Sql("SELECT EstablishmentNumber FROM establishment WHERE EstablishmentName = 'BAKERY'"))
     End Sub
 
     <Fact>

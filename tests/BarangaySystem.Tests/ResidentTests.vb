@@ -82,7 +82,11 @@ Public Class ResidentTests
         Run(Sub()
                 Dim r = Forms.frmResident
                 Assert.Equal({"GARCIA"}, Column(r.dgvInfo2, "LASTNAME"))
+                ' The entry page, scrolled down and left, shows its top again on View, its bar in step.
+                For i = 1 To 3 : Raise(r.pnlAddResisdent, "OnMouseWheel", New MouseEventArgs(MouseButtons.None, 0, 9, 9, -120)) : Next
+                r.TabControl1.SelectedTab = r.TabPage4
                 Raise(r.dgvInfo2, "OnCellClick", New DataGridViewCellEventArgs(3, 0))
+                Assert.True(r.txtLName.Parent.Top > 0 AndAlso r.pnlAddResisdent.VerticalScroll.Value = 0)
                 Assert.Equal("MARIA", r.txtGivenName.Text)
                 Assert.Equal("YES", r.TXTpwdStatus.Text)
                 Assert.Equal("MEMBER", r.txtPhilHealthType.Text)
@@ -117,6 +121,7 @@ Public Class ResidentTests
     <Fact>
     Public Sub R3_ANewBornOfAgeZeroIsSavedAsNewBorn()
         ResetDatabase()
+        Sql("INSERT INTO resident (Entry, BarangayID) VALUES (9, '2')") ' the tenth resident's number keeps 12 digits
         OpenResidents()
 
         Answer("Yes", "OK")
@@ -133,7 +138,7 @@ Public Class ResidentTests
                 r.txtResidentStatus.Text = "Active"
                 r.btnSaveResident.PerformClick()
             End Sub)
-        Assert.Equal("0 YES", Sql("SELECT CONCAT_WS(' ', AGE, NewBorn) FROM resident WHERE GIVENNAME = 'JOY'"))
+        Assert.Equal("0 YES 100000000010", Sql("SELECT CONCAT_WS(' ', AGE, NewBorn, RESIDENTNUMBER) FROM resident WHERE GIVENNAME = 'JOY'"))
     End Sub
 
     <Fact>
@@ -224,6 +229,7 @@ Public Class ResidentTests
     Public Sub H1_H2_H3_H4_H5_H6_AddSearchEditViewDeleteHousehold()
         ResetDatabase()
         Sql("INSERT INTO puroklist (BarangayID, Purok, Leader) VALUES ('1', 'PUROK 1', 'ANA')")
+        Sql("INSERT INTO household (Entry, BarangayID) VALUES (9, '2')") ' another barangay's household holds entry 9: the next number is the tenth, still 12 digits
         OpenHouseholds()
 
         Answer("Yes", "OK")
@@ -235,16 +241,16 @@ Public Class ResidentTests
                 r.txtPurok_Household.Text = "PUROK 1"
                 r.txtWaterSource.Text = "DEEP WELL"
                 r.btnHouseHold.PerformClick()
-                Assert.Equal({"200000000000"}, Column(r.dgvinfo, "HOUSEHOLDNUMBER"))
+                Assert.Equal({"200000000010"}, Column(r.dgvinfo, "HOUSEHOLDNUMBER"))
                 Assert.Equal("1", Forms.frmBody.lblHouseholdCount.Text)
                 r.txtHouseholdSearch.Text = "299999999999"
                 r.Button10.PerformClick()
                 Assert.Equal(0, r.dgvinfo.Rows.Count)
-                r.txtHouseholdSearch.Text = "200000000000"
+                r.txtHouseholdSearch.Text = "200000000010"
                 r.Button10.PerformClick()
                 Assert.Equal({"RIZAL"}, Column(r.dgvinfo, "FAMILYNAME"))
             End Sub)
-        Assert.Equal("PUROK 1 DEEP WELL", Sql("SELECT CONCAT_WS(' ', PUROK, WATERSOURCE) FROM household WHERE HOUSEHOLDNUMBER = '200000000000'"))
+        Assert.Equal("PUROK 1 DEEP WELL", Sql("SELECT CONCAT_WS(' ', PUROK, WATERSOURCE) FROM household WHERE HOUSEHOLDNUMBER = '200000000010'"))
 
         Answer("Yes", "Yes", "OK")
         Run(Sub()
@@ -254,7 +260,7 @@ Public Class ResidentTests
                 r.txtFamilyName.Text = "RIZAL MERCADO"
                 r.btnHouseHold.PerformClick()
             End Sub)
-        Assert.Equal("RIZAL MERCADO", Sql("SELECT FAMILYNAME FROM household"))
+        Assert.Equal("RIZAL MERCADO", Sql("SELECT FAMILYNAME FROM household WHERE BarangayID = 1"))
 
         Run(Sub()
                 Dim r = Forms.frmResident
@@ -267,7 +273,7 @@ Public Class ResidentTests
 
         Answer("Yes", "OK")
         Run(Sub() Raise(Forms.frmResident.dgvinfo, "OnCellClick", New DataGridViewCellEventArgs(2, 0)))
-        Assert.Equal(0L, Sql("SELECT COUNT(*) FROM household"))
+        Assert.Equal(0L, Sql("SELECT COUNT(*) FROM household WHERE BarangayID = 1"))
         Run(Sub() Assert.Equal(0, Forms.frmResident.dgvinfo.Rows.Count))
     End Sub
 
