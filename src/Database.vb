@@ -96,13 +96,13 @@ Module Database
 
                 With frmBody.pictureboxLogo
                     .Parent = frmBody.Panel1
-                    .Image = Image.FromStream(ms2)
+                    .Image = Image.FromStream(New IO.MemoryStream(byteImage))
                     .BackColor = Color.Transparent
                 End With
 
                 With frmBody.PictureBoxDashBoard
                     .Parent = frmBody.Panel30
-                    .Image = Image.FromStream(ms2)
+                    .Image = Image.FromStream(New IO.MemoryStream(byteImage))
                     .BackColor = Color.Transparent
                 End With
 
