@@ -58,10 +58,10 @@ Partial Public Class frmBody
                     Dim FileSize As UInt32
                     FileSize = mstream.Length
                     mstream.Close()
-                Catch myerror As MySqlException
+                Catch myerror As Exception
                     LoginP.Kill()
                     MessageBox.Show(myerror.Message & vbCrLf & " Error Image!")
-                    DR.Close()
+                    If DR IsNot Nothing Then DR.Close()
                     dataCnn.Close()
                     Exit Sub
                 End Try
@@ -98,7 +98,7 @@ Partial Public Class frmBody
                 LoginP.Kill()
                 MessageBox.Show("Successfully Save Barangay Official Information!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 DR2.Close()
-                dataCnn.Close()
+                dataCnn2.Close()
                 'end
                 Button2.Text = "ADD BARANGAY OFFICIAL INFORMATION"
                 ' Reloads the grid so the new row and its generated Entry appear.
@@ -145,7 +145,7 @@ Partial Public Class frmBody
                 DR2.Close()
                 ' The text fields are written before the image step, so they stay saved even if
                 ' the image update below fails.
-                dataCnn.Close()
+                dataCnn2.Close()
                 'end
                 'update image file
                 Try
@@ -169,10 +169,10 @@ Partial Public Class frmBody
                     'end
                     DR.Close()
                     dataCnn.Close()
-                Catch myerror As MySqlException
+                Catch myerror As Exception
                     LoginP.Kill()
                     MessageBox.Show(myerror.Message & vbCrLf & " Error Image!")
-                    DR.Close()
+                    If DR IsNot Nothing Then DR.Close()
                     dataCnn.Close()
                     Exit Sub
                 End Try
