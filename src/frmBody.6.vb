@@ -50,8 +50,12 @@ Partial Public Class frmBody
                 .ValidateNames = True
                 If (.ShowDialog() = System.Windows.Forms.DialogResult.OK) Then
                     Try
-                        ' Image.FromFile keeps the file open as long as this image is displayed.
+                        ' Image.FromFile keeps the file open as long as this image is displayed. The
+                        ' picture it replaces is let go, unless it is the box's own loading or error
+                        ' picture, which the box shows again on its next ImageLocation load.
+                        Dim oldImage As System.Drawing.Image = Me.PictureBox3.Image
                         Me.PictureBox3.Image = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
+                        If oldImage IsNot Nothing AndAlso oldImage IsNot Me.PictureBox3.InitialImage AndAlso oldImage IsNot Me.PictureBox3.ErrorImage Then oldImage.Dispose()
                     Catch ex As System.Exception
                         ' A file that isn't a readable image fails here and reaches the outer
                         ' handler, which shows the message. The picture keeps its previous image.
@@ -81,7 +85,9 @@ Partial Public Class frmBody
                 .ValidateNames = True
                 If (.ShowDialog() = System.Windows.Forms.DialogResult.OK) Then
                     Try
+                        Dim oldImage As System.Drawing.Image = Me.PictureBox2.Image
                         Me.PictureBox2.Image = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
+                        If oldImage IsNot Nothing AndAlso oldImage IsNot Me.PictureBox2.InitialImage AndAlso oldImage IsNot Me.PictureBox2.ErrorImage Then oldImage.Dispose()
                     Catch ex As System.Exception
                         Throw ex
                     End Try
