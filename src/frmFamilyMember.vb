@@ -58,8 +58,8 @@ Public Class frmFamilyMember
                     MessageBox.Show("Sucessfully Save / Updated!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Me.Close()
                     frmResident.houseHoldList()
-                    WindowState = FormWindowState.Maximized
-                    Me.BringToFront()
+                    frmResident.WindowState = FormWindowState.Maximized
+                    frmResident.BringToFront()
                 End If
 
 
