@@ -113,7 +113,7 @@ Partial Public Class frmResident
             DR.Close()
             dataCnn.Close()
 
-        Catch ex As MySqlException
+        Catch ex As Exception
             PF.Kill()
             MessageBox.Show(ex.Message & vbNewLine & " Error HouseHold Checker!")
             dataCnn.Close()
@@ -288,6 +288,7 @@ Partial Public Class frmResident
             FamilyMemberRemove.UseColumnTextForButtonValue = True
             FamilyMemberRemove.Text = "Remove"
             FamilyMemberRemove.Frozen = True
+            dataCnn.Close()
             dgvFamilyMember.DataSource = DT
 
 
