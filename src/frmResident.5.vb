@@ -184,24 +184,31 @@ Partial Public Class frmResident
                     LOADING1.Kill()
                 End If
                 '/HEADER CLOSE
-            ElseIf e.ColumnIndex = 2 Then
+            ElseIf e.ColumnIndex = 2 AndAlso e.RowIndex >= 0 Then
                 ANS = MessageBox.Show("Remove / Delete this Household?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 If ANS = vbYes Then
                     Dim LOADING2 As Process
                     LOADING2 = Process.Start(Application.StartupPath & "\loading.exe")
-                    If dataCnn2.State <> ConnectionState.Open Then
-                        dataCnn2.Open()
-                    End If
+                    Try
+                        If dataCnn2.State <> ConnectionState.Open Then
+                            dataCnn2.Open()
+                        End If
 
-                    ' Deletes by the Entry column of the selected row, not by household number.
-                    QUERY2 = "delete from `barangaydatabase`.`household` where entry = @ID; "
+                        ' Deletes by the Entry column of the selected row, not by household number.
+                        QUERY2 = "delete from `barangaydatabase`.`household` where entry = @ID; "
 
-                    dataCMD2 = New MySqlCommand(QUERY2, dataCnn2)
-                    dataCMD2.Parameters.Add(New MySqlParameter("@ID", dgvinfo.SelectedRows(0).Cells("ENTRY").Value))
-                    DR2 = dataCMD2.ExecuteReader
+                        dataCMD2 = New MySqlCommand(QUERY2, dataCnn2)
+                        dataCMD2.Parameters.Add(New MySqlParameter("@ID", dgvinfo.SelectedRows(0).Cells("ENTRY").Value))
+                        DR2 = dataCMD2.ExecuteReader
 
-                    DR2.Close()
-                    dataCnn2.Close()
+                        DR2.Close()
+                        dataCnn2.Close()
+                    Catch ex As MySqlException
+                        LOADING2.Kill()
+                        MessageBox.Show(ex.Message & vbNewLine & " Error Household delete!")
+                        dataCnn2.Close()
+                        Exit Sub
+                    End Try
 
                     ' The list is reloaded before the message, so the removed row is gone by the
                     ' time the user confirms.
@@ -448,7 +455,7 @@ Partial Public Class frmResident
                 Dim stream3 As System.IO.MemoryStream = New System.IO.MemoryStream(MyAnswer)
                 PictureBox3.Image = Image.FromStream(stream3)
 
-                frmFamilyMember.PictureBox3.Image = Image.FromStream(stream3)
+                frmFamilyMember.PictureBox3.Image = Image.FromStream(New System.IO.MemoryStream(MyAnswer))
             End If
             LOADING1.Kill()
             DR.Close()
