@@ -92,7 +92,6 @@ Partial Public Class frmResident
                         txtOccupation.Text = DR.GetString("OCCUPATION")
                         txtOccupationType.Text = DR.GetString("OCCUPATION_TYPE")
                         txtReligion.Text = DR.GetString("Religion")
-                        txtDweling.Text = DR.GetString("RELIGION")
                         txtindigency.Text = DR.GetString("INDIGENCY")
                         txtSector.Text = DR.GetString("SECTORAFFILIATION")
                         txtDialect.Text = DR.GetString("DIALECT")
@@ -205,6 +204,7 @@ Partial Public Class frmResident
                         txtWaterSource.Text = DR.GetString("WATERSOURCE")
                         txtWatersourceType.Text = DR.GetString("WATERSOURCE_TYPE")
                         txttoiletFacility.Text = DR.GetString("TOILETFACILITY")
+                        txtDweling.Text = DR.GetString("DWELLING")
                         ' GroupBox2 is locked only when a household row is found. Otherwise it
                         ' keeps its previous state.
                         GroupBox2.Enabled = False
@@ -435,20 +435,28 @@ Partial Public Class frmResident
 
                 ' Delete uses its own connection, command and reader (dataCnn2, dataCMD2, DR2),
                 ' separate from the shared lookup objects.
-                If dataCnn2.State <> ConnectionState.Open Then
-                    dataCnn2.Open()
-                End If
-                ' The row is deleted by its Entry key together with BarangayID, not by resident
-                ' number.
-                QUERY2 = "delete from `barangaydatabase`.`Resident` where entry = @ID and BarangayID = @BarangayID; "
-                dataCMD2 = New MySqlCommand(QUERY2, dataCnn2)
-                ' Entry comes from the selected grid row, so the grid must carry a column named
-                ' Entry.
-                dataCMD2.Parameters.Add(New MySqlParameter("@ID", dgvInfo2.SelectedRows(0).Cells("Entry").Value))
-                dataCMD2.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
-                DR2 = dataCMD2.ExecuteReader
-                DR2.Close()
-                dataCnn2.Close()
+                Try
+                    If dataCnn2.State <> ConnectionState.Open Then
+                        dataCnn2.Open()
+                    End If
+                    ' The row is deleted by its Entry key together with BarangayID, not by resident
+                    ' number.
+                    QUERY2 = "delete from `barangaydatabase`.`Resident` where entry = @ID and BarangayID = @BarangayID; "
+                    dataCMD2 = New MySqlCommand(QUERY2, dataCnn2)
+                    ' Entry comes from the selected grid row, so the grid must carry a column named
+                    ' Entry.
+                    dataCMD2.Parameters.Add(New MySqlParameter("@ID", dgvInfo2.SelectedRows(0).Cells("Entry").Value))
+                    dataCMD2.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
+                    DR2 = dataCMD2.ExecuteReader
+                    DR2.Close()
+                    dataCnn2.Close()
+                Catch ex As MySqlException
+                    loading.Kill()
+                    MessageBox.Show(ex.Message + vbNewLine + " Error Resident delete!")
+                    If DR2 IsNot Nothing Then DR2.Close()
+                    dataCnn2.Close()
+                    Exit Sub
+                End Try
 
                 ' The grid is reloaded after the delete so that the removed resident disappears
                 ' from the list.
