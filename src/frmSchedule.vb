@@ -131,7 +131,7 @@ Public Class frmSchedule
             QUERY = "SELECT AppointmentDate,Purpose,Details,Entry FROM barangaydatabase.appointment where AppointmentDate between @startDate and @endDate and BarangayID = @BarangayID order by AppointmentDate asc;"
             dataCMD = New MySqlCommand(QUERY, dataCnn)
             dataCMD.Parameters.Add(New MySqlParameter("@startDate", startDateofCurrentDate.Date.Year & "-" & startDateMonth & "-01"))
-            dataCMD.Parameters.Add(New MySqlParameter("@endDate", endDayofCurrentDate.Date.Year & "-" & endDateMonth & "-31"))
+            dataCMD.Parameters.Add(New MySqlParameter("@endDate", endDayofCurrentDate.Date.Year & "-" & endDateMonth & "-" & endDayofCurrentDate.Day))
             dataCMD.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
             DR = dataCMD.ExecuteReader
 
