@@ -53,10 +53,13 @@ Public Class frmSummon
 
             '-----------------Sending PARAMETERS END-----------------
             dataCnn.Close()
-        Catch ex As MySqlException
+        Catch ex As Exception
             MessageBox.Show(ex.Message & vbCrLf & " Error HouseHold Checker!")
+            If DR IsNot Nothing AndAlso Not DR.IsClosed Then
+                DR.Close()
+            End If
             dataCnn.Close()
-            ' Leaving here skips RefreshReport, so after a database error the viewer shows no
+            ' Leaving here skips RefreshReport, so after an error the viewer shows no
             ' report.
             Exit Sub
 
