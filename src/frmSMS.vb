@@ -174,7 +174,7 @@ Public Class frmSMS
 
     Private Sub dgvResidentList_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvResidentList.CellClick
         If e.RowIndex >= 0 Then dgvResidentList.CurrentCell = dgvResidentList(e.ColumnIndex, e.RowIndex) ' Mono raises CellClick before it selects the clicked row.
-        If e.ColumnIndex = 0 Then
+        If e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 Then
             ' FullRowSelect with MultiSelect off keeps the clicked row, selected above, as the only
             ' selected one.
             namename = dgvResidentList.SelectedRows(0).Cells("Name").Value
