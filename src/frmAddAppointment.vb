@@ -28,7 +28,7 @@ Public Class frmAddAppointment
                 dataCMD2.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
                 DR2 = dataCMD2.ExecuteReader
                 DR2.Close()
-                dataCnn.Close()
+                dataCnn2.Close()
                 LD.Kill()
                 MessageBox.Show("Successfully Save Appointment Information!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Button3.Text = "SAVE APPOINTMENT"

@@ -101,7 +101,7 @@ Public Class frmAnnouncement
                     ' The reader must be closed before the connection runs another command.
                     DR2 = dataCMD2.ExecuteReader
                     DR2.Close()
-                    dataCnn.Close()
+                    dataCnn2.Close()
                     AnnouncementList()
                     btnHouseHold.Text = "SAVE ANNOUNCEMENT"
                     TabControl1.TabPages.Remove(TabPage3)
@@ -127,7 +127,7 @@ Public Class frmAnnouncement
                     dataCMD2.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
                     DR2 = dataCMD2.ExecuteReader
                     DR2.Close()
-                    dataCnn.Close()
+                    dataCnn2.Close()
                     AnnouncementList()
                     btnHouseHold.Text = "SAVE ANNOUNCEMENT"
                     TabControl1.TabPages.Remove(TabPage3)
@@ -209,7 +209,7 @@ Public Class frmAnnouncement
                     dataCMD2.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
                     DR2 = dataCMD2.ExecuteReader
                     DR2.Close()
-                    dataCnn.Close()
+                    dataCnn2.Close()
                     p1.Kill()
                     MessageBox.Show("Successfully Save Appointment Information!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     AnnouncementList()

@@ -68,7 +68,7 @@ Partial Public Class frmBody
                     proc.Kill()
                     MessageBox.Show("Successfully Save Purok Information!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     DR2.Close()
-                    dataCnn.Close()
+                    dataCnn2.Close()
                     Button5.Text = "ADD PUROK INFORMATION"
                     PurokList()
                     txtPurokLeader.Enabled = False
@@ -100,7 +100,7 @@ Partial Public Class frmBody
                 proc.Kill()
                 MessageBox.Show("Successfully Save / Update Purok Information!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 DR2.Close()
-                dataCnn.Close()
+                dataCnn2.Close()
                 ' The button returns to add mode, so the next click starts a new purok.
                 Button5.Text = "ADD PUROK INFORMATION"
 

@@ -36,7 +36,7 @@ Public Class frmPrograms
                 DR2 = dataCMD2.ExecuteReader
                 MessageBox.Show("Successfully Save Appointment Information!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 DR2.Close()
-                dataCnn.Close()
+                dataCnn2.Close()
                 Call ProgramList()
                 ' The caption is reset so the next time the form opens it is in add mode.
                 btnHouseHold.Text = "SAVE PROGRAMS"
@@ -60,7 +60,7 @@ Public Class frmPrograms
                 DR2 = dataCMD2.ExecuteReader
                 MessageBox.Show("Successfully Save / Update Program Information!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 DR2.Close()
-                dataCnn.Close()
+                dataCnn2.Close()
                 Call ProgramList()
                 btnHouseHold.Text = "SAVE PROGRAMS"
                 TabControl1.TabPages.Remove(TabPage3)
@@ -186,7 +186,7 @@ Public Class frmPrograms
                 DR2 = dataCMD2.ExecuteReader
                 MessageBox.Show("Successfully Save Appointment Information!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 DR2.Close()
-                dataCnn.Close()
+                dataCnn2.Close()
                 Call ProgramList()
             End If
         End If
