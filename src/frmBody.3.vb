@@ -281,7 +281,7 @@ Partial Public Class frmBody
                     ms.Close()
 
                     If dataCnn.State <> ConnectionState.Open Then dataCnn.Open()
-                    ' Logo and phone numbers are written first, and on MySqlException the method
+                    ' Logo and phone numbers are written first, and on an error the method
                     ' exits. If that happens, the name, province and municipality update below
                     ' never runs.
                     QUERY = "Update barangaydatabase.barangaysettup set Logo = @ImageFile,  Globe = @Globe, Smart =@Smart, Landline= @Landline  where BarangayID = @BarangayID;"
@@ -298,10 +298,10 @@ Partial Public Class frmBody
                     DR = dataCMD.ExecuteReader
                     DR.Close()
                     dataCnn.Close()
-                Catch ex As MySqlException
+                Catch ex As Exception
                     myProcess.Kill()
                     MessageBox.Show(ex.Message & vbNewLine & " Error Image!")
-                    DR.Close()
+                    If DR IsNot Nothing Then DR.Close()
                     dataCnn.Close()
                     Exit Sub
                 End Try
@@ -382,10 +382,10 @@ Partial Public Class frmBody
                     ms.Close()
 
 
-                Catch ex As MySqlException
+                Catch ex As Exception
                     myProcess.Kill()
                     MessageBox.Show(ex.Message & vbNewLine & " Error Image!")
-                    DR.Close()
+                    If DR IsNot Nothing Then DR.Close()
                     dataCnn.Close()
                     Exit Sub
                 End Try
