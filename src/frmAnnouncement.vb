@@ -164,15 +164,22 @@ Public Class frmAnnouncement
                 ANS = MessageBox.Show("Remove / Delete this Program information filed?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 If ANS = vbYes Then
                     Dim p1 As Process = Process.Start(Application.StartupPath + "\loading.exe")
-                    If dataCnn2.State = ConnectionState.Open Then Else dataCnn2.Open()
-                    ' BarangayID scopes the delete to this office's rows.
-                    QUERY2 = "delete from `barangaydatabase`.`brgyprogram` where entry = @ID and BarangayID = @BarangayID; "
-                    dataCMD2 = New MySqlCommand(QUERY2, dataCnn2)
-                    dataCMD2.Parameters.Add(New MySqlParameter("@ID", dgvinfo.SelectedRows(0).Cells("Entry").Value))
-                    dataCMD2.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
-                    DR2 = dataCMD2.ExecuteReader
-                    DR2.Close()
-                    dataCnn2.Close()
+                    Try
+                        If dataCnn2.State = ConnectionState.Open Then Else dataCnn2.Open()
+                        ' BarangayID scopes the delete to this office's rows.
+                        QUERY2 = "delete from `barangaydatabase`.`brgyprogram` where entry = @ID and BarangayID = @BarangayID; "
+                        dataCMD2 = New MySqlCommand(QUERY2, dataCnn2)
+                        dataCMD2.Parameters.Add(New MySqlParameter("@ID", dgvinfo.SelectedRows(0).Cells("Entry").Value))
+                        dataCMD2.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
+                        DR2 = dataCMD2.ExecuteReader
+                        DR2.Close()
+                        dataCnn2.Close()
+                    Catch ex As MySqlException
+                        p1.Kill()
+                        MessageBox.Show(ex.Message & vbCrLf & " Error Program delete!")
+                        dataCnn2.Close()
+                        Exit Sub
+                    End Try
                     p1.Kill()
                     AnnouncementList()
                     MessageBox.Show("Successfully Removed / Updated!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)

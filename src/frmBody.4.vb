@@ -245,18 +245,25 @@ Partial Public Class frmBody
             ANS = MessageBox.Show("Remove / Delete this Barangay Official information?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If ANS = vbYes Then
                 Dim LoginP As Process = Process.Start(Application.StartupPath & "\loading.exe")
-                If dataCnn2.State <> ConnectionState.Open Then
-                    dataCnn2.Open()
-                End If
-                'command
-                QUERY2 = "delete from `barangaydatabase`.`officials` where entry = @ID and BarangayID = @BarangayID; "
-                dataCMD2 = New MySqlCommand(QUERY2, dataCnn2)
-                ' @ID is bound to the entry column.
-                dataCMD2.Parameters.Add(New MySqlParameter("@ID", lblEntry.Text))
-                dataCMD2.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
-                DR2 = dataCMD2.ExecuteReader
-                DR2.Close()
-                dataCnn2.Close()
+                Try
+                    If dataCnn2.State <> ConnectionState.Open Then
+                        dataCnn2.Open()
+                    End If
+                    'command
+                    QUERY2 = "delete from `barangaydatabase`.`officials` where entry = @ID and BarangayID = @BarangayID; "
+                    dataCMD2 = New MySqlCommand(QUERY2, dataCnn2)
+                    ' @ID is bound to the entry column.
+                    dataCMD2.Parameters.Add(New MySqlParameter("@ID", lblEntry.Text))
+                    dataCMD2.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
+                    DR2 = dataCMD2.ExecuteReader
+                    DR2.Close()
+                    dataCnn2.Close()
+                Catch ex As MySqlException
+                    LoginP.Kill()
+                    MessageBox.Show(ex.Message & vbCrLf & " Error Official delete!")
+                    dataCnn2.Close()
+                    Exit Sub
+                End Try
                 'end
                 'close loading
                 LoginP.Kill()
