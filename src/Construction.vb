@@ -67,6 +67,10 @@ Public Class Construction
 
         Catch ex As Exception
             MsgBox("ssasasa " & ex.Message)
+            If DR IsNot Nothing AndAlso Not DR.IsClosed Then
+                DR.Close()
+            End If
+            dataCnn.Close()
         End Try
 
         ' Runs even if the query fails, so the report still shows the requester and purpose.
