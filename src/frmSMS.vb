@@ -52,6 +52,7 @@ Public Class frmSMS
         SMSRemove.UseColumnTextForButtonValue = True
         SMSRemove.Text = "REMOVE"
         SMSRemove.Frozen = True
+        dataCnn.Close()
         dgvSMSList.DataSource = DT
 
 
