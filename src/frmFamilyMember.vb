@@ -40,12 +40,12 @@ Public Class frmFamilyMember
 
                     dataCMD = New MySqlCommand(QUERY, dataCnn)
 
-                    dataCMD.Parameters.Add(New MySqlParameter("@SelectedHouseHoldNumber", CType(lblSelectedHouseHoldNumber.Text, String)))
-                    dataCMD.Parameters.Add(New MySqlParameter("@SelectedresidentNumber", CType(lblSelectedresidentNumber.Text, String)))
-                    dataCMD.Parameters.Add(New MySqlParameter("@txtHouseholdHead", CType(txtHouseholdHead.Text, String)))
-                    dataCMD.Parameters.Add(New MySqlParameter("@txthouseholdRole", CType(txthouseholdRole.Text, String)))
-                    dataCMD.Parameters.Add(New MySqlParameter("@Familyrole", CType(txtFamilyRole.Text, String)))
-                    dataCMD.Parameters.Add(New MySqlParameter("@purok", CType(puroktoHousehold, String)))
+                    dataCMD.Parameters.Add(New MySqlParameter("@SelectedHouseHoldNumber", lblSelectedHouseHoldNumber.Text))
+                    dataCMD.Parameters.Add(New MySqlParameter("@SelectedresidentNumber", lblSelectedresidentNumber.Text))
+                    dataCMD.Parameters.Add(New MySqlParameter("@txtHouseholdHead", txtHouseholdHead.Text))
+                    dataCMD.Parameters.Add(New MySqlParameter("@txthouseholdRole", txthouseholdRole.Text))
+                    dataCMD.Parameters.Add(New MySqlParameter("@Familyrole", txtFamilyRole.Text))
+                    dataCMD.Parameters.Add(New MySqlParameter("@purok", puroktoHousehold))
                     dataCMD.Parameters.Add(New MySqlParameter("@BarangayID", CType(BarangayID, Integer)))
 
                     DR = dataCMD.ExecuteReader

@@ -31,10 +31,10 @@ Partial Public Class frmResident
                             ' shows when a note was last changed.
                             QUERY = "UPDATE barangaydatabase.additionalinfo_resident set Remarks = @info,datefiled =concat( curdate(),' ',curtime()) where RESIDENTID = @lblResidentNumber and entry = @Enrty and BarangayID = @BarangayID;"
                             dataCMD = New MySqlCommand(QUERY, dataCnn)
-                            dataCMD.Parameters.Add(New MySqlParameter("@lblResidentNumber", CType(lblAdditionalInforesidentID.Text, String)))
-                            dataCMD.Parameters.Add(New MySqlParameter("@Info", CType(txtAdditioanInfo.Text, String)))
-                            dataCMD.Parameters.Add(New MySqlParameter("@Enrty", CType(lblAdditonalInfoEntry.Text, String)))
-                            dataCMD.Parameters.Add(New MySqlParameter("@BarangayID", CType(BarangayID, String)))
+                            dataCMD.Parameters.Add(New MySqlParameter("@lblResidentNumber", lblAdditionalInforesidentID.Text))
+                            dataCMD.Parameters.Add(New MySqlParameter("@Info", txtAdditioanInfo.Text))
+                            dataCMD.Parameters.Add(New MySqlParameter("@Enrty", lblAdditonalInfoEntry.Text))
+                            dataCMD.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
                             ' The statement runs through a reader that is closed at once. The
                             ' connection allows one open reader at a time, so it must be closed
                             ' before the list refresh reuses dataCnn.
@@ -77,10 +77,10 @@ Partial Public Class frmResident
                             ' the current BarangayID.
                             QUERY = "insert into barangaydatabase.additionalinfo_resident (Datefiled, Remarks, ResidentID, category, BarangayID) values (concat(curdate(),' ',curtime()),@Info,@lblResidentNumber,@Category, @BarangayID);"
                             dataCMD = New MySqlCommand(QUERY, dataCnn)
-                            dataCMD.Parameters.Add(New MySqlParameter("@Info", CType(txtAdditioanInfo.Text, String)))
-                            dataCMD.Parameters.Add(New MySqlParameter("@lblResidentNumber", CType(lblAdditionalInforesidentID.Text, String)))
-                            dataCMD.Parameters.Add(New MySqlParameter("@Category", CType(txtCategory.Text, String)))
-                            dataCMD.Parameters.Add(New MySqlParameter("@BarangayID", CType(BarangayID, String)))
+                            dataCMD.Parameters.Add(New MySqlParameter("@Info", txtAdditioanInfo.Text))
+                            dataCMD.Parameters.Add(New MySqlParameter("@lblResidentNumber", lblAdditionalInforesidentID.Text))
+                            dataCMD.Parameters.Add(New MySqlParameter("@Category", txtCategory.Text))
+                            dataCMD.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
                             DR = dataCMD.ExecuteReader
                             DR.Close()
                             dataCnn.Close()
@@ -115,8 +115,8 @@ Partial Public Class frmResident
         ' BarangayID.
         QUERY = "SELECT ResidentID, Datefiled, Remarks, Entry from `barangaydatabase`.`additionalinfo_resident`  where residentID = @ResidentNumber and BarangayID= @BarangayID order by entry desc;"
         DA = New MySqlDataAdapter(QUERY, dataCnn)
-        DA.SelectCommand.Parameters.Add(New MySqlParameter("@ResidentNumber", CType(lblAdditionalInforesidentID.Text, String)))
-        DA.SelectCommand.Parameters.Add(New MySqlParameter("@BarangayID", CType(BarangayID, String)))
+        DA.SelectCommand.Parameters.Add(New MySqlParameter("@ResidentNumber", lblAdditionalInforesidentID.Text))
+        DA.SelectCommand.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
         ' The table is bound after it is filled, so the grid creates its columns from it. The
         ' Columns("...") lookups below depend on those names being in the SELECT.
         DT = New DataTable
@@ -211,7 +211,7 @@ Partial Public Class frmResident
                         QUERY = "Delete from barangaydatabase.additionalinfo_resident where entry  = @Entry and BarangayID = @BarangayID;"
                         dataCMD = New MySqlCommand(QUERY, dataCnn)
                         dataCMD.Parameters.Add(New MySqlParameter("@Entry", dgvAdditionalInfoResident.SelectedRows(0).Cells("Entry").Value))
-                        dataCMD.Parameters.Add(New MySqlParameter("@BarangayID", CType(BarangayID, String)))
+                        dataCMD.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
                         DR = dataCMD.ExecuteReader
                         DR.Close()
                         dataCnn.Close()
@@ -288,8 +288,8 @@ Partial Public Class frmResident
                     If Not dataCnn.State = ConnectionState.Open Then dataCnn.Open()
                     QUERY = "SELECT Entry, RESIDENTNUMBER, LASTNAME, GIVENNAME, MIDDLENAME, SUFFIX, GENDER, BIRTHPLACE, BIRTHDATE, AGE,  CONTACTNUMBER, EDUCATTAINMENT, CIVILSTATUS, NATIONALITY, TYPEOFMARRIAGE, OCCUPATION, OCCUPATION_TYPE,  RELIGION, INDIGENCY, SECTORAFFILIATION, DIALECT, VOTER, VACCINATED, VACCINE, MEMBER_4PS, ETHNICITY,  CANCERPATIENT, TYPEOFCANCER, DIABETIC, TUBERCULOSIS, DIALYSIS, HYPERTENSION, TYPEOFDISABILITY,  HOUSEHOLDNUMBER, HEADOFTHEFAMILY,  GUARDIANNAME,GUARDIANCONTACT,FLOOR(DATEDIFF(CURRENT_DATE, BIRTHDATE) / 365) AS age11,  FamilyPlanningMethod , FamilyPlanningStatus, EducationalStatus, Pregnant, NewBorn, ResidentStatus,Status,  Philhealth, PhilhelathNumber, PhilHealthType, PhilHealthCateg,  MiGrant, MiGrantMunicipality, MiGrantProvince, MiGrantCountry ,  PhilhealthDependent, PwdStatus, Smoker, Drinker, Drinker5Months, Number4Ps, SchoolName, Weight, NutritionStatus  FROM barangaydatabase.resident where RESIDENTNUMBER = @lblResidentNumber and BarangayID = @BarangayID;"
                     dataCMD = New MySqlCommand(QUERY, dataCnn)
-                    dataCMD.Parameters.Add(New MySqlParameter("@lblResidentNumber", CType(lblResidentNumber.Text, String)))
-                    dataCMD.Parameters.Add(New MySqlParameter("@BarangayID", CType(BarangayID, String)))
+                    dataCMD.Parameters.Add(New MySqlParameter("@lblResidentNumber", lblResidentNumber.Text))
+                    dataCMD.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
                     DR = dataCMD.ExecuteReader
                     ' If no resident matches, the profile fields keep whatever they showed before.
                     If DR.Read Then
@@ -386,8 +386,8 @@ Partial Public Class frmResident
                     If Not dataCnn.State = ConnectionState.Open Then dataCnn.Open()
                     QUERY = "SELECT ENTRY, HOUSEHOLDNUMBER, FAMILYNAME, HOUSENUMBER, PUROK, BARANGAY, MUNICIPALITY, PROVINCE,  SUBDIVISIONNAME, PHASE, BLOCK, LOT, WATERSOURCE, WATERSOURCE_TYPE, TOILETFACILITY,  DWELLING, SEPTICTANK, TENUREHOUSING, ACCESSTOCOMMUNITY, LIGHTSOURCE, FUELSOURCE FROM  barangaydatabase.household where householdnumber = @lblHouseHoldNumberCheck and BarangayID = @BarangayID;"
                     dataCMD = New MySqlCommand(QUERY, dataCnn)
-                    dataCMD.Parameters.Add(New MySqlParameter("@lblHouseHoldNumberCheck", CType(housholdNumber, String)))
-                    dataCMD.Parameters.Add(New MySqlParameter("@BarangayID", CType(BarangayID, String)))
+                    dataCMD.Parameters.Add(New MySqlParameter("@lblHouseHoldNumberCheck", housholdNumber))
+                    dataCMD.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
                     DR = dataCMD.ExecuteReader
                     ' Address fields load only when a household row matches, and GroupBox2 is
                     ' disabled only in that case.
