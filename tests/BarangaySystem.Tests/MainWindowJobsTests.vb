@@ -285,7 +285,7 @@ Public Class MainWindowJobsTests
     <Fact>
     Public Sub M10_OfficialsAddViewEditRemoveWithPhoto()
         ResetDatabase()
-        Dim photo As String = IO.Path.Combine(IO.Path.GetTempPath(), "issue3-official.png")
+        Dim photo As String = IO.Path.Combine(IO.Path.GetTempPath(), "official-photo.png")
         Using picture As New Drawing.Bitmap(37, 23)
             picture.Save(photo, Drawing.Imaging.ImageFormat.Png)
         End Using
