@@ -277,7 +277,6 @@ Partial Public Class frmBody
                     ' in. PictureBox2 must hold an image at this point.
                     PictureBox2.Image.Save(ms, System.Drawing.Imaging.ImageFormat.Jpeg)
                     arrImage = ms.GetBuffer
-                    Dim bytearraylength As UInt32 = ms.Length
                     ms.Close()
 
                     If dataCnn.State <> ConnectionState.Open Then dataCnn.Open()
@@ -378,7 +377,6 @@ Partial Public Class frmBody
                     ' The image bytes are prepared before the insert so the logo is stored with
                     ' the new row.
                     arrImage = ms.GetBuffer
-                    Dim bytearraylength As UInt32 = ms.Length
                     ms.Close()
 
 

@@ -55,8 +55,6 @@ Partial Public Class frmBody
                     ' The picture is always re-encoded as JPEG, whatever format it was loaded in.
                     Me.PictureBox3.Image.Save(mstream, System.Drawing.Imaging.ImageFormat.Jpeg)
                     arrImage = mstream.GetBuffer()
-                    Dim FileSize As UInt32
-                    FileSize = mstream.Length
                     mstream.Close()
                 Catch myerror As Exception
                     LoginP.Kill()
@@ -152,8 +150,6 @@ Partial Public Class frmBody
                     Dim mstream As New System.IO.MemoryStream()
                     Me.PictureBox3.Image.Save(mstream, System.Drawing.Imaging.ImageFormat.Jpeg)
                     arrImage = mstream.GetBuffer()
-                    Dim FileSize As UInt32
-                    FileSize = mstream.Length
                     mstream.Close()
                     'save image file
                     If dataCnn.State <> ConnectionState.Open Then

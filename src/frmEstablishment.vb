@@ -16,7 +16,6 @@ Partial Public Class frmEstablishment
         dgvOwner.AlternatingRowsDefaultCellStyle.BackColor = Color.Honeydew
         dgvOwner.RowTemplate.Height = 35
         EstablishmentList()
-        Dim sys As Color
 
     End Sub
     ''' <summary>
