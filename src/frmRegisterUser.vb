@@ -48,7 +48,7 @@ Public Class frmRegisterUser
         
 
         ANS = MessageBox.Show("Save this User?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-        If ANS = 6 Then
+        If ANS = vbYes Then
             Try
 
                 If dataCnn.State <> ConnectionState.Open Then
@@ -160,7 +160,7 @@ Public Class frmRegisterUser
             If frmBody.lblRole.Text = "Administrator" Then
                 btnUpdate.Visible = False
                 ANS = MessageBox.Show("Remove this User Information?", "System advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-                If ANS = 6 Then
+                If ANS = vbYes Then
                     If dataCnn2.State <> ConnectionState.Open Then
                         dataCnn2.Open()
                     End If
@@ -189,7 +189,7 @@ Public Class frmRegisterUser
     Private Sub btnUpdate_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles btnUpdate.LinkClicked
         If frmBody.lblRole.Text = "Administrator" Then
             ANS = MessageBox.Show("Edit this User Name information?", "System advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-            If ANS = 6 Then
+            If ANS = vbYes Then
                 If dataCnn2.State <> ConnectionState.Open Then
                     dataCnn2.Open()
                 End If
