@@ -48,7 +48,7 @@ Partial Public Class frmBody
             If ANS = vbYes Then
                 ' The loading indicator starts before any database work, and each path after this
                 ' point kills it before showing a message.
-                Dim LoginP As Process = Process.Start(Application.StartupPath & "\loading.exe")
+                Dim LOADING As Process = Process.Start(Application.StartupPath & "\loading.exe")
                 'save image file
                 Try
                     Dim mstream As New System.IO.MemoryStream()
@@ -57,7 +57,7 @@ Partial Public Class frmBody
                     arrImage = mstream.GetBuffer()
                     mstream.Close()
                 Catch myerror As Exception
-                    LoginP.Kill()
+                    LOADING.Kill()
                     MessageBox.Show(myerror.Message & vbCrLf & " Error Image!")
                     If DR IsNot Nothing Then DR.Close()
                     dataCnn.Close()
@@ -93,7 +93,7 @@ Partial Public Class frmBody
                 DR2 = dataCMD2.ExecuteReader
                 'end
                 'close loading
-                LoginP.Kill()
+                LOADING.Kill()
                 MessageBox.Show("Successfully Save Barangay Official Information!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 DR2.Close()
                 dataCnn2.Close()
@@ -119,7 +119,7 @@ Partial Public Class frmBody
         ElseIf Button2.Text = "UPDATE BARANGAY OFFICIAL INFORMATION" Then
             ANS = MessageBox.Show("Update this Barangay Official Information?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If ANS = vbYes Then
-                Dim LoginP As Process = Process.Start(Application.StartupPath & "\loading.exe")
+                Dim LOADING As Process = Process.Start(Application.StartupPath & "\loading.exe")
                 If dataCnn2.State <> ConnectionState.Open Then
                     dataCnn2.Open()
                 End If
@@ -166,7 +166,7 @@ Partial Public Class frmBody
                     DR.Close()
                     dataCnn.Close()
                 Catch myerror As Exception
-                    LoginP.Kill()
+                    LOADING.Kill()
                     MessageBox.Show(myerror.Message & vbCrLf & " Error Image!")
                     If DR IsNot Nothing Then DR.Close()
                     dataCnn.Close()
@@ -174,7 +174,7 @@ Partial Public Class frmBody
                 End Try
                 'end
                 'close loading
-                LoginP.Kill()
+                LOADING.Kill()
                 MessageBox.Show("Successfully Save / Update Barangay Official Information!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Button2.Text = "ADD BARANGAY OFFICIAL INFORMATION"
                 txtOfficialContact.Enabled = False
@@ -240,7 +240,7 @@ Partial Public Class frmBody
         ElseIf e.ColumnIndex = 2 AndAlso e.RowIndex >= 0 Then
             ANS = MessageBox.Show("Remove / Delete this Barangay Official information?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If ANS = vbYes Then
-                Dim LoginP As Process = Process.Start(Application.StartupPath & "\loading.exe")
+                Dim LOADING As Process = Process.Start(Application.StartupPath & "\loading.exe")
                 Try
                     If dataCnn2.State <> ConnectionState.Open Then
                         dataCnn2.Open()
@@ -255,14 +255,14 @@ Partial Public Class frmBody
                     DR2.Close()
                     dataCnn2.Close()
                 Catch ex As MySqlException
-                    LoginP.Kill()
+                    LOADING.Kill()
                     MessageBox.Show(ex.Message & vbCrLf & " Error Official delete!")
                     dataCnn2.Close()
                     Exit Sub
                 End Try
                 'end
                 'close loading
-                LoginP.Kill()
+                LOADING.Kill()
                 'end
                 Call BrgyOfficialList()
                 MessageBox.Show("Successfully Removed / Updated!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)

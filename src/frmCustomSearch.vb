@@ -125,11 +125,10 @@ Public Class frmCustomSearch
 
     End Sub
     ''' <summary>
-    ''' CLICKSSSS names the filter group and CLICKSSSS2 the choice within it. Both are set in
-    ''' TreeView1_AfterSelect just before the matching query sub is called.
+    ''' Both are set in TreeView1_AfterSelect just before the matching query sub is called.
     ''' </summary>
-    Dim CLICKSSSS As String
-    Dim CLICKSSSS2 As String
+    Dim filterGroup As String
+    Dim filterChoice As String
     Dim fromAge As String
     Dim toage As String
     ''' <summary>
@@ -149,24 +148,24 @@ Public Class frmCustomSearch
         Try
 
             ' The bands are 0-17, 18-59 and 60+, so every whole age falls in exactly one of them.
-            If CLICKSSSS = "PARENT1" And CLICKSSSS2 = "2" Then
+            If filterGroup = "PARENT1" And filterChoice = "2" Then
 
                 addsql = "and FLOOR(DATEDIFF(CURRENT_DATE, R.BIRTHDATE) / 365) >= 18 and FLOOR(DATEDIFF(CURRENT_DATE, R.BIRTHDATE) / 365) <= 59"
 
-            ElseIf CLICKSSSS = "PARENT1" And CLICKSSSS2 = "1" Then
+            ElseIf filterGroup = "PARENT1" And filterChoice = "1" Then
 
                 addsql = "and FLOOR(DATEDIFF(CURRENT_DATE, R.BIRTHDATE) / 365) >= 0 and FLOOR(DATEDIFF(CURRENT_DATE, R.BIRTHDATE) / 365) <= 17"
 
-            ElseIf CLICKSSSS = "PARENT1" And CLICKSSSS2 = "3" Then
+            ElseIf filterGroup = "PARENT1" And filterChoice = "3" Then
 
                 addsql = "and FLOOR(DATEDIFF(CURRENT_DATE, R.BIRTHDATE) / 365) >= 60 "
 
-            ElseIf CLICKSSSS = "CHILD-C" And CLICKSSSS2 = "4" Then
+            ElseIf filterGroup = "CHILD-C" And filterChoice = "4" Then
 
                 ' The bounds are inclusive. From 20 to 30 returns ages 20 through 30.
                 addsql = "and FLOOR(DATEDIFF(CURRENT_DATE, R.BIRTHDATE) / 365) >= @FromAge and FLOOR(DATEDIFF(CURRENT_DATE, R.BIRTHDATE) / 365) <= @ToAge"
 
-            ElseIf CLICKSSSS = "PARENT" And CLICKSSSS2 = "ALLAGE" Then
+            ElseIf filterGroup = "PARENT" And filterChoice = "ALLAGE" Then
 
                 ' ALL AGE adds no condition, so only the BarangayID filter applies.
                 addsql = ""
@@ -221,29 +220,29 @@ Public Class frmCustomSearch
 
         Try
 
-            If CLICKSSSS = "NUTRITION" And CLICKSSSS2 = "1" Then
+            If filterGroup = "NUTRITION" And filterChoice = "1" Then
 
                 ' These literals must equal the stored NutritionStatus values exactly, or the
                 ' filter returns no rows.
                 addsql = "and NutritionStatus = 'HEALTHY WEIGHT'"
 
-            ElseIf CLICKSSSS = "NUTRITION" And CLICKSSSS2 = "2" Then
+            ElseIf filterGroup = "NUTRITION" And filterChoice = "2" Then
 
                 addsql = "and NutritionStatus = 'UNDERWEIGHT'"
 
-            ElseIf CLICKSSSS = "NUTRITION" And CLICKSSSS2 = "3" Then
+            ElseIf filterGroup = "NUTRITION" And filterChoice = "3" Then
 
                 addsql = "and NutritionStatus = 'MALNOURISHED'"
 
-            ElseIf CLICKSSSS = "NUTRITION" And CLICKSSSS2 = "4" Then
+            ElseIf filterGroup = "NUTRITION" And filterChoice = "4" Then
 
                 addsql = "and NutritionStatus = 'OVERWEIGHT'"
 
-            ElseIf CLICKSSSS = "NUTRITION" And CLICKSSSS2 = "5" Then
+            ElseIf filterGroup = "NUTRITION" And filterChoice = "5" Then
 
                 addsql = "and NutritionStatus = 'OBESITY'"
 
-            ElseIf CLICKSSSS = "NUTRITION" And CLICKSSSS2 = "6" Then
+            ElseIf filterGroup = "NUTRITION" And filterChoice = "6" Then
 
                 addsql = ""
 
@@ -291,15 +290,15 @@ Public Class frmCustomSearch
 
         Try
 
-            If CLICKSSSS = "GENDER" And CLICKSSSS2 = "1" Then
+            If filterGroup = "GENDER" And filterChoice = "1" Then
 
                 addsql = "and GENDER = 'MALE'"
 
-            ElseIf CLICKSSSS = "GENDER" And CLICKSSSS2 = "2" Then
+            ElseIf filterGroup = "GENDER" And filterChoice = "2" Then
 
                 addsql = "and GENDER = 'FEMALE'"
 
-            ElseIf CLICKSSSS = "GENDER" And CLICKSSSS2 = "ALLGENDER" Then
+            ElseIf filterGroup = "GENDER" And filterChoice = "ALLGENDER" Then
 
                 addsql = ""
 
@@ -357,24 +356,24 @@ Public Class frmCustomSearch
             If e.Node.Parent.GetType Is GetType(TreeNode) Then
 
                 ' Every named child below overwrites this value before its query runs.
-                CLICKSSSS = "CHILD"
+                filterGroup = "CHILD"
 
                 If TreeView1.SelectedNode.Text = "Youth (0-17)" Then
-                    CLICKSSSS = "PARENT1"
-                    CLICKSSSS2 = "1"
+                    filterGroup = "PARENT1"
+                    filterChoice = "1"
                     AgeAge()
                 ElseIf TreeView1.SelectedNode.Text = "Adult (18-59)" Then
-                    CLICKSSSS = "PARENT1"
-                    CLICKSSSS2 = "2"
+                    filterGroup = "PARENT1"
+                    filterChoice = "2"
                     AgeAge()
                 ElseIf TreeView1.SelectedNode.Text = "Senior (60+)" Then
-                    CLICKSSSS = "PARENT1"
-                    CLICKSSSS2 = "3"
+                    filterGroup = "PARENT1"
+                    filterChoice = "3"
                     AgeAge()
 
                 ElseIf TreeView1.SelectedNode.Text = "Custom Age" Then
-                    CLICKSSSS = "CHILD-C"
-                    CLICKSSSS2 = "4"
+                    filterGroup = "CHILD-C"
+                    filterChoice = "4"
 
                     ' Both bounds are asked for on each selection of Custom Age, with 0 offered as
                     ' the default.
@@ -384,45 +383,45 @@ Public Class frmCustomSearch
                     AgeAge()
 
                 ElseIf TreeView1.SelectedNode.Text = "ALL AGE" Then
-                    CLICKSSSS = "PARENT"
-                    CLICKSSSS2 = "ALLAGE"
+                    filterGroup = "PARENT"
+                    filterChoice = "ALLAGE"
                     AgeAge()
                 ElseIf TreeView1.SelectedNode.Text = "ALL GENDER" Then
-                    CLICKSSSS = "GENDER"
-                    CLICKSSSS2 = "ALLGENDER"
+                    filterGroup = "GENDER"
+                    filterChoice = "ALLGENDER"
                     GenderGender()
                 ElseIf TreeView1.SelectedNode.Text = "MALE" Then
-                    CLICKSSSS = "GENDER"
-                    CLICKSSSS2 = "1"
+                    filterGroup = "GENDER"
+                    filterChoice = "1"
                     GenderGender()
                 ElseIf TreeView1.SelectedNode.Text = "FEMALE" Then
-                    CLICKSSSS = "GENDER"
-                    CLICKSSSS2 = "2"
+                    filterGroup = "GENDER"
+                    filterChoice = "2"
                     GenderGender()
 
                 ElseIf TreeView1.SelectedNode.Text = "ALL NUTRITION" Then
-                    CLICKSSSS = "NUTRITION"
-                    CLICKSSSS2 = "6"
+                    filterGroup = "NUTRITION"
+                    filterChoice = "6"
                     NutritionNutrition()
                 ElseIf TreeView1.SelectedNode.Text = "HEALTHY WEIGHT" Then
-                    CLICKSSSS = "NUTRITION"
-                    CLICKSSSS2 = "1"
+                    filterGroup = "NUTRITION"
+                    filterChoice = "1"
                     NutritionNutrition()
                 ElseIf TreeView1.SelectedNode.Text = "UNDERWEIGHT" Then
-                    CLICKSSSS = "NUTRITION"
-                    CLICKSSSS2 = "2"
+                    filterGroup = "NUTRITION"
+                    filterChoice = "2"
                     NutritionNutrition()
                 ElseIf TreeView1.SelectedNode.Text = "MALNOURISHED" Then
-                    CLICKSSSS = "NUTRITION"
-                    CLICKSSSS2 = "3"
+                    filterGroup = "NUTRITION"
+                    filterChoice = "3"
                     NutritionNutrition()
                 ElseIf TreeView1.SelectedNode.Text = "OVERWEIGHT" Then
-                    CLICKSSSS = "NUTRITION"
-                    CLICKSSSS2 = "4"
+                    filterGroup = "NUTRITION"
+                    filterChoice = "4"
                     NutritionNutrition()
                 ElseIf TreeView1.SelectedNode.Text = "OBESITY" Then
-                    CLICKSSSS = "NUTRITION"
-                    CLICKSSSS2 = "5"
+                    filterGroup = "NUTRITION"
+                    filterChoice = "5"
                     NutritionNutrition()
 
                 End If
@@ -430,7 +429,7 @@ Public Class frmCustomSearch
             End If
         Else
             ' Only the group is recorded. A filter runs once a child node is chosen.
-            CLICKSSSS = "PARENT"
+            filterGroup = "PARENT"
 
         End If
 

@@ -438,24 +438,24 @@ Partial Public Class frmResident
 
             Dim da As MySqlDataAdapter = New MySqlDataAdapter(dataCMD)
 
-            Dim idasks As DataTable = New DataTable()
-            da.Fill(idasks)
+            Dim imageTable As DataTable = New DataTable()
+            da.Fill(imageTable)
 
             ' Needs at least one row: an unknown resident number or another BarangayID leaves the
             ' table empty, and this index throws. A NULL image arrives as an empty array and takes
             ' the default picture.
-            Dim MyAnswer As Byte() = idasks(0)(0)
+            Dim imageBytes As Byte() = imageTable(0)(0)
 
-            If MyAnswer.Length = 0 Then
+            If imageBytes.Length = 0 Then
                 PictureBox3.ImageLocation = Application.StartupPath & "/Images/Images.png"
             Else
 
                 ' GDI+ needs the stream kept open for as long as the Image built from it is in
                 ' use, so it is not disposed here.
-                Dim stream3 As System.IO.MemoryStream = New System.IO.MemoryStream(MyAnswer)
+                Dim stream3 As System.IO.MemoryStream = New System.IO.MemoryStream(imageBytes)
                 PictureBox3.Image = Image.FromStream(stream3)
 
-                frmFamilyMember.PictureBox3.Image = Image.FromStream(New System.IO.MemoryStream(MyAnswer))
+                frmFamilyMember.PictureBox3.Image = Image.FromStream(New System.IO.MemoryStream(imageBytes))
             End If
             LOADING1.Kill()
             DR.Close()

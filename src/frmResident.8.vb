@@ -29,10 +29,10 @@ Partial Public Class frmResident
 
                     If ANS = vbYes Then
 
-                        Dim frm89 As Process
+                        Dim loading As Process
                         ' loading.exe runs as a separate process. It is killed both on success and
                         ' on a MySqlException.
-                        frm89 = Process.Start(Application.StartupPath & "\loading.exe")
+                        loading = Process.Start(Application.StartupPath & "\loading.exe")
 
                         Try
 
@@ -73,14 +73,14 @@ Partial Public Class frmResident
                         Catch exp As MySqlException
                             ' The loading process is killed before the message box so the error
                             ' stays visible. Exit Sub skips the second Kill after End Try.
-                            frm89.Kill()
+                            loading.Kill()
                             MessageBox.Show(exp.Message & vbNewLine & " Error Resident Additonal Edit!")
                             DR.Close()
                             dataCnn.Close()
                             Exit Sub
 
                         End Try
-                        frm89.Kill()
+                        loading.Kill()
                     End If
 
                 ElseIf Button6.Text = "SAVE HOUSEHOLD INFORMATION" Then
@@ -88,8 +88,8 @@ Partial Public Class frmResident
                     ANS = MessageBox.Show("Add this Houshold Information about this Household?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
                     If ANS = vbYes Then
-                        Dim frm89 As Process
-                        frm89 = Process.Start(Application.StartupPath & "\loading.exe")
+                        Dim loading As Process
+                        loading = Process.Start(Application.StartupPath & "\loading.exe")
 
                         Try
 
@@ -116,13 +116,13 @@ Partial Public Class frmResident
                             Me.BringToFront()
 
                         Catch exp As MySqlException
-                            frm89.Kill()
+                            loading.Kill()
                             DR.Close()
                             MessageBox.Show(exp.Message & vbNewLine & " Error household history Additonal Save!")
                             dataCnn.Close()
                             Exit Sub
                         End Try
-                        frm89.Kill()
+                        loading.Kill()
                     Else
 
                     End If
@@ -134,8 +134,8 @@ Partial Public Class frmResident
     End Sub
 
     Sub HouseHoldAdditionalInfoList()
-        Dim frm89 As Process
-        frm89 = Process.Start(Application.StartupPath & "\loading.exe")
+        Dim loading As Process
+        loading = Process.Start(Application.StartupPath & "\loading.exe")
 
         Try
 
@@ -172,13 +172,13 @@ Partial Public Class frmResident
             dataCnn.Close()
 
         Catch exp As MySqlException
-            frm89.Kill()
+            loading.Kill()
             DR.Close()
             MessageBox.Show(exp.Message & vbNewLine & " Error household history Additonal Save!")
             dataCnn.Close()
             Exit Sub
         End Try
-        frm89.Kill()
+        loading.Kill()
     End Sub
 
     ''' <summary>
@@ -186,8 +186,8 @@ Partial Public Class frmResident
     ''' shown read-only in DataGridView3 with a View button.
     ''' </summary>
     Sub HouseHoldAdditionalInfoList2()
-        Dim frm89 As Process
-        frm89 = Process.Start(Application.StartupPath & "\loading.exe")
+        Dim loading As Process
+        loading = Process.Start(Application.StartupPath & "\loading.exe")
 
         Try
 
@@ -216,13 +216,13 @@ Partial Public Class frmResident
             dataCnn.Close()
 
         Catch exp As MySqlException
-            frm89.Kill()
+            loading.Kill()
             DR.Close()
             MessageBox.Show(exp.Message & vbNewLine & " Error household history Additonal Save!")
             dataCnn.Close()
             Exit Sub
         End Try
-        frm89.Kill()
+        loading.Kill()
     End Sub
 
     Private Sub DataGridView1_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
@@ -245,8 +245,8 @@ Partial Public Class frmResident
             ANS = MessageBox.Show("Remove this Household Information?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If ANS = vbYes Then
 
-                Dim frm89 As Process
-                frm89 = Process.Start(Application.StartupPath & "\loading.exe")
+                Dim loading As Process
+                loading = Process.Start(Application.StartupPath & "\loading.exe")
                 Try
 
                     If dataCnn.State = ConnectionState.Open Then
@@ -266,13 +266,13 @@ Partial Public Class frmResident
                     HouseHoldAdditionalInfoList()
 
                 Catch exp As MySqlException
-                    frm89.Kill()
+                    loading.Kill()
                     MessageBox.Show(exp.Message & vbNewLine & " Error household Additonal Delete!")
                     DR.Close()
                     dataCnn.Close()
                     Exit Sub
                 End Try
-                frm89.Kill()
+                loading.Kill()
             End If
 
         End If
@@ -519,8 +519,8 @@ Partial Public Class frmResident
         Else
             ANS = MessageBox.Show("Add Additional Health Information about this Resident?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If ANS = vbYes Then
-                Dim frm89 As Process
-                frm89 = Process.Start(Application.StartupPath & "\loading.exe")
+                Dim loading As Process
+                loading = Process.Start(Application.StartupPath & "\loading.exe")
                 Try
 
                     ' The resident is the one shown on TabPage1.
@@ -591,14 +591,14 @@ Partial Public Class frmResident
 
 
                 Catch exp As MySqlException
-                    frm89.Kill()
+                    loading.Kill()
                     MessageBox.Show(exp.Message & vbNewLine & " Error Additional Resident!")
                     DR.Close()
                     dataCnn.Close()
 
                     Exit Sub
                 End Try
-                frm89.Kill()
+                loading.Kill()
             End If
 
         End If

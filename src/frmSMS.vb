@@ -170,7 +170,7 @@ Public Class frmSMS
         Panel7.Visible = False
     End Sub
     Dim contact As String = ""
-    Dim namename As String = ""
+    Dim personName As String = ""
     Dim residentnumber As String = ""
 
     Private Sub dgvResidentList_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvResidentList.CellClick
@@ -178,7 +178,7 @@ Public Class frmSMS
         If e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 Then
             ' FullRowSelect with MultiSelect off keeps the clicked row, selected above, as the only
             ' selected one.
-            namename = dgvResidentList.SelectedRows(0).Cells("Name").Value
+            personName = dgvResidentList.SelectedRows(0).Cells("Name").Value
             contact = dgvResidentList.SelectedRows(0).Cells("Contact").Value
             residentnumber = dgvResidentList.SelectedRows(0).Cells("ResidentNumber").Value
             ANS = MessageBox.Show("Add this Person to send announcement via SMS?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
@@ -195,7 +195,7 @@ Public Class frmSMS
                 ' Details is the body of the last announcement picked. It stays empty if none was
                 ' picked since load.
                 dataCMD2.Parameters.Add(New MySqlParameter("@Message", Details))
-                dataCMD2.Parameters.Add(New MySqlParameter("@namename", namename))
+                dataCMD2.Parameters.Add(New MySqlParameter("@namename", personName))
                 dataCMD2.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
                 dataCMD2.Parameters.Add(New MySqlParameter("@txtbarangayName", barangay_Public))
                 dataCMD2.Parameters.Add(New MySqlParameter("@municipality", municipality_Public))
@@ -258,6 +258,6 @@ Public Class frmSMS
         ' Closing the panel clears the picked recipient but keeps Details.
         residentnumber = ""
         contact = ""
-        namename = ""
+        personName = ""
     End Sub
 End Class
