@@ -1,4 +1,0 @@
-Partial Class frmEstablishment
-    Inherits System.Windows.Forms.Form
-
-End Class
