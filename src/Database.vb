@@ -134,4 +134,13 @@ Module Database
         ViewLogo()
     End Sub
 
+    ''' <summary>
+    ''' Shows the image file in the box and lets go of the picture it replaces, unless that is the
+    ''' box's own loading or error picture, which the box shows again on its next ImageLocation load.
+    ''' </summary>
+    Public Sub ShowImageFile(box As PictureBox, fileName As String)
+        Dim oldImage As Image = box.Image
+        box.Image = Image.FromFile(fileName)
+        If oldImage IsNot Nothing AndAlso oldImage IsNot box.InitialImage AndAlso oldImage IsNot box.ErrorImage Then oldImage.Dispose()
+    End Sub
 End Module

@@ -50,12 +50,8 @@ Partial Public Class frmBody
                 .ValidateNames = True
                 If (.ShowDialog() = System.Windows.Forms.DialogResult.OK) Then
                     Try
-                        ' Image.FromFile keeps the file open as long as this image is displayed. The
-                        ' picture it replaces is let go, unless it is the box's own loading or error
-                        ' picture, which the box shows again on its next ImageLocation load.
-                        Dim oldImage As System.Drawing.Image = Me.PictureBox3.Image
-                        Me.PictureBox3.Image = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
-                        If oldImage IsNot Nothing AndAlso oldImage IsNot Me.PictureBox3.InitialImage AndAlso oldImage IsNot Me.PictureBox3.ErrorImage Then oldImage.Dispose()
+                        ' Image.FromFile keeps the file open as long as this image is displayed.
+                        ShowImageFile(Me.PictureBox3, OpenFileDialog1.FileName)
                     Catch ex As System.Exception
                         ' A file that isn't a readable image fails here and reaches the outer
                         ' handler, which shows the message. The picture keeps its previous image.
@@ -85,9 +81,7 @@ Partial Public Class frmBody
                 .ValidateNames = True
                 If (.ShowDialog() = System.Windows.Forms.DialogResult.OK) Then
                     Try
-                        Dim oldImage As System.Drawing.Image = Me.PictureBox2.Image
-                        Me.PictureBox2.Image = System.Drawing.Image.FromFile(OpenFileDialog1.FileName)
-                        If oldImage IsNot Nothing AndAlso oldImage IsNot Me.PictureBox2.InitialImage AndAlso oldImage IsNot Me.PictureBox2.ErrorImage Then oldImage.Dispose()
+                        ShowImageFile(Me.PictureBox2, OpenFileDialog1.FileName)
                     Catch ex As System.Exception
                         Throw ex
                     End Try

@@ -647,9 +647,7 @@ Partial Public Class frmResident
                             ' Image.FromFile keeps the file locked until the image is disposed. A
                             ' file that is not a valid image throws, and the outer Catch reports
                             ' it.
-                            Dim oldImage As Image = PictureBox3.Image
-                            PictureBox3.Image = Image.FromFile(OpenFileDialog1.FileName)
-                            If oldImage IsNot Nothing AndAlso oldImage IsNot PictureBox3.InitialImage AndAlso oldImage IsNot PictureBox3.ErrorImage Then oldImage.Dispose()
+                            ShowImageFile(PictureBox3, OpenFileDialog1.FileName)
                         Catch ex As Exception
                             Throw ex
                         End Try
