@@ -143,4 +143,17 @@ Module Database
         box.Image = Image.FromFile(fileName)
         If oldImage IsNot Nothing AndAlso oldImage IsNot box.InitialImage AndAlso oldImage IsNot box.ErrorImage Then oldImage.Dispose()
     End Sub
+
+    ''' <summary>
+    ''' The text the Users password column holds for a password: a salt and the PBKDF2-SHA256 hash of
+    ''' the password with it, as "salt:hash". Given an account's stored text, the same password gives
+    ''' that text back, which is how the log-in compares it; otherwise a new salt is drawn.
+    ''' </summary>
+    Public Function HashPassword(password As String, Optional stored As String = "") As String
+        Dim salt As String = stored.Split(":"c)(0)
+        If salt.Length <> 32 Then salt = Guid.NewGuid().ToString("N")
+        Using hash As New Security.Cryptography.Rfc2898DeriveBytes(password, Text.Encoding.ASCII.GetBytes(salt), 100000, Security.Cryptography.HashAlgorithmName.SHA256)
+            Return salt & ":" & Convert.ToBase64String(hash.GetBytes(32))
+        End Using
+    End Function
 End Module

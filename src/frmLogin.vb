@@ -6,10 +6,16 @@ Public Class frmLogin
             dataCnn.Open()
         End If
 
+        ' The stored password is a salted hash (HashPassword): the typed one is hashed with the
+        ' account's salt, and the query below compares the two.
+        dataCMD = New MySqlCommand("SELECT password FROM `barangaydatabase`.`Users` WHERE Username = @UserName;", dataCnn)
+        dataCMD.Parameters.Add(New MySqlParameter("@UserName", txtUserName.Text))
+        Dim stored As String = If(dataCMD.ExecuteScalar(), "").ToString()
+
         QUERY = "SELECT ID,Name,Active,Role from `barangaydatabase`.`Users` where Username = @UserName and password = @password;"
         dataCMD = New MySqlCommand(QUERY, dataCnn)
         dataCMD.Parameters.Add(New MySqlParameter("@UserName", txtUserName.Text))
-        dataCMD.Parameters.Add(New MySqlParameter("@password", txtPassword.Text))
+        dataCMD.Parameters.Add(New MySqlParameter("@password", HashPassword(txtPassword.Text, stored)))
         DA = New MySqlDataAdapter(dataCMD)
         DT = New DataTable
         DA.Fill(DT)

@@ -62,7 +62,7 @@ Public Class frmRegisterUser
 
                         .Parameters.Add(New MySqlParameter("@UserName", txtUserName.Text))
 
-                        .Parameters.Add(New MySqlParameter("@password", "123"))
+                        .Parameters.Add(New MySqlParameter("@password", HashPassword("123")))
                         .Parameters.Add(New MySqlParameter("@name", txtName.Text))
                         .Parameters.Add(New MySqlParameter("@Active", txtActive.Text))
                         .Parameters.Add(New MySqlParameter("@Role", cbRole.Text))
@@ -70,7 +70,7 @@ Public Class frmRegisterUser
                 Else
                     dataCMD.Parameters.Add(New MySqlParameter("@UserName", txtUserName.Text))
 
-                    dataCMD.Parameters.Add(New MySqlParameter("@password", txtPassword2.Text))
+                    dataCMD.Parameters.Add(New MySqlParameter("@password", HashPassword(txtPassword2.Text)))
                     dataCMD.Parameters.Add(New MySqlParameter("@name", txtName.Text))
                     dataCMD.Parameters.Add(New MySqlParameter("@Active", "NO"))
                     dataCMD.Parameters.Add(New MySqlParameter("@Role", ""))

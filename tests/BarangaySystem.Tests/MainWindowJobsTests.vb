@@ -71,7 +71,12 @@ Public Class MainWindowJobsTests
             End Sub)
 
         Assert.Contains("Successfully Save", Messages.Last())
-        Assert.Equal("JUAN DELA CRUZ|pw12|NO|", Sql("SELECT CONCAT(Name, '|', password, '|', Active, '|', Role) FROM Users WHERE Username = 'JUAN'"))
+        Assert.Equal("JUAN DELA CRUZ|NO|", Sql("SELECT CONCAT(Name, '|', Active, '|', Role) FROM Users WHERE Username = 'JUAN'"))
+        ' The password is stored hashed, and the account, once made active, logs in with it.
+        Assert.DoesNotContain("pw12", CStr(Sql("SELECT password FROM Users WHERE Username = 'JUAN'")))
+        Sql("UPDATE Users SET Active = 'YES' WHERE Username = 'JUAN'")
+        LogIn("JUAN", "pw12")
+        Run(Sub() Assert.Equal("JUAN DELA CRUZ", Forms.frmBody.lblName.Text))
     End Sub
 
     <Fact>
@@ -99,7 +104,9 @@ Public Class MainWindowJobsTests
                 End Sub)
         Next
         Run(Sub() Assert.Equal({"ADMIN", "BEN", "CARL"}, Column(Forms.frmRegisterUser.dgvinfo, "Username")))
-        Assert.Equal("BEN REYES|YES|123|User", Sql("SELECT CONCAT(Name, '|', Active, '|', password, '|', Role) FROM Users WHERE Username = 'BEN'"))
+        Assert.Equal("BEN REYES|YES|User", Sql("SELECT CONCAT(Name, '|', Active, '|', Role) FROM Users WHERE Username = 'BEN'"))
+        Dim stored As String = CStr(Sql("SELECT password FROM Users WHERE Username = 'BEN'"))
+        Assert.Equal(HashPassword("123", stored), stored)
 
         Answer("Yes", "OK")
         Run(Sub()
@@ -121,7 +128,7 @@ Public Class MainWindowJobsTests
     <Fact>
     Public Sub UserManagementDeclinedEditAndNonAdministrator()
         ResetDatabase()
-        Sql("INSERT INTO Users (Name, Username, password, Active, Role) VALUES ('BEN REYES', 'BEN', 'pw', 'YES', 'User')")
+        Sql("INSERT INTO Users (Name, Username, password, Active, Role) VALUES ('BEN REYES', 'BEN', @p0, 'YES', 'User')", HashPassword("pw"))
         Start()
         LogIn("ADMIN", "secret")
 
@@ -249,7 +256,7 @@ Public Class MainWindowJobsTests
     <Fact>
     Public Sub M9_BarangaySetupFirstSaveAddsLaterSavesEdit()
         ResetDatabase(withBarangay:=False)
-        Sql("INSERT INTO Users (Name, Username, password, Active, Role) VALUES ('ADA ADMIN', 'ADMIN', 'secret', 'YES', 'Administrator')")
+        Sql("INSERT INTO Users (Name, Username, password, Active, Role) VALUES ('ADA ADMIN', 'ADMIN', @p0, 'YES', 'Administrator')", HashPassword("secret"))
         Start()
         LogIn("ADMIN", "secret")
 

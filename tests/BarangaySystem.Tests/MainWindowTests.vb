@@ -77,7 +77,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub LogInRefusesAWrongPasswordAndAnInactiveAccount()
         ResetDatabase()
-        Sql("INSERT INTO Users (Name, Username, password, Active, Role) VALUES ('NEW USER', 'NEWU', 'pass', 'NO', 'User')")
+        Sql("INSERT INTO Users (Name, Username, password, Active, Role) VALUES ('NEW USER', 'NEWU', @p0, 'NO', 'User')", HashPassword("pass"))
         Start()
 
         LogIn("ADMIN", "wrong")

@@ -220,7 +220,7 @@ Friend Module Ui
         Next
         If withBarangay Then
             Sql("INSERT INTO barangaysettup (Entry, BarangayName, Province, MUNICIPALITY, Globe, Smart, Landline, BarangayContact) VALUES (1, 'SAN ROQUE', 'LAGUNA', 'CALAMBA', '09170000000', '09180000000', '5550000', '09170000000')")
-            Sql("INSERT INTO Users (Name, Username, password, Active, Role) VALUES ('ADA ADMIN', 'ADMIN', 'secret', 'YES', 'Administrator')")
+            Sql("INSERT INTO Users (Name, Username, password, Active, Role) VALUES ('ADA ADMIN', 'ADMIN', @p0, 'YES', 'Administrator')", HashPassword("secret"))
         End If
     End Sub
 End Module
