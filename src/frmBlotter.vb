@@ -244,6 +244,7 @@ Public Class frmBlotter
                     MessageBox.Show(EX.Message)
                     DR.Close()
                     dataCnn.Close()
+                    Exit Sub
                 End Try
                 FrmLoadingMSG.Kill()
                 BlotterList()
@@ -294,6 +295,7 @@ Public Class frmBlotter
                     MessageBox.Show(EX.Message)
                     DR.Close()
                     dataCnn.Close()
+                    Exit Sub
                 End Try
                 FrmLoadingMSG.Kill()
                 BlotterList()
@@ -544,6 +546,7 @@ Public Class frmBlotter
                 FrmLoadingMSG.Kill()
                 MessageBox.Show(ex.Message)
                 dataCnn.Close()
+                Exit Sub
             End Try
 
             Try
@@ -566,6 +569,7 @@ Public Class frmBlotter
                 FrmLoadingMSG.Kill()
                 MessageBox.Show(ex.Message)
                 dataCnn.Close()
+                Exit Sub
             End Try
             FrmLoadingMSG.Kill()
         End If
@@ -645,6 +649,7 @@ Public Class frmBlotter
                 MessageBox.Show(ex.Message)
                 DR.Close()
                 dataCnn.Close()
+                Exit Sub
             End Try
 
             FrmLoadingMSG.Kill()

@@ -81,6 +81,17 @@ Public Class BlotterTests
     End Sub
 
     <Fact>
+    Public Sub B2_AFilingTheDatabaseRefusesIsNotReportedSaved()
+        OpenBlotter()
+
+        WithoutTable("blotter", Sub() FileCase("THEFT", "A BICYCLE WAS TAKEN"))
+
+        Assert.Equal(2, Messages.Count)
+        Assert.Contains("blotter", Messages(1))
+        Assert.DoesNotContain(Messages, Function(m) m.Contains("Successfully"))
+    End Sub
+
+    <Fact>
     Public Sub B3_EditsACase()
         OpenBlotter("400000000000")
 

@@ -204,6 +204,16 @@ Friend Module Ui
         End Using
     End Function
 
+    ''' <summary>Runs the act while the table is renamed away, so each query on it fails as on a database that has lost it.</summary>
+    Public Sub WithoutTable(table As String, act As Action)
+        Sql("RENAME TABLE `" & table & "` TO `" & table & "_away`")
+        Try
+            act()
+        Finally
+            Sql("RENAME TABLE `" & table & "_away` TO `" & table & "`")
+        End Try
+    End Sub
+
     ''' <summary>Empties every table; with a barangay, adds its settings row (Entry 1) and an administrator ADMIN / secret.</summary>
     Public Sub ResetDatabase(Optional withBarangay As Boolean = True)
         Dim tables As New List(Of String)
