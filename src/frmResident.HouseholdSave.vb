@@ -95,12 +95,12 @@ Partial Public Class frmResident
                             DR.Close()
                             dataCnn.Close()
                         Catch ex As MySqlException
-                            ' A failure here is reported, but the steps below still run because
-                            ' the Sub does not exit.
+                            ' A failure here is reported, and nothing is saved without a number.
                             LoadProcess3.Kill()
                             MessageBox.Show(ex.Message & vbNewLine & " Error HouseHold Number!")
                             DR.Close()
                             dataCnn.Close()
+                            Exit Sub
                         End Try
                         Try
                             If dataCnn.State = ConnectionState.Open Then
@@ -133,6 +133,7 @@ Partial Public Class frmResident
                             MessageBox.Show(ex.Message & vbNewLine & " Error HouseHold Checker!")
                             DR.Close()
                             dataCnn.Close()
+                            Exit Sub
                         End Try
                         Try
                             If dataCnn.State = ConnectionState.Open Then
@@ -174,7 +175,7 @@ Partial Public Class frmResident
                             dataCnn.Close()
 
                             ' On success the loading process is killed only after the insert; the
-                            ' two earlier blocks leave it running.
+                            ' two earlier blocks leave it running unless they fail.
                             LoadProcess3.Kill()
                             cleartextBoxes()
                             ' The list and dashboard are refreshed after the form is cleared so

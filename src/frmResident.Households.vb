@@ -374,6 +374,7 @@ Partial Public Class frmResident
                         MessageBox.Show(ex.Message & vbNewLine & " Error Resident selector!")
                         DR.Close()
                         dataCnn.Close()
+                        Exit Sub
                     End Try
                     LOADING8.Kill()
                 End If

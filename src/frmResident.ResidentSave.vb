@@ -155,13 +155,13 @@ Partial Public Class frmResident
                             DR.Close()
                             dataCnn.Close()
                         Catch ex As MySqlException
-                            ' A database error while numbering does not leave the method. The
-                            ' loading process is killed and the resident check and insert below
-                            ' still run.
+                            ' A database error while numbering is reported, and nothing is saved
+                            ' without a number.
                             myProcess.Kill()
                             MessageBox.Show(ex.Message + vbNewLine + " Error Resident Number!")
                             DR.Close()
                             dataCnn.Close()
+                            Exit Sub
                         End Try
                         'Resident Check
                         Try
@@ -193,6 +193,7 @@ Partial Public Class frmResident
                             MessageBox.Show(ex.Message + vbNewLine + " Error Resident Checker!")
                             DR.Close()
                             dataCnn.Close()
+                            Exit Sub
                         End Try
                         'Image
                         Try

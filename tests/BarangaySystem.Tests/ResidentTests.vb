@@ -142,6 +142,42 @@ Public Class ResidentTests
     End Sub
 
     <Fact>
+    Public Sub R3_H1_NoSaveGoesOnWithoutANumber()
+        ResetDatabase()
+        OpenResidents()
+
+        ' The number query fails: the error is shown once, and the save stops there.
+        Answer("Yes", "OK")
+        WithoutTable("resident", Sub() Run(Sub()
+                                               Dim r = Forms.frmResident
+                                               r.Button2.PerformClick()
+                                               r.txtLName.Text = "GARCIA"
+                                               r.txtGivenName.Text = "JOY"
+                                               r.txtMName.Text = "LOPEZ"
+                                               r.txtBdate.Value = Date.Today.AddYears(-20)
+                                               r.TXTCONTACT.Text = "09171234567"
+                                               r.txtGender.Text = "FEMALE"
+                                               r.txtreidencyStatus.Text = "PERMANENT"
+                                               r.txtResidentStatus.Text = "Active"
+                                               r.btnSaveResident.PerformClick()
+                                           End Sub))
+        Assert.Equal(2, Messages.Count)
+        Assert.Contains("Error Resident Number", Messages(1))
+
+        Run(Sub() Forms.frmBody.btnHouseHold.PerformClick())
+        Messages.Clear()
+        Answer("Yes", "OK")
+        WithoutTable("household", Sub() Run(Sub()
+                                                Dim r = Forms.frmResident
+                                                r.Button3.PerformClick()
+                                                r.txtFamilyName.Text = "RIZAL"
+                                                r.btnHouseHold.PerformClick()
+                                            End Sub))
+        Assert.Equal(2, Messages.Count)
+        Assert.Contains("Error HouseHold Number", Messages(1))
+    End Sub
+
+    <Fact>
     Public Sub R7_R9_ResidentNotesAddEditRemoveThenBackToTheResident()
         ResetDatabase()
         Resident("100000000001", "DELA CRUZ", "JUAN")
