@@ -96,6 +96,7 @@ Public Class frmAddAppointment
             MessageBox.Show("" & ex.Message & " ERROR APPOINT-2")
             DR.Close()
             dataCnn.Close()
+            Exit Sub
         End Try
         LD.Kill()
     End Sub

@@ -279,6 +279,11 @@ Public Class ProgramsTests
                 Assert.Equal({"ASSEMBLY"}, Links(today))
             End Sub)
         Assert.Equal(1L, Sql("SELECT COUNT(*) FROM appointment"))
+
+        ' A list the database refuses shows its error once, and the dialog still opens.
+        Messages.Clear()
+        WithoutTable("appointment", Sub() Run(Sub() InAppointmentDialog(today, Sub() Assert.True(Forms.frmAddAppointment.Visible))))
+        Assert.Single(Messages, Function(m) m.Contains("ERROR APPOINT-2"))
     End Sub
 
     <Fact>
