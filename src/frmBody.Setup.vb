@@ -306,10 +306,10 @@ Partial Public Class frmBody
                 End Try
 
                 If dataCnn2.State <> ConnectionState.Open Then dataCnn2.Open()
-                QUERY2 = "update `barangaydatabase`.`barangaysettup` set BarangayName = @txtbarangayName, Province = @Province,  Municipality = @Municipality, Globe = @Globe, Smart =@Smart, Landline= @Landline where Entry = @BarangayID; ;"
+                QUERY2 = "update `barangaydatabase`.`barangaysettup` set BarangayName = @txtbarangayName, Province = @Province,  Municipality = @Municipality, BarangayContact = @txtContact, Globe = @Globe, Smart =@Smart, Landline= @Landline where Entry = @BarangayID; ;"
                 dataCMD2 = New MySqlCommand(QUERY2, dataCnn2)
                 dataCMD2.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
-                dataCMD2.Parameters.Add(New MySqlParameter("@txtContact", "0"))
+                dataCMD2.Parameters.Add(New MySqlParameter("@txtContact", txtGlobe.Text))
                 dataCMD2.Parameters.Add(New MySqlParameter("@Globe", txtGlobe.Text))
                 dataCMD2.Parameters.Add(New MySqlParameter("@Smart", txtSmart.Text))
                 dataCMD2.Parameters.Add(New MySqlParameter("@Landline", txtLandLiine.Text))

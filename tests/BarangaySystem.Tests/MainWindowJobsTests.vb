@@ -278,10 +278,11 @@ Public Class MainWindowJobsTests
         Run(Sub()
                 Forms.frmBody.txtbarangayName.Text = "San Roque"
                 Forms.frmBody.txtSmart.Text = "0918"
+                Forms.frmBody.txtGlobe.Text = "0919"
                 Forms.frmBody.Button3.PerformClick()
             End Sub)
         Assert.Contains("Successfully Updated!", Messages.Last())
-        Assert.Equal("1|San Roque|0918", Sql("SELECT CONCAT(COUNT(*), '|', MAX(BarangayName), '|', MAX(Smart)) FROM barangaysettup"))
+        Assert.Equal("1|San Roque|0918|0919|0919", Sql("SELECT CONCAT(COUNT(*), '|', MAX(BarangayName), '|', MAX(Smart), '|', MAX(Globe), '|', MAX(BarangayContact)) FROM barangaysettup"))
         Run(Sub()
                 Assert.Equal("SAN ROQUE BAY", Forms.frmBody.lblbranagayname.Text)
                 Assert.Equal("BAY, LAGUNA", Forms.frmBody.lblbranagayAddress.Text)
