@@ -265,9 +265,9 @@ Partial Class frmBody
 
         'population----------------------------------------------------
 
-        QUERY2 = "select if(Occupation is null,0,sum(if(Occupation = 'None' or Occupation = '0' or Occupation = '',0,1))) as Employed, " & _
-                 " if(Occupation is null,0,sum(if(Occupation = 'None' or Occupation = '0' or Occupation = '',1,0))) as UnEmployed, " & _
-                 " if(SectorAffiliation is null,0,sum(if(SectorAffiliation = 'Solo Parent',1,0))) as Solo_Parent " & _
+        QUERY2 = "select if(count(*)=0,0,sum(if(Occupation = 'None' or Occupation = '0' or Occupation = '',0,1))) as Employed, " & _
+                 " if(count(*)=0,0,sum(if(Occupation = 'None' or Occupation = '0' or Occupation = '',1,0))) as UnEmployed, " & _
+                 " if(count(*)=0,0,sum(if(SectorAffiliation = 'Solo Parent',1,0))) as Solo_Parent " & _
                  " from `barangaydatabase`.`resident` where BarangayID = @BarangayID;"
         dataCMD2 = New MySqlCommand(QUERY2, dataCnn2)
         dataCMD2.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
@@ -290,9 +290,9 @@ Partial Class frmBody
         ' gives 60, so a resident counts as senior about 15 days before the 60th birthday.
         ' Teenager covers ages 11 to 19 inclusive. Solo_Parent is computed again here and
         ' overwrites the label set above.
-        QUERY2 = "select if(SectorAffiliation is null,0,sum(if(SectorAffiliation = 'Solo Parent',1,0))) as Solo_Parent, " & _
-         " if(BIRTHDATE is null,0,sum(if(FLOOR(DATEDIFF(CURRENT_DATE, BIRTHDATE) / 365) >= 60,1,0))) as Senior, " & _
-         " if(BIRTHDATE is null,0,sum(if(FLOOR(DATEDIFF(CURRENT_DATE, BIRTHDATE) / 365) >= 11 and FLOOR(DATEDIFF(CURRENT_DATE, BIRTHDATE) / 365) <= 19,1,0))) as TEENAGER " & _
+        QUERY2 = "select if(count(*)=0,0,sum(if(SectorAffiliation = 'Solo Parent',1,0))) as Solo_Parent, " & _
+         " if(count(*)=0,0,sum(if(FLOOR(DATEDIFF(CURRENT_DATE, BIRTHDATE) / 365) >= 60,1,0))) as Senior, " & _
+         " if(count(*)=0,0,sum(if(FLOOR(DATEDIFF(CURRENT_DATE, BIRTHDATE) / 365) >= 11 and FLOOR(DATEDIFF(CURRENT_DATE, BIRTHDATE) / 365) <= 19,1,0))) as TEENAGER " & _
          " from `barangaydatabase`.`resident` where BarangayID = @BarangayID;"
         dataCMD2 = New MySqlCommand(QUERY2, dataCnn2)
         dataCMD2.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
@@ -310,8 +310,8 @@ Partial Class frmBody
         Else
             dataCnn2.Open()
         End If
-        QUERY2 = "select if(PWDStatus is null,0,sum(if(PWDStatus = 'YES',1,0))) as PWD, " & _
-                " if(Indigency is null,0,sum(if(Indigency = 'YES',1,0))) as INDIGENT " & _
+        QUERY2 = "select if(count(*)=0,0,sum(if(PWDStatus = 'YES',1,0))) as PWD, " & _
+                " if(count(*)=0,0,sum(if(Indigency = 'YES',1,0))) as INDIGENT " & _
                 " from `barangaydatabase`.`resident` where BarangayID = @BarangayID;"
         dataCMD2 = New MySqlCommand(QUERY2, dataCnn2)
         dataCMD2.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
@@ -332,9 +332,9 @@ Partial Class frmBody
             dataCnn2.Open()
         End If
         ' Inactive also counts rows whose status is '0'.
-        QUERY2 = "select if(status is null,0,sum(if(status = 'Active',1,0))) as Active, " & _
-                 " if(status is null ,0,sum(if(status = 'Inactive' or status = '0',1,0))) as Inactive, " & _
-                 " if(status is null,0,sum(if(status = 'Deceased',1,0))) as Deceased " & _
+        QUERY2 = "select if(count(*)=0,0,sum(if(status = 'Active',1,0))) as Active, " & _
+                 " if(count(*)=0,0,sum(if(status = 'Inactive' or status = '0',1,0))) as Inactive, " & _
+                 " if(count(*)=0,0,sum(if(status = 'Deceased',1,0))) as Deceased " & _
                  " from `barangaydatabase`.`resident` where BarangayID = @BarangayID;"
         dataCMD2 = New MySqlCommand(QUERY2, dataCnn2)
         dataCMD2.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))

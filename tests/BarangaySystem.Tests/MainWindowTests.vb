@@ -11,7 +11,10 @@ Public Class MainWindowTests
     Public Sub StartShowsTheDashboardCountedFromTheDatabase()
         ResetDatabase()
         Sql("INSERT INTO puroklist (BarangayID, Purok, Leader) VALUES ('1', 'PUROK 1', 'ANA'), ('1', 'PUROK 2', 'BEN')")
+        ' The first row, the one a bare column in an aggregate reads, has no occupation, sector,
+        ' birth date, PWD, indigency or status: the counts still come from all rows.
         Sql("INSERT INTO resident (BarangayID, Purok, Occupation, SectorAffiliation, BIRTHDATE, PWDStatus, Indigency, status, voter) VALUES " &
+            "('1', 'PUROK 2', NULL, NULL, NULL, NULL, NULL, NULL, 'NO'), " &
             "('1', 'PUROK 1', 'FARMER', 'Solo Parent', DATE_SUB(CURDATE(), INTERVAL 70 YEAR), 'YES', 'NO', 'Active', 'YES'), " &
             "('1', 'PUROK 1', 'None', 'None', DATE_SUB(CURDATE(), INTERVAL 15 YEAR), 'NO', 'YES', 'Inactive', 'NO'), " &
             "('1', 'PUROK 2', '0', 'None', DATE_SUB(CURDATE(), INTERVAL 35 YEAR), 'NO', 'NO', 'Deceased', '')")
@@ -23,7 +26,7 @@ Public Class MainWindowTests
         Run(Sub()
                 Dim body = Forms.frmBody
                 Assert.True(body.Panel30.Visible)
-                Assert.Equal({"1", "2", "1", "1", "1", "1", "1", "1", "1", "1", "3", "1", "2", "1", "2"},
+                Assert.Equal({"2", "2", "1", "1", "1", "1", "1", "1", "1", "1", "4", "1", "3", "1", "2"},
                              {body.lblEmployed.Text, body.lblUnemployed.Text, body.lblSoloParent.Text, body.lblSenior.Text,
                               body.lblTeenager.Text, body.lblPWD.Text, body.lblIndigent.Text, body.lblActive.Text,
                               body.lblInactive.Text, body.lblDeceased.Text, body.lblPopulation.Text, body.lblVoter.Text,
@@ -31,7 +34,7 @@ Public Class MainWindowTests
                 Assert.Contains("CLEAN UP", body.lblAnnouncement.Text)
                 Dim points = body.Chart1.Series("Purok").Points
                 Assert.Equal({"PUROK 1", "PUROK 2"}, points.Select(Function(p) p.AxisLabel).ToArray())
-                Assert.Equal({"2", "1"}, points.Select(Function(p) p.Label).ToArray())
+                Assert.Equal({"2", "2"}, points.Select(Function(p) p.Label).ToArray())
                 Assert.Contains("SAN ROQUE", body.lblbranagayname.Text)
             End Sub)
     End Sub
