@@ -337,7 +337,7 @@ Public Class frmBlotter
     End Sub
 
     Private Sub dgvinfo_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvinfo.CellClick
-        If e.RowIndex >= 0 Then dgvinfo.CurrentCell = dgvinfo(e.ColumnIndex, e.RowIndex) ' Mono raises CellClick before it selects the clicked row.
+        If e.RowIndex >= 0 Then dgvinfo.CurrentCell = dgvinfo(e.ColumnIndex, e.RowIndex) Else Exit Sub ' Mono raises CellClick before it selects the clicked row.
         If frmBody.lblRole.Text = "Guest" Then
             MessageBox.Show("Please Log In to your account!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub

@@ -197,8 +197,8 @@ Partial Public Class frmBody
     End Sub
 
     Private Sub dgvofficialList2_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvofficialList2.CellClick
-        If e.RowIndex >= 0 Then dgvofficialList2.CurrentCell = dgvofficialList2(e.ColumnIndex, e.RowIndex) ' Mono raises CellClick before it selects the clicked row.
-        ' Assumes a row is selected. Any click loads that row into locked fields for viewing, and
+        If e.RowIndex >= 0 Then dgvofficialList2.CurrentCell = dgvofficialList2(e.ColumnIndex, e.RowIndex) Else Exit Sub ' Mono raises CellClick before it selects the clicked row.
+        ' A click on a row loads that row into locked fields for viewing, and
         ' the column clicked picks the action: 0 shows details, 1 edits and 2 deletes.
         lblEntry.Text = dgvofficialList2.SelectedRows(0).Cells("Entry").Value
         txtOfficialContact.Enabled = False

@@ -117,8 +117,8 @@ Partial Public Class frmBody
     End Sub
 
     Private Sub dgvPurokList2_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvPurokList2.CellClick
-        If e.RowIndex >= 0 Then dgvPurokList2.CurrentCell = dgvPurokList2(e.ColumnIndex, e.RowIndex) ' Mono raises CellClick before it selects the clicked row.
-        ' A grid row must be selected. Every click first copies that row into the fields and
+        If e.RowIndex >= 0 Then dgvPurokList2.CurrentCell = dgvPurokList2(e.ColumnIndex, e.RowIndex) Else Exit Sub ' Mono raises CellClick before it selects the clicked row.
+        ' Every click on a row first copies that row into the fields and
         ' lblEntryPurok, and the delete below reads its entry from there, so this copy has to come
         ' first.
         lblEntryPurok.Text = dgvPurokList2.SelectedRows(0).Cells("Entry").Value
@@ -397,7 +397,7 @@ Partial Public Class frmBody
     End Sub
 
     Private Sub dgvofficialList_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvofficialList.CellClick
-        If e.RowIndex >= 0 Then dgvofficialList.CurrentCell = dgvofficialList(e.ColumnIndex, e.RowIndex) ' Mono raises CellClick before it selects the clicked row.
+        If e.RowIndex >= 0 Then dgvofficialList.CurrentCell = dgvofficialList(e.ColumnIndex, e.RowIndex) Else Exit Sub ' Mono raises CellClick before it selects the clicked row.
         If e.ColumnIndex = 0 Then
             ' Column 0 works as a details button. The text is built from the selected row's LNAME,
             ' GNAME, MNAME, Position, Status, Contact and term cells, so those column names must
@@ -412,7 +412,7 @@ Partial Public Class frmBody
     End Sub
 
     Private Sub dgvPurokList_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvPurokList.CellClick
-        If e.RowIndex >= 0 Then dgvPurokList.CurrentCell = dgvPurokList(e.ColumnIndex, e.RowIndex) ' Mono raises CellClick before it selects the clicked row.
+        If e.RowIndex >= 0 Then dgvPurokList.CurrentCell = dgvPurokList(e.ColumnIndex, e.RowIndex) Else Exit Sub ' Mono raises CellClick before it selects the clicked row.
         If e.ColumnIndex = 0 Then
             ' This is the same pattern as the officials grid: column 0 shows the selected row's
             ' Purok, PurokLeader, Barangay, Municipality and Province cells, and all of those

@@ -85,7 +85,7 @@ Partial Public Class frmEstablishment
     ''' any other column do nothing.
     ''' </summary>
     Private Sub dgvContactPerson_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvContactPerson.CellClick
-        If e.RowIndex >= 0 Then dgvContactPerson.CurrentCell = dgvContactPerson(e.ColumnIndex, e.RowIndex) ' Mono raises CellClick before it selects the clicked row.
+        If e.RowIndex >= 0 Then dgvContactPerson.CurrentCell = dgvContactPerson(e.ColumnIndex, e.RowIndex) Else Exit Sub ' Mono raises CellClick before it selects the clicked row.
 
         If e.ColumnIndex = 1 AndAlso e.RowIndex >= 0 Then
             ANS = MessageBox.Show("Remove this Contact person information?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
@@ -130,7 +130,7 @@ Partial Public Class frmEstablishment
     End Sub
 
     Private Sub dgvOwner_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvOwner.CellClick
-        If e.RowIndex >= 0 Then dgvOwner.CurrentCell = dgvOwner(e.ColumnIndex, e.RowIndex) ' Mono raises CellClick before it selects the clicked row.
+        If e.RowIndex >= 0 Then dgvOwner.CurrentCell = dgvOwner(e.ColumnIndex, e.RowIndex) Else Exit Sub ' Mono raises CellClick before it selects the clicked row.
         ' Column 1 deletes and column 0 edits, as in the contact person grid. Owner rows go to the
         ' same table and follow the same match rules.
         If e.ColumnIndex = 1 AndAlso e.RowIndex >= 0 Then

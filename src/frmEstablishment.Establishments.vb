@@ -240,14 +240,13 @@ Partial Public Class frmEstablishment
     ''' on any other column only updates the label.
     ''' </summary>
     Private Sub dgvinfo_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvinfo.CellClick
-        If e.RowIndex >= 0 Then dgvinfo.CurrentCell = dgvinfo(e.ColumnIndex, e.RowIndex) ' Mono raises CellClick before it selects the clicked row.
+        If e.RowIndex >= 0 Then dgvinfo.CurrentCell = dgvinfo(e.ColumnIndex, e.RowIndex) Else Exit Sub ' Mono raises CellClick before it selects the clicked row.
         If frmBody.lblRole.Text = "Guest" Then
             MessageBox.Show("Please Log In to your account!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
         Else
             ' This runs before the column is checked, so any cell click changes the number that
-            ' later updates, deletes and contact saves use. It assumes a selected row: with none,
-            ' SelectedRows(0) throws.
+            ' later updates, deletes and contact saves use.
             lblEstablishmentNumber.Text = dgvinfo.SelectedRows(0).Cells("Establishmentnumber").Value
             If e.ColumnIndex = 0 Then
                 ANS = MessageBox.Show("Add Contact person / owner of this establishment?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)

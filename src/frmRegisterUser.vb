@@ -143,7 +143,7 @@ Public Class frmRegisterUser
     End Sub
 
     Private Sub dgvinfo_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvinfo.CellClick
-        If e.RowIndex >= 0 Then dgvinfo.CurrentCell = dgvinfo(e.ColumnIndex, e.RowIndex) ' Mono raises CellClick before it selects the clicked row.
+        If e.RowIndex >= 0 Then dgvinfo.CurrentCell = dgvinfo(e.ColumnIndex, e.RowIndex) Else Exit Sub ' Mono raises CellClick before it selects the clicked row.
         UserID = dgvinfo.SelectedRows(0).Cells("ID").Value
         If e.ColumnIndex = 0 Then
             If frmBody.lblRole.Text = "Administrator" Then

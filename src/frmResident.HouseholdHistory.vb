@@ -226,9 +226,9 @@ Partial Public Class frmResident
     End Sub
 
     Private Sub DataGridView1_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellClick
-        If e.RowIndex >= 0 Then DataGridView1.CurrentCell = DataGridView1(e.ColumnIndex, e.RowIndex) ' Mono raises CellClick before it selects the clicked row.
+        If e.RowIndex >= 0 Then DataGridView1.CurrentCell = DataGridView1(e.ColumnIndex, e.RowIndex) Else Exit Sub ' Mono raises CellClick before it selects the clicked row.
 
-        ' This runs on any cell click before the column test and assumes a row is selected.
+        ' This runs on any row's cell click, before the column test.
         lblAdditonalInfoEntry.Text = DataGridView1.SelectedRows(0).Cells("Entry").Value
         ' Column 0 must stay the Edit button and column 1 the Remove button. Their captions are
         ' set in HouseHoldAdditionalInfoList.
@@ -284,7 +284,7 @@ Partial Public Class frmResident
     End Sub
 
     Private Sub DataGridView2_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView2.CellClick
-        If e.RowIndex >= 0 Then DataGridView2.CurrentCell = DataGridView2(e.ColumnIndex, e.RowIndex) ' Mono raises CellClick before it selects the clicked row.
+        If e.RowIndex >= 0 Then DataGridView2.CurrentCell = DataGridView2(e.ColumnIndex, e.RowIndex) Else Exit Sub ' Mono raises CellClick before it selects the clicked row.
         If e.ColumnIndex = 0 Then
             lblRemarks.Visible = True
             Panel37.Visible = True
@@ -310,7 +310,7 @@ Partial Public Class frmResident
 
 
     Private Sub DataGridView3_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView3.CellClick
-        If e.RowIndex >= 0 Then DataGridView3.CurrentCell = DataGridView3(e.ColumnIndex, e.RowIndex) ' Mono raises CellClick before it selects the clicked row.
+        If e.RowIndex >= 0 Then DataGridView3.CurrentCell = DataGridView3(e.ColumnIndex, e.RowIndex) Else Exit Sub ' Mono raises CellClick before it selects the clicked row.
         If e.ColumnIndex = 0 Then
             lblHouseholdRemarks.Text = DataGridView3.SelectedRows(0).Cells("Remarks").Value
             lblHouseholdRemarks.Visible = True

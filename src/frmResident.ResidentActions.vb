@@ -9,7 +9,7 @@ Partial Public Class frmResident
     ''' selected one, not e.RowIndex.
     ''' </summary>
     Private Sub dgvInfo2_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvInfo2.CellClick
-        If e.RowIndex >= 0 Then dgvInfo2.CurrentCell = dgvInfo2(e.ColumnIndex, e.RowIndex) ' Mono raises CellClick before it selects the clicked row.
+        If e.RowIndex >= 0 Then dgvInfo2.CurrentCell = dgvInfo2(e.ColumnIndex, e.RowIndex) Else Exit Sub ' Mono raises CellClick before it selects the clicked row.
         ' Guests are stopped here, before any column action, including delete.
         If frmBody.lblRole.Text = "Guest" Then
             MessageBox.Show("Please Log In to your account!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)

@@ -170,7 +170,7 @@ Partial Public Class frmResident
     End Sub
 
     Private Sub dgvAdditionalInfoResident_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvAdditionalInfoResident.CellClick
-        If e.RowIndex >= 0 Then dgvAdditionalInfoResident.CurrentCell = dgvAdditionalInfoResident(e.ColumnIndex, e.RowIndex) ' Mono raises CellClick before it selects the clicked row.
+        If e.RowIndex >= 0 Then dgvAdditionalInfoResident.CurrentCell = dgvAdditionalInfoResident(e.ColumnIndex, e.RowIndex) Else Exit Sub ' Mono raises CellClick before it selects the clicked row.
 
         If frmBody.lblRole.Text = "Guest" Then
             MessageBox.Show("Please Log In to your account!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)

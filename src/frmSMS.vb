@@ -142,7 +142,7 @@ Public Class frmSMS
     End Sub
 
     Private Sub dgvAnnouncementList_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvAnnouncementList.CellClick
-        If e.RowIndex >= 0 Then dgvAnnouncementList.CurrentCell = dgvAnnouncementList(e.ColumnIndex, e.RowIndex) ' Mono raises CellClick before it selects the clicked row.
+        If e.RowIndex >= 0 Then dgvAnnouncementList.CurrentCell = dgvAnnouncementList(e.ColumnIndex, e.RowIndex) Else Exit Sub ' Mono raises CellClick before it selects the clicked row.
         If e.ColumnIndex = 0 Then
             Panel7.Visible = True
             ' Column 0 is the AddToSMS button column, the first one added in the designer. The
@@ -218,7 +218,7 @@ Public Class frmSMS
 
     End Sub
     Private Sub dgvSMSList_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgvSMSList.CellClick
-        If e.RowIndex >= 0 Then dgvSMSList.CurrentCell = dgvSMSList(e.ColumnIndex, e.RowIndex) ' Mono raises CellClick before it selects the clicked row.
+        If e.RowIndex >= 0 Then dgvSMSList.CurrentCell = dgvSMSList(e.ColumnIndex, e.RowIndex) Else Exit Sub ' Mono raises CellClick before it selects the clicked row.
         ' The entry is read on a click in any column, before the column is checked.
         entrySMS = dgvSMSList.SelectedRows(0).Cells("Entry").Value
 
