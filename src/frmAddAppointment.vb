@@ -116,7 +116,7 @@ Public Class frmAddAppointment
         ' Reordering those columns changes which click deletes. Only index 2 acts.
         If e.ColumnIndex = 0 Then
         ElseIf e.ColumnIndex = 1 Then
-        ElseIf e.ColumnIndex = 2 AndAlso e.RowIndex >= 0 Then
+        ElseIf e.ColumnIndex = 2 Then
             Dim LD As Process
             LD = Process.Start(Application.StartupPath & "\loading.exe")
             Try

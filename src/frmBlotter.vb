@@ -412,7 +412,7 @@ Public Class frmBlotter
 
             End If
 
-        ElseIf e.ColumnIndex = 2 AndAlso e.RowIndex >= 0 Then
+        ElseIf e.ColumnIndex = 2 Then
             ReasonForCancellation = ""
             ANS = MessageBox.Show("Cancel this blotter Information?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If ANS = MsgBoxResult.Yes Then

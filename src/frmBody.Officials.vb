@@ -237,7 +237,7 @@ Partial Public Class frmBody
                                  & "End Term : " & vbTab & dgvofficialList2.SelectedRows(0).Cells("EndTerm").Value)
 
             End If
-        ElseIf e.ColumnIndex = 2 AndAlso e.RowIndex >= 0 Then
+        ElseIf e.ColumnIndex = 2 Then
             ANS = MessageBox.Show("Remove / Delete this Barangay Official information?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If ANS = vbYes Then
                 Dim LOADING As Process = Process.Start(Application.StartupPath & "\loading.exe")

@@ -127,7 +127,7 @@ Partial Public Class frmBody
 
         ' The action depends on the column index: column 2 deletes and column 1 edits. Reordering
         ' the grid's columns changes which click does what.
-        If e.ColumnIndex = 2 AndAlso e.RowIndex >= 0 Then
+        If e.ColumnIndex = 2 Then
             ANS = MessageBox.Show("Remove / Delete this Purok information?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If ANS = vbYes Then
                 If dataCnn2.State = ConnectionState.Open Then

@@ -87,7 +87,7 @@ Partial Public Class frmEstablishment
     Private Sub dgvContactPerson_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvContactPerson.CellClick
         If e.RowIndex >= 0 Then dgvContactPerson.CurrentCell = dgvContactPerson(e.ColumnIndex, e.RowIndex) Else Exit Sub ' Mono raises CellClick before it selects the clicked row.
 
-        If e.ColumnIndex = 1 AndAlso e.RowIndex >= 0 Then
+        If e.ColumnIndex = 1 Then
             ANS = MessageBox.Show("Remove this Contact person information?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If ANS = vbYes Then
                 If dataCnn.State = ConnectionState.Open Then
@@ -133,7 +133,7 @@ Partial Public Class frmEstablishment
         If e.RowIndex >= 0 Then dgvOwner.CurrentCell = dgvOwner(e.ColumnIndex, e.RowIndex) Else Exit Sub ' Mono raises CellClick before it selects the clicked row.
         ' Column 1 deletes and column 0 edits, as in the contact person grid. Owner rows go to the
         ' same table and follow the same match rules.
-        If e.ColumnIndex = 1 AndAlso e.RowIndex >= 0 Then
+        If e.ColumnIndex = 1 Then
             ANS = MessageBox.Show("Remove this Owner information?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If ANS = vbYes Then
                 If dataCnn.State = ConnectionState.Open Then

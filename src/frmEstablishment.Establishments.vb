@@ -331,7 +331,7 @@ Partial Public Class frmEstablishment
                 Else
 
                 End If
-            ElseIf e.ColumnIndex = 2 AndAlso e.RowIndex >= 0 Then
+            ElseIf e.ColumnIndex = 2 Then
                 ANS = MessageBox.Show("Remove this establishment information?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
                 If ANS = vbYes Then

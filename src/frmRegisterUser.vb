@@ -156,7 +156,7 @@ Public Class frmRegisterUser
             End If
 
         End If
-        If e.ColumnIndex = 1 AndAlso e.RowIndex >= 0 Then
+        If e.ColumnIndex = 1 Then
             If frmBody.lblRole.Text = "Administrator" Then
                 btnUpdate.Visible = False
                 ANS = MessageBox.Show("Remove this User Information?", "System advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)

@@ -241,7 +241,7 @@ Partial Public Class frmResident
                 lblHouseholdEntry.Text = DataGridView1.SelectedRows(0).Cells("Entry").Value
 
             End If
-        ElseIf e.ColumnIndex = 1 AndAlso e.RowIndex >= 0 Then
+        ElseIf e.ColumnIndex = 1 Then
             ANS = MessageBox.Show("Remove this Household Information?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If ANS = vbYes Then
 

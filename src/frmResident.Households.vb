@@ -184,7 +184,7 @@ Partial Public Class frmResident
                     LOADING1.Kill()
                 End If
                 '/HEADER CLOSE
-            ElseIf e.ColumnIndex = 2 AndAlso e.RowIndex >= 0 Then
+            ElseIf e.ColumnIndex = 2 Then
                 ANS = MessageBox.Show("Remove / Delete this Household?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 If ANS = vbYes Then
                     Dim LOADING2 As Process

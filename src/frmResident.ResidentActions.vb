@@ -425,7 +425,7 @@ Partial Public Class frmResident
                 btnSaveResident.Text = "UPDATE RESIDENT"
                 loading.Kill()
             End If
-        ElseIf e.ColumnIndex = 2 AndAlso e.RowIndex >= 0 Then
+        ElseIf e.ColumnIndex = 2 Then
             'Delete
             ANS = MessageBox.Show("Remove / Delete this Resident?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 

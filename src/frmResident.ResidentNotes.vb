@@ -200,7 +200,7 @@ Partial Public Class frmResident
                 ' next save runs in whatever mode is current.
                 txtAdditioanInfo.Text = dgvAdditionalInfoResident.SelectedRows.Item(0).Cells("Remarks").Value
                 lblAdditonalInfoEntry.Text = dgvAdditionalInfoResident.SelectedRows.Item(0).Cells("Entry").Value
-            ElseIf e.ColumnIndex = 2 AndAlso e.RowIndex >= 0 Then
+            ElseIf e.ColumnIndex = 2 Then
                 ANS = MessageBox.Show("Remove this Additional Information about this Resident?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 If ANS = vbYes Then
                     Dim myproc As Process = Process.Start(Application.StartupPath & "\loading.exe")
