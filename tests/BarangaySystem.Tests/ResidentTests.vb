@@ -24,6 +24,20 @@ Public Class ResidentTests
         Run(Sub() Forms.frmBody.btnHouseHold.PerformClick())
     End Sub
 
+    ''' <summary>Opens the Add Resident page and fills GARCIA, the given name and birth date, and the fields a save requires.</summary>
+    Private Shared Sub EnterResident(given As String, born As Date)
+        Dim r = Forms.frmResident
+        r.Button2.PerformClick()
+        r.txtLName.Text = "GARCIA"
+        r.txtGivenName.Text = given
+        r.txtMName.Text = "LOPEZ"
+        r.txtBdate.Value = born
+        r.TXTCONTACT.Text = "09171234567"
+        r.txtGender.Text = "FEMALE"
+        r.txtreidencyStatus.Text = "PERMANENT"
+        r.txtResidentStatus.Text = "Active"
+    End Sub
+
     Private Shared Function Column(grid As DataGridView, name As String) As String()
         Return grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(name).Value)).ToArray()
     End Function
@@ -56,15 +70,7 @@ Public Class ResidentTests
         Answer("Yes", "OK")
         Run(Sub()
                 Dim r = Forms.frmResident
-                r.Button2.PerformClick()
-                r.txtLName.Text = "GARCIA"
-                r.txtGivenName.Text = "MARIA"
-                r.txtMName.Text = "LOPEZ"
-                r.txtBdate.Value = Date.Today.AddYears(-30).AddDays(20)
-                r.TXTCONTACT.Text = "09171234567"
-                r.txtGender.Text = "FEMALE"
-                r.txtreidencyStatus.Text = "PERMANENT"
-                r.txtResidentStatus.Text = "Active"
+                EnterResident("MARIA", Date.Today.AddYears(-30).AddDays(20))
                 r.txtCivilStatus.SelectedItem = "SINGLE"
                 r.TXTpwdStatus.Text = "YES"
                 r.txtPhilHealthStatus.Text = "NO"
@@ -127,15 +133,7 @@ Public Class ResidentTests
         Answer("Yes", "OK")
         Run(Sub()
                 Dim r = Forms.frmResident
-                r.Button2.PerformClick()
-                r.txtLName.Text = "GARCIA"
-                r.txtGivenName.Text = "JOY"
-                r.txtMName.Text = "LOPEZ"
-                r.txtBdate.Value = Date.Today.AddDays(-20)
-                r.TXTCONTACT.Text = "09171234567"
-                r.txtGender.Text = "FEMALE"
-                r.txtreidencyStatus.Text = "PERMANENT"
-                r.txtResidentStatus.Text = "Active"
+                EnterResident("JOY", Date.Today.AddDays(-20))
                 r.btnSaveResident.PerformClick()
             End Sub)
         Assert.Equal("0 YES 100000000010", Sql("SELECT CONCAT_WS(' ', AGE, NewBorn, RESIDENTNUMBER) FROM resident WHERE GIVENNAME = 'JOY'"))
@@ -150,15 +148,7 @@ Public Class ResidentTests
         Answer("Yes", "OK")
         WithoutTable("resident", Sub() Run(Sub()
                                                Dim r = Forms.frmResident
-                                               r.Button2.PerformClick()
-                                               r.txtLName.Text = "GARCIA"
-                                               r.txtGivenName.Text = "JOY"
-                                               r.txtMName.Text = "LOPEZ"
-                                               r.txtBdate.Value = Date.Today.AddYears(-20)
-                                               r.TXTCONTACT.Text = "09171234567"
-                                               r.txtGender.Text = "FEMALE"
-                                               r.txtreidencyStatus.Text = "PERMANENT"
-                                               r.txtResidentStatus.Text = "Active"
+                                               EnterResident("JOY", Date.Today.AddYears(-20))
                                                r.btnSaveResident.PerformClick()
                                            End Sub))
         Assert.Equal(2, Messages.Count)
