@@ -17,31 +17,35 @@ Partial Public Class frmEstablishment
             If Button3.Text = "UPDATE OWNER" Then '//for update
                 ANS = MessageBox.Show("Update this Owner Information?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 If ANS = vbYes Then
-                    ' The connection is shared and opened only when it is not already open. Each
-                    ' path closes it again after its statement.
-                    If dataCnn.State = ConnectionState.Open Then
-                    Else
-                        dataCnn.Open()
-                    End If
-                    ' The row is matched on establishment number, entry and BarangayID together. A
-                    ' row with the same entry under another establishment or barangay is left
-                    ' untouched.
-                    QUERY = "UPDATE `barangaydatabase`.`personel` set Name = @Name, Gender = @Gender, Contact = @Contact where EstablishmentNumber = @EstablishmentNumber and entry = @Entry and BarangayID= @BarangayID;"
-                    dataCMD = New MySqlCommand(QUERY, dataCnn)
-                    dataCMD.Parameters.Add(New MySqlParameter("@Name", txtOwnerName.Text))
-                    dataCMD.Parameters.Add(New MySqlParameter("@Gender", txtOwnerGender.Text))
-                    dataCMD.Parameters.Add(New MySqlParameter("@Contact", txtOwnerContactNumber.Text))
-                    dataCMD.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
-                    dataCMD.Parameters.Add(New MySqlParameter("@EstablishmentNumber", lblEstablishmentNumber.Text))
-                    ' Entry comes from the first selected row of dgvOwner. That row must exist:
-                    ' with no selection, SelectedRows(0) throws before anything is written.
-                    dataCMD.Parameters.Add(New MySqlParameter("@Entry", dgvOwner.SelectedRows(0).Cells("Entry").Value))
-                    DR = dataCMD.ExecuteReader
-                    DR.Close()
-                    dataCnn.Close()
-                    MessageBox.Show("Successfully Save / Updated!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                    personel()
-                    Button3.Text = "SAVE OWNER"
+                    Try
+                        ' The connection is shared and opened only when it is not already open. Each
+                        ' path closes it again after its statement.
+                        If dataCnn.State = ConnectionState.Open Then
+                        Else
+                            dataCnn.Open()
+                        End If
+                        ' The row is matched on establishment number, entry and BarangayID together. A
+                        ' row with the same entry under another establishment or barangay is left
+                        ' untouched.
+                        QUERY = "UPDATE `barangaydatabase`.`personel` set Name = @Name, Gender = @Gender, Contact = @Contact where EstablishmentNumber = @EstablishmentNumber and entry = @Entry and BarangayID= @BarangayID;"
+                        dataCMD = New MySqlCommand(QUERY, dataCnn)
+                        dataCMD.Parameters.Add(New MySqlParameter("@Name", txtOwnerName.Text))
+                        dataCMD.Parameters.Add(New MySqlParameter("@Gender", txtOwnerGender.Text))
+                        dataCMD.Parameters.Add(New MySqlParameter("@Contact", txtOwnerContactNumber.Text))
+                        dataCMD.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
+                        dataCMD.Parameters.Add(New MySqlParameter("@EstablishmentNumber", lblEstablishmentNumber.Text))
+                        ' Entry is the one the owner's Edit click kept, whatever row is selected now.
+                        dataCMD.Parameters.Add(New MySqlParameter("@Entry", Button3.Tag))
+                        DR = dataCMD.ExecuteReader
+                        DR.Close()
+                        dataCnn.Close()
+                        MessageBox.Show("Successfully Save / Updated!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        personel()
+                        Button3.Text = "SAVE OWNER"
+                    Catch ex As Exception
+                        MsgBox(ex.Message & vbNewLine & " Error Save Personel Update!")
+                        dataCnn.Close()
+                    End Try
                 End If
             Else
                 ANS = MessageBox.Show("Save this Owner Information?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
@@ -90,24 +94,29 @@ Partial Public Class frmEstablishment
         If e.ColumnIndex = 1 Then
             ANS = MessageBox.Show("Remove this Contact person information?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If ANS = vbYes Then
-                If dataCnn.State = ConnectionState.Open Then
-                Else
-                    dataCnn.Open()
-                End If
-                ' The delete uses the same three-part match as the owner update, so it can only
-                ' remove a row of this establishment and barangay.
-                QUERY = "delete from  `barangaydatabase`.`personel` where EstablishmentNumber =@EstablishmentNumber and entry = @Entry and BarangayID = @BarangayID;"
-                dataCMD = New MySqlCommand(QUERY, dataCnn)
-                dataCMD.Parameters.Add(New MySqlParameter("@EstablishmentNumber", lblEstablishmentNumber.Text))
-                ' The entry is read from the selected row, not from e.RowIndex, so the row to
-                ' delete must be selected when the cell is clicked.
-                dataCMD.Parameters.Add(New MySqlParameter("@Entry", dgvContactPerson.SelectedRows(0).Cells("Entry").Value))
-                dataCMD.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
-                DR = dataCMD.ExecuteReader
-                DR.Close()
-                dataCnn.Close()
-                MessageBox.Show("Successfully Remove / Updated!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                personel()
+                Try
+                    If dataCnn.State = ConnectionState.Open Then
+                    Else
+                        dataCnn.Open()
+                    End If
+                    ' The delete uses the same three-part match as the owner update, so it can only
+                    ' remove a row of this establishment and barangay.
+                    QUERY = "delete from  `barangaydatabase`.`personel` where EstablishmentNumber =@EstablishmentNumber and entry = @Entry and BarangayID = @BarangayID;"
+                    dataCMD = New MySqlCommand(QUERY, dataCnn)
+                    dataCMD.Parameters.Add(New MySqlParameter("@EstablishmentNumber", lblEstablishmentNumber.Text))
+                    ' The entry is read from the selected row, not from e.RowIndex, so the row to
+                    ' delete must be selected when the cell is clicked.
+                    dataCMD.Parameters.Add(New MySqlParameter("@Entry", dgvContactPerson.SelectedRows(0).Cells("Entry").Value))
+                    dataCMD.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
+                    DR = dataCMD.ExecuteReader
+                    DR.Close()
+                    dataCnn.Close()
+                    MessageBox.Show("Successfully Remove / Updated!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    personel()
+                Catch ex As Exception
+                    MsgBox(ex.Message & vbNewLine & " Error Remove Personel!")
+                    dataCnn.Close()
+                End Try
             End If
         ElseIf e.ColumnIndex = 0 Then
             ANS = MessageBox.Show("Edit this Contact Person information?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
@@ -118,9 +127,10 @@ Partial Public Class frmEstablishment
                 txtContactContactNumber.Text = dgvContactPerson.SelectedRows(0).Cells("ContactNumber").Value
                 txtContactGender.Text = dgvContactPerson.SelectedRows(0).Cells("Gender").Value
                 txtPosition.Text = dgvContactPerson.SelectedRows(0).Cells("Position").Value
-                ' Changing the caption is the only edit-mode state set here. Nothing is written
-                ' until the button is pressed.
+                ' The caption and the kept entry are the edit-mode state set here. Nothing is
+                ' written until the button is pressed.
                 Button1.Text = "UPDATE CONTACT PERSON"
+                Button1.Tag = dgvContactPerson.SelectedRows(0).Cells("Entry").Value
             End If
         End If
     End Sub
@@ -136,31 +146,37 @@ Partial Public Class frmEstablishment
         If e.ColumnIndex = 1 Then
             ANS = MessageBox.Show("Remove this Owner information?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If ANS = vbYes Then
-                If dataCnn.State = ConnectionState.Open Then
-                Else
-                    dataCnn.Open()
-                End If
-                QUERY = "delete from  `barangaydatabase`.`personel` where EstablishmentNumber =@EstablishmentNumber and entry = @Entry and BarangayID = @BarangayID;"
-                dataCMD = New MySqlCommand(QUERY, dataCnn)
-                dataCMD.Parameters.Add(New MySqlParameter("@EstablishmentNumber", lblEstablishmentNumber.Text))
-                dataCMD.Parameters.Add(New MySqlParameter("@Entry", dgvOwner.SelectedRows(0).Cells("Entry").Value))
-                dataCMD.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
-                DR = dataCMD.ExecuteReader
-                DR.Close()
-                dataCnn.Close()
-                MessageBox.Show("Successfully Remove / Updated!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                personel()
+                Try
+                    If dataCnn.State = ConnectionState.Open Then
+                    Else
+                        dataCnn.Open()
+                    End If
+                    QUERY = "delete from  `barangaydatabase`.`personel` where EstablishmentNumber =@EstablishmentNumber and entry = @Entry and BarangayID = @BarangayID;"
+                    dataCMD = New MySqlCommand(QUERY, dataCnn)
+                    dataCMD.Parameters.Add(New MySqlParameter("@EstablishmentNumber", lblEstablishmentNumber.Text))
+                    dataCMD.Parameters.Add(New MySqlParameter("@Entry", dgvOwner.SelectedRows(0).Cells("Entry").Value))
+                    dataCMD.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
+                    DR = dataCMD.ExecuteReader
+                    DR.Close()
+                    dataCnn.Close()
+                    MessageBox.Show("Successfully Remove / Updated!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    personel()
+                Catch ex As Exception
+                    MsgBox(ex.Message & vbNewLine & " Error Remove Personel!")
+                    dataCnn.Close()
+                End Try
             End If
         ElseIf e.ColumnIndex = 0 Then
             ANS = MessageBox.Show("Edit this Owner information?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If ANS = vbYes Then
-                ' Loading the row only fills the boxes. The entry to update is read again from the
-                ' selection when Button3 is pressed, so that selection must not change in between.
+                ' Loading the row only fills the boxes and keeps the entry to update in Button3.Tag,
+                ' so a later click on another row does not change the owner that is updated.
                 txtOwnerName.Text = dgvOwner.SelectedRows(0).Cells("Name").Value
                 txtOwnerContactNumber.Text = dgvOwner.SelectedRows(0).Cells("ContactNumber").Value
                 txtOwnerGender.Text = dgvOwner.SelectedRows(0).Cells("Gender").Value
                 ' Button3_Click reads this caption to choose UPDATE over INSERT.
                 Button3.Text = "UPDATE OWNER"
+                Button3.Tag = dgvOwner.SelectedRows(0).Cells("Entry").Value
             End If
         End If
     End Sub

@@ -335,21 +335,26 @@ Partial Public Class frmEstablishment
                 ANS = MessageBox.Show("Remove this establishment information?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
                 If ANS = vbYes Then
-                    If dataCnn.State = ConnectionState.Open Then
-                    Else
-                        dataCnn.Open()
-                    End If
-                    ' The delete is limited to the same number and BarangayID pair, so a number
-                    ' reused under another BarangayID is not removed.
-                    QUERY = "delete from  `barangaydatabase`.`establishment` where EstablishmentNumber =@EstablishmentNumber and BarangayID = @BarangayID;"
-                    dataCMD = New MySqlCommand(QUERY, dataCnn)
-                    dataCMD.Parameters.Add(New MySqlParameter("@EstablishmentNumber", lblEstablishmentNumber.Text))
-                    dataCMD.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
-                    DR = dataCMD.ExecuteReader
-                    DR.Close()
-                    dataCnn.Close()
-                    MessageBox.Show("Successfully Remove / Updated!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                    EstablishmentList()
+                    Try
+                        If dataCnn.State = ConnectionState.Open Then
+                        Else
+                            dataCnn.Open()
+                        End If
+                        ' The delete is limited to the same number and BarangayID pair, so a number
+                        ' reused under another BarangayID is not removed.
+                        QUERY = "delete from  `barangaydatabase`.`establishment` where EstablishmentNumber =@EstablishmentNumber and BarangayID = @BarangayID;"
+                        dataCMD = New MySqlCommand(QUERY, dataCnn)
+                        dataCMD.Parameters.Add(New MySqlParameter("@EstablishmentNumber", lblEstablishmentNumber.Text))
+                        dataCMD.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
+                        DR = dataCMD.ExecuteReader
+                        DR.Close()
+                        dataCnn.Close()
+                        MessageBox.Show("Successfully Remove / Updated!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        EstablishmentList()
+                    Catch ex As Exception
+                        MsgBox(ex.Message & vbNewLine & " Error Remove Establishment!")
+                        dataCnn.Close()
+                    End Try
                 Else
 
                 End If
@@ -374,8 +379,8 @@ Partial Public Class frmEstablishment
 
 
     ''' <summary>
-    ''' Button1 also uses its caption as the mode flag: "UPDATE CONTACT PERSON" edits the selected contact,
-    ''' and any other caption inserts one.
+    ''' Button1 also uses its caption as the mode flag: "UPDATE CONTACT PERSON" edits the contact
+    ''' last opened with Edit, and any other caption inserts one.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
@@ -385,33 +390,37 @@ Partial Public Class frmEstablishment
         ElseIf Button1.Text = "UPDATE CONTACT PERSON" Then
             ANS = MessageBox.Show("Update this Contact Person Information?", "System Advisory", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
             If ANS = vbYes Then
-                If dataCnn.State = ConnectionState.Open Then
-                Else
-                    dataCnn.Open()
-                End If
-                ' A contact row is identified by the establishment number, its entry value and
-                ' BarangayID together.
-                QUERY = "UPDATE `barangaydatabase`.`personel` set Name = @Name, Position = @Position, Gender = @Gender, Contact = @Contact " & _
-                        "where EstablishmentNumber = @EstablishmentNumber and entry = @Entry and BarangayID=@BarangayID;"
+                Try
+                    If dataCnn.State = ConnectionState.Open Then
+                    Else
+                        dataCnn.Open()
+                    End If
+                    ' A contact row is identified by the establishment number, its entry value and
+                    ' BarangayID together.
+                    QUERY = "UPDATE `barangaydatabase`.`personel` set Name = @Name, Position = @Position, Gender = @Gender, Contact = @Contact " & _
+                            "where EstablishmentNumber = @EstablishmentNumber and entry = @Entry and BarangayID=@BarangayID;"
 
-                dataCMD = New MySqlCommand(QUERY, dataCnn)
-                dataCMD.Parameters.Add(New MySqlParameter("@Name", txtContactName.Text))
-                dataCMD.Parameters.Add(New MySqlParameter("@Position", txtPosition.Text))
-                dataCMD.Parameters.Add(New MySqlParameter("@Gender", txtContactGender.Text))
-                dataCMD.Parameters.Add(New MySqlParameter("@Contact", txtContactContactNumber.Text))
-                dataCMD.Parameters.Add(New MySqlParameter("@EstablishmentNumber", lblEstablishmentNumber.Text))
-                dataCMD.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
-                ' The entry comes from the selected contact row, so one must be selected; with
-                ' none, SelectedRows(0) throws.
-                dataCMD.Parameters.Add(New MySqlParameter("@Entry", dgvContactPerson.SelectedRows(0).Cells("Entry").Value))
-                DR = dataCMD.ExecuteReader
-                DR.Close()
-                dataCnn.Close()
-                personel()
+                    dataCMD = New MySqlCommand(QUERY, dataCnn)
+                    dataCMD.Parameters.Add(New MySqlParameter("@Name", txtContactName.Text))
+                    dataCMD.Parameters.Add(New MySqlParameter("@Position", txtPosition.Text))
+                    dataCMD.Parameters.Add(New MySqlParameter("@Gender", txtContactGender.Text))
+                    dataCMD.Parameters.Add(New MySqlParameter("@Contact", txtContactContactNumber.Text))
+                    dataCMD.Parameters.Add(New MySqlParameter("@EstablishmentNumber", lblEstablishmentNumber.Text))
+                    dataCMD.Parameters.Add(New MySqlParameter("@BarangayID", BarangayID))
+                    ' The entry is the one the contact's Edit click kept, whatever row is selected now.
+                    dataCMD.Parameters.Add(New MySqlParameter("@Entry", Button1.Tag))
+                    DR = dataCMD.ExecuteReader
+                    DR.Close()
+                    dataCnn.Close()
+                    personel()
 
-                MessageBox.Show("Successfully Save / Updated!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                ' The caption is reset so the next click inserts a new contact.
-                Button1.Text = "SAVE CONTACT PERSON"
+                    MessageBox.Show("Successfully Save / Updated!", "System Advisory", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    ' The caption is reset so the next click inserts a new contact.
+                    Button1.Text = "SAVE CONTACT PERSON"
+                Catch ex As Exception
+                    MsgBox(ex.Message & vbNewLine & " Error Save Personel Update!")
+                    dataCnn.Close()
+                End Try
             Else
 
             End If

@@ -224,4 +224,70 @@ Public Class EstablishmentTests
 
         Run(Sub() Assert.Equal({"SARI STORE", "CARINDERIA"}, Names(Forms.frmEstablishment.dgvinfo, "EstablishmentName")))
     End Sub
+
+    Private Sub SeedPersonel(name As String, category As String)
+        Sql("INSERT INTO personel (Name, Position, Gender, Contact, EstablishmentNumber, Category, BarangayID) VALUES (@p0, 'CLERK', 'Female', '0917', '300000000000', @p1, 1)", name, category)
+    End Sub
+
+    ''' <summary>Opens the contact and owner page of the first establishment.</summary>
+    Private Sub OpenPersonel()
+        OpenEstablishments()
+        Answer("Yes")
+        Run(Sub() Raise(Forms.frmEstablishment.dgvinfo, "OnCellClick", New DataGridViewCellEventArgs(0, 0)))
+    End Sub
+
+    <Fact>
+    Public Sub AnUpdateWritesTheRowItsEditOpenedAfterAnotherRowIsClicked()
+        ResetDatabase()
+        SeedEstablishment("300000000000", "SARI STORE")
+        SeedPersonel("ANA CRUZ", "CONTACTPERSON")
+        SeedPersonel("BEA LIM", "CONTACTPERSON")
+        SeedPersonel("BEN SANTOS", "OWNER")
+        SeedPersonel("CARL GO", "OWNER")
+        OpenPersonel()
+
+        Answer("Yes", "Yes", "OK", "Yes", "Yes", "OK")
+        Run(Sub()
+                Dim form = Forms.frmEstablishment
+                Raise(form.dgvContactPerson, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+                Raise(form.dgvContactPerson, "OnCellClick", New DataGridViewCellEventArgs(2, 1))
+                form.txtContactName.Text = "ANA REYES"
+                form.Button1.PerformClick()
+                Raise(form.dgvOwner, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+                Raise(form.dgvOwner, "OnCellClick", New DataGridViewCellEventArgs(2, 1))
+                form.txtOwnerName.Text = "BEN SANTOS JR"
+                form.Button3.PerformClick()
+            End Sub)
+
+        Assert.Equal("ANA REYES,BEA LIM,BEN SANTOS JR,CARL GO", Sql("SELECT GROUP_CONCAT(Name ORDER BY Entry) FROM personel"))
+    End Sub
+
+    <Fact>
+    Public Sub ARemoveOrUpdateTheDatabaseRefusesShowsItsErrorAndChangesNothing()
+        ResetDatabase()
+        SeedEstablishment("300000000000", "SARI STORE")
+        SeedPersonel("ANA CRUZ", "CONTACTPERSON")
+        SeedPersonel("BEN SANTOS", "OWNER")
+        OpenPersonel()
+        Answer("Yes", "Yes")
+        Run(Sub()
+                Raise(Forms.frmEstablishment.dgvContactPerson, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+                Raise(Forms.frmEstablishment.dgvOwner, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+            End Sub)
+
+        Answer("Yes", "OK", "Yes", "OK", "Yes", "OK", "Yes", "OK")
+        WithoutTable("personel", Sub() Run(Sub()
+                                              Dim form = Forms.frmEstablishment
+                                              form.Button1.PerformClick()
+                                              Raise(form.dgvContactPerson, "OnCellClick", New DataGridViewCellEventArgs(1, 0))
+                                              form.Button3.PerformClick()
+                                              Raise(form.dgvOwner, "OnCellClick", New DataGridViewCellEventArgs(1, 0))
+                                          End Sub))
+        Answer("Yes", "OK")
+        WithoutTable("establishment", Sub() Run(Sub() Raise(Forms.frmEstablishment.dgvinfo, "OnCellClick", New DataGridViewCellEventArgs(2, 0))))
+
+        Assert.Equal({"Error Save Personel Update!", "Error Remove Personel!", "Error Save Personel Update!", "Error Remove Personel!", "Error Remove Establishment!"},
+                     Messages.Where(Function(m) m.Contains("Error")).Select(Function(m) m.Substring(m.IndexOf("Error"))).ToArray())
+        Assert.Equal("2 1", Sql("SELECT CONCAT((SELECT COUNT(*) FROM personel), ' ', (SELECT COUNT(*) FROM establishment))"))
+    End Sub
 End Class
