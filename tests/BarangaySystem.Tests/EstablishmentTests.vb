@@ -117,9 +117,7 @@ Public Class EstablishmentTests
     Public Sub E5_ContactPersonsAddEditRemove()
         ResetDatabase()
         SeedEstablishment("300000000000", "SARI STORE")
-        OpenEstablishments()
-        Answer("Yes")
-        Run(Sub() Raise(Forms.frmEstablishment.dgvinfo, "OnCellClick", New DataGridViewCellEventArgs(0, 0)))
+        OpenPersonel()
 
         Answer("Yes", "OK")
         Run(Sub()
@@ -160,9 +158,7 @@ Public Class EstablishmentTests
     Public Sub E6_OwnersAddEditRemove()
         ResetDatabase()
         SeedEstablishment("300000000000", "SARI STORE")
-        OpenEstablishments()
-        Answer("Yes")
-        Run(Sub() Raise(Forms.frmEstablishment.dgvinfo, "OnCellClick", New DataGridViewCellEventArgs(0, 0)))
+        OpenPersonel()
 
         Answer("Yes", "Yes", "OK")
         Run(Sub()
